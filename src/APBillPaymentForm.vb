@@ -24,7 +24,7 @@ Public Class APBillPaymentForm
         checkItem.Payee = Me.VendorComboBox.SelectedValue.ToString
         checkItem.Account = Me.AccountComboBox.SelectedValue.ToString
         checkItem.CheckDate = Date.Now
-        checkItem.CheckDetailList = New List(Of MelvatoOnlineWebService.CheckDetailItem).ToArray
+        checkItem.CheckDetailList = New List(Of MelvatoOnlineWebService.CheckDetailItem)().ToArray
 
         Me.CheckItemBindingSource.DataSource = checkItem
         Me.BillPaymentDetailItemBindingSource.DataSource = Me.service.GetBillPaymentDetailsList(VendorComboBox.SelectedValue.ToString)

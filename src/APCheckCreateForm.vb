@@ -30,7 +30,7 @@ Public Class APCheckCreateForm
         newCheck.Account = AccountComboBox.SelectedValue.ToString
         newCheck.DebitAccount = DebitAccountComboBox.SelectedValue.ToString
         newCheck.CheckDate = Date.Now
-        newCheck.CheckDetailList = New List(Of MelvatoOnlineWebService.CheckDetailItem).ToArray
+        newCheck.CheckDetailList = New List(Of MelvatoOnlineWebService.CheckDetailItem)().ToArray
 
         CheckItemBindingSource.DataSource = newCheck
         Common.ToolBar(Me.ParentForm, False, True, False, False, False, False, False, False, False)

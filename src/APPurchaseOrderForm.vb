@@ -41,7 +41,7 @@ Public Class APPurchaseOrderForm
             item.ReceiveBy = Date.Now
             ' An empty array rather than Nothing, so Calculate and the add and remove handlers can
             ' loop over the detail list without a null check.
-            item.PurchaseOrderDetailList = New List(Of MelvatoOnlineWebService.PurchaseOrderDetailItem).ToArray
+            item.PurchaseOrderDetailList = New List(Of MelvatoOnlineWebService.PurchaseOrderDetailItem)().ToArray
             PurchaseOrderItemBindingSource.DataSource = item
             Common.ToolBar(Me.ParentForm, False, True, False, False, False, False, False, False, False)
         Else

@@ -42,7 +42,7 @@ Public Class APVoucherForm
             tempVoucher.VoucherDate = DateTime.Now
             tempVoucher.DueDate = DateTime.Now
             'taking away the existing detail item list.
-            tempVoucher.VoucherDetailList = New List(Of MelvatoOnlineWebService.VoucherDetailItem).ToArray
+            tempVoucher.VoucherDetailList = New List(Of MelvatoOnlineWebService.VoucherDetailItem)().ToArray
             VoucherItemBindingSource.DataSource = tempVoucher
             Common.ToolBar(CType(Me.ParentForm, MainForm), False, True, False, False, False, False, False, False, False)
         Else

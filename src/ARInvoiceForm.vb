@@ -70,7 +70,7 @@ Public Class ARInvoiceForm
             n.DueDate = CStr(DateTime.Now)
             n.InvoiceDate = DateTime.Now
             n.ShipDate = DateTime.Now
-            n.InvoiceDetailList = New List(Of MelvatoOnlineWebService.InvoiceDetailItem).ToArray
+            n.InvoiceDetailList = New List(Of MelvatoOnlineWebService.InvoiceDetailItem)().ToArray
             Me.InvoiceItemBindingSource.DataSource = n
             Common.ToolBar(CType(ParentForm, MainForm), False, True, False, False, False, False, False, False, False)
         Else

@@ -86,7 +86,7 @@ Public Class AROrderForm
             ord.ShipDate = DateTime.Now
             ord.Invoiced = True
             ' Use an empty array, not Nothing: Add, Remove and Calculate all walk OrderDetailList.
-            ord.OrderDetailList = New List(Of MelvatoOnlineWebService.OrderDetailItem).ToArray
+            ord.OrderDetailList = New List(Of MelvatoOnlineWebService.OrderDetailItem)().ToArray
             ' Bind only after every lookup list is loaded, so the SelectedValue bindings find
             ' their entries.
             OrderItemBindingSource.DataSource = ord

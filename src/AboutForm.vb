@@ -7,7 +7,7 @@ Public NotInheritable Class AboutForm
     ''' </summary>
     Private Sub AboutForm_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
         ' Get app settings
-        Dim appSection1 As ClientSettingsSection = CType(ConfigurationManager.GetSection("applicationSettings/ObleVik.My.MySettings"), ClientSettingsSection)
+        Dim appSection1 As ClientSettingsSection = CType(ConfigurationManager.OpenExeConfiguration(ConfigurationUserLevel.None).GetSection("applicationSettings/ObleVik.My.MySettings"), ClientSettingsSection)
 
         ' Product name
         LabelProductName.Text = String.Format("{0} {1}", _

@@ -1,18 +1,18 @@
 Imports System.Configuration
 Imports System.Text.RegularExpressions
 
-Public Class Common
+Public Module Common
 
 #Region "Validator"
     ''' <summary>
     ''' Returns True when the field is missing, so True means the input fails, as in
     ''' RegularExpressionValidator.
     ''' </summary>
-    Public Shared Function RequiredFieldValidator(ByVal text As String) As Boolean
+    Public Function RequiredFieldValidator(ByVal text As String) As Boolean
         Return String.IsNullOrEmpty(text)
     End Function
 
-    Public Shared Function RegularExpressionValidator(ByVal text As String, ByVal pattern As String) As Boolean
+    Public Function RegularExpressionValidator(ByVal text As String, ByVal pattern As String) As Boolean
         ' Empty text passes here; pair with RequiredFieldValidator when the field is also
         ' required.
         If Not String.IsNullOrEmpty(text) Then
@@ -26,7 +26,7 @@ Public Class Common
 #End Region
 
 #Region "Runtime"
-    Public Shared Sub ToolBar(ByRef mForm As MainForm, ByVal newButton As Boolean, ByVal saveButton As Boolean, ByVal refreshButton As Boolean, ByVal removeButton As Boolean, ByVal receiveButton As Boolean, ByVal printButton As Boolean, ByVal voidButton As Boolean, ByVal postButton As Boolean, ByVal memorizeButton As Boolean)
+    Public Sub ToolBar(ByRef mForm As MainForm, ByVal newButton As Boolean, ByVal saveButton As Boolean, ByVal refreshButton As Boolean, ByVal removeButton As Boolean, ByVal receiveButton As Boolean, ByVal printButton As Boolean, ByVal voidButton As Boolean, ByVal postButton As Boolean, ByVal memorizeButton As Boolean)
 
         With mForm
 
@@ -64,9 +64,9 @@ Public Class Common
         End With
     End Sub
 
-    Public Shared ReadOnly Property WebServiceRoot() As String
+    Public ReadOnly Property WebServiceRoot() As String
         Get
-            Dim ClientSection As ClientSettingsSection = CType(ConfigurationManager.GetSection("applicationSettings/ObleVik.My.MySettings"), ClientSettingsSection)
+            Dim ClientSection As ClientSettingsSection = CType(ConfigurationManager.OpenExeConfiguration(ConfigurationUserLevel.None).GetSection("applicationSettings/ObleVik.My.MySettings"), ClientSettingsSection)
             Dim u As String = ClientSection.Settings.Get("ObleVik_MelvatoOnlineWebService_Service").Value.ValueXml.InnerText
             ' Cuts from the last "/" to the end, so "a/b/Service.asmx" becomes "a/b". A value with
             ' no "/" makes LastIndexOf return -1 and Remove throw.
@@ -74,7 +74,7 @@ Public Class Common
         End Get
     End Property
 
-    Public Shared Function TestConnection() As Boolean
+    Public Function TestConnection() As Boolean
         Try
             Dim o As New MelvatoOnlineWebService.Service
 
@@ -85,7 +85,7 @@ Public Class Common
 
     End Function
 
-    Public Shared Function ValidateUser(ByVal userName As String, ByVal password As String) As Boolean
+    Public Function ValidateUser(ByVal userName As String, ByVal password As String) As Boolean
         ' Any exception, including an unreachable service, returns False, so callers cannot tell a
         ' rejected sign-in from a failed connection.
         Try
@@ -98,4 +98,4 @@ Public Class Common
 
 
 #End Region
-End Class
+End Module

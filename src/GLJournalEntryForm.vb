@@ -17,7 +17,7 @@ Public Class GLJournalEntryForm
             Dim journalEntryItem As New MelvatoOnlineWebService.JournalEntryItem
             journalEntryItem.EntryDate = Date.Now
             ' An empty array, not Nothing, lets Calculate and the copy loops iterate safely.
-            journalEntryItem.JournalEntryDetailList = New List(Of MelvatoOnlineWebService.JournalEntryDetailItem).ToArray
+            journalEntryItem.JournalEntryDetailList = New List(Of MelvatoOnlineWebService.JournalEntryDetailItem)().ToArray
             JournalEntryItemBindingSource.DataSource = journalEntryItem
 
             Common.ToolBar(CType(Me.ParentForm, MainForm), False, True, False, False, False, False, False, False, False)

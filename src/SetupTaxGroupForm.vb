@@ -18,7 +18,7 @@ Public Class SetupTaxGroupForm
             Dim taxGroupItem As New MelvatoOnlineWebService.TaxGroupItem
             ' An empty array, not Nothing, so Add and Remove can read GroupDetails.Length on a new
             ' group.
-            taxGroupItem.GroupDetails = New List(Of MelvatoOnlineWebService.TaxItem).ToArray
+            taxGroupItem.GroupDetails = New List(Of MelvatoOnlineWebService.TaxItem)().ToArray
             TaxGroupItemBindingSource.DataSource = taxGroupItem
             Common.ToolBar(ParentForm, False, True, False, False, False, False, False, False, False)
         Else

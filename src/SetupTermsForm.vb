@@ -38,6 +38,6 @@ Public Class SetupTermsForm
         ' Expects to be an MDI child of MainForm.
         Dim parentMainForm As MainForm = ParentForm
 
-        ToolBar(parentMainForm, True, False, True, True)
+        ToolBar(parentMainForm, True, False, True, True, False, False, False, False, False)
     End Sub
 End Class

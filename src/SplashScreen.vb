@@ -8,7 +8,7 @@ Public NotInheritable Class SplashScreen
         Dim section As System.Configuration.ClientSettingsSection
         ' The designer texts are replaced at load with values read from the applicationSettings
         ' section.
-        section = ConfigurationManager.GetSection("applicationSettings/ObleVik.My.MySettings")
+        section = ConfigurationManager.OpenExeConfiguration(ConfigurationUserLevel.None).GetSection("applicationSettings/ObleVik.My.MySettings")
 
         ' Each named setting must exist, because Get returns Nothing for a missing name and these
         ' lines then throw.

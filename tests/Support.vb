@@ -1,0 +1,120 @@
+' What the tests share: a fresh stand-in service on the test port that the test config names, and
+' the program's own MainForm, shown and logged in as the program does it.
+Imports System.Reflection
+
+Public Module Support
+
+    Private server As AccountingService.SoapServer
+
+    ''' <summary>
+    ''' Under the test host there is no entry assembly, and Mono's settings provider then reads
+    ''' the program's settings from System.dll's config. It is pointed at this test project's
+    ''' config, which names the test port, before the program reads a setting.
+    ''' </summary>
+    Sub New()
+        Dim settings As Configuration.ApplicationSettingsBase = GetType(MainForm).Assembly.GetType("ObleVik.My.MySettings").GetProperty("Default").GetValue(Nothing, Nothing)
+        Dim provider As Object = settings.Providers("LocalFileSettingsProvider")
+        Dim impl As Object = provider.GetType().GetField("impl", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(provider)
+        Dim user As String = IO.Path.Combine(IO.Path.GetTempPath(), "ObleVik.Tests.user.config")
+        impl.GetType().GetField("exeMapCurrent", BindingFlags.NonPublic Or BindingFlags.Instance).SetValue(impl, New Configuration.ExeConfigurationFileMap With {
+            .ExeConfigFilename = AppDomain.CurrentDomain.SetupInformation.ConfigurationFile,
+            .LocalUserConfigFilename = user, .RoamingUserConfigFilename = user})
+    End Sub
+
+    ''' <summary>Starts a stand-in service that holds only what a new company starts with.</summary>
+    Public Function FreshService() As Service
+        StopService()
+        server = AccountingService.Program.StartServer(New Service().Url)
+        Return New Service()
+    End Function
+
+    Public Sub StopService()
+        If server IsNot Nothing Then server.Stop()
+        server = Nothing
+    End Sub
+
+    ''' <summary>Runs the action on the first open form that matches, once it shows.</summary>
+    Public Sub WhenShown(ByVal matches As Func(Of Form, Boolean), ByVal action As Action(Of Form))
+        Dim timer As New Timer With {.Interval = 50}
+        AddHandler timer.Tick, Sub()
+                                   Dim form As Form = Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(f) f.Visible AndAlso matches(f))
+                                   If form Is Nothing Then Return
+                                   timer.Stop()
+                                   timer.Dispose()
+                                   Try
+                                       action(form)
+                                   Catch ex As Exception
+                                       Console.WriteLine(ex)
+                                       Throw
+                                   End Try
+                               End Sub
+        timer.Start()
+    End Sub
+
+    ''' <summary>Answers the login dialog and returns its error text, after closing it if it stayed open.</summary>
+    Public Function AnswerLogin(ByVal user As String, ByVal password As String) As Func(Of String)
+        Dim message As String = Nothing
+        WhenShown(Function(f) TypeOf f Is LoginForm,
+                  Sub(login)
+                      Control(login, "UsernameTextBox").Text = user
+                      Control(login, "PasswordTextBox").Text = password
+                      Console.WriteLine("pressing " & Control(login, "UsernameTextBox").Text)
+                      Press(Control(login, "OK"))
+                      Console.WriteLine("after " & Control(login, "ErrorLabel").Text & Control(login, "ErrorLabel").Visible)
+                      If Control(login, "ErrorLabel").Visible Then message = Control(login, "ErrorLabel").Text
+                      login.Close()
+                  End Sub)
+        Return Function() message
+    End Function
+
+    ''' <summary>The program's main window, shown and logged in with the seeded user.</summary>
+    Public Function LoggedInMain() As MainForm
+        Dim main As New MainForm
+        AnswerLogin("admin", "admin")
+        main.Show()
+        Pump(Function() Not Application.OpenForms.OfType(Of LoginForm)().Any() AndAlso UserShown(main) <> "")
+        Return main
+    End Function
+
+    Public Function UserShown(ByVal main As MainForm) As String
+        Return CType(Control(main, "StatusStrip"), StatusBar).Panels("sbpUser").Text
+    End Function
+
+    ''' <summary>Lets the program handle its messages until the condition holds, or five seconds pass.</summary>
+    Public Sub Pump(Optional ByVal until As Func(Of Boolean) = Nothing)
+        Dim ends As Date = Date.Now.AddSeconds(5)
+        Do
+            Application.DoEvents()
+            Threading.Thread.Sleep(10)
+        Loop Until (until IsNot Nothing AndAlso until()) OrElse Date.Now > ends
+    End Sub
+
+    ''' <summary>Clicks a button as the user does.</summary>
+    Public Sub Press(ByVal button As Control)
+        GetType(Control).GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(button, {EventArgs.Empty})
+    End Sub
+
+    Public Function Control(ByVal form As Form, ByVal name As String) As Control
+        Return form.Controls.Find(name, True).Single()
+    End Function
+
+    ''' <summary>Clicks a toolbar button of the main window, as the user does.</summary>
+    Public Sub ClickTool(ByVal main As MainForm, ByVal name As String)
+        CType(Control(main, "ToolStrip"), ToolStrip).Items(name).PerformClick()
+        Pump(Function() True)
+    End Sub
+
+    ''' <summary>Opens the screen of a tree node, as a click on the node does, and returns it.</summary>
+    Public Function OpenNode(ByVal main As MainForm, ByVal tag As String) As Form
+        Dim tree As TreeView = Control(main, "MainTreeView")
+        Dim node As TreeNode = Nodes(tree.Nodes).First(Function(n) Equals(n.Tag, tag))
+        GetType(MainForm).GetMethod("MainTreeView_NodeMouseClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(main, {tree, New TreeNodeMouseClickEventArgs(node, MouseButtons.Left, 1, 0, 0)})
+        Pump(Function() True)
+        Return main.ActiveMdiChild
+    End Function
+
+    Private Function Nodes(ByVal list As TreeNodeCollection) As IEnumerable(Of TreeNode)
+        Return list.Cast(Of TreeNode)().SelectMany(Function(n) {n}.Concat(Nodes(n.Nodes)))
+    End Function
+
+End Module
