@@ -265,7 +265,7 @@ Partial Class GLAccountForm
         Me.Controls.Add(Me.SubaccountLabel)
         Me.Controls.Add(Me.SubaccountCheckBox)
         Me.Icon = CType(resources.GetObject("$this.Icon"), System.Drawing.Icon)
-        Me.Name = "GLAccountForm"
+        Me.Name = "LedgerAccountForm"
         Me.Tag = "LedgerAccountForm"
         Me.Text = "Account"
         CType(Me.AccountBindingSource, System.ComponentModel.ISupportInitialize).EndInit()

@@ -110,7 +110,7 @@ Partial Class GLAccountsForm
         Me.ClientSize = New System.Drawing.Size(652, 383)
         Me.Controls.Add(Me.AccountsDataGridView)
         Me.Icon = CType(resources.GetObject("$this.Icon"), System.Drawing.Icon)
-        Me.Name = "GLAccountsForm"
+        Me.Name = "LedgerAccountsForm"
         Me.Tag = "LedgerAccountsForm"
         Me.Text = "Accounts"
         CType(Me.AccountsDataGridView, System.ComponentModel.ISupportInitialize).EndInit()

@@ -67,6 +67,17 @@ Public Module Support
         Return Function() message
     End Function
 
+    ''' <summary>Answers the next message box with the result, and returns its text once it has shown.</summary>
+    Public Function AnswerMessage(Optional ByVal result As DialogResult = DialogResult.OK) As Func(Of String)
+        Dim message As String = Nothing
+        WhenShown(Function(f) f.GetType().Name = "MessageBoxForm",
+                  Sub(box)
+                      message = box.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(box)
+                      box.DialogResult = result
+                  End Sub)
+        Return Function() message
+    End Function
+
     ''' <summary>The program's main window, shown and logged in with the seeded user.</summary>
     Public Function LoggedInMain() As MainForm
         Dim main As New MainForm
@@ -92,6 +103,15 @@ Public Module Support
     ''' <summary>Clicks a button as the user does.</summary>
     Public Sub Press(ByVal button As Control)
         GetType(Control).GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(button, {EventArgs.Empty})
+    End Sub
+
+    ''' <summary>Types into a field and leaves it, so its binding takes the value as it does for the user.</summary>
+    Public Sub Enter(ByVal form As Form, ByVal name As String, ByVal text As String)
+        Dim field As Control = Control(form, name)
+        field.Text = text
+        For Each binding As Binding In field.DataBindings
+            binding.WriteValue()
+        Next
     End Sub
 
     Public Function Control(ByVal form As Form, ByVal name As String) As Control

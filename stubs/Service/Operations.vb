@@ -54,6 +54,12 @@ Partial Public Class Operations
         Return result
     End Function
 
+    ''' <summary>Adds the amount to an account's balance; the caller gives the sign.</summary>
+    Friend Sub AddToBalance(ByVal accountName As String, ByVal amount As Double)
+        Dim account As AccountItem = Store.Find(Of AccountItem)(accountName)
+        If account IsNot Nothing Then account.Balance += amount
+    End Sub
+
 #Region "Login and company"
     Public Function ValidateConnection() As Boolean
         Return True

@@ -1,0 +1,40 @@
+' Job 5: the chart of accounts, its editor and an account's register.
+Public Class LedgerAccountTests
+
+    <Fact>
+    Public Sub NewAccountSavedFromTheToolbarIsListed()
+        Dim service As Service = FreshService()
+        Dim main As MainForm = LoggedInMain()
+        Dim list As GLAccountsForm = OpenNode(main, "Accounts")
+        ClickTool(main, "NewToolStripButton")
+        Dim editor As GLAccountForm = main.ActiveMdiChild
+        Enter(editor, "NameTextBox", "Petty Cash")
+        Enter(editor, "NumberTextBox", "1010")
+        ClickTool(main, "SaveToolStripButton")
+        Assert.Equal("Petty Cash", service.GetAccount("Petty Cash").AccountName)
+        list.Activate()
+        ClickTool(main, "RefreshToolStripButton")
+        Dim grid As DataGridView = Control(list, "AccountsDataGridView")
+        Assert.Contains("Petty Cash", grid.Rows.Cast(Of DataGridViewRow)().Select(Function(r) CStr(r.Cells(1).Value)))
+        main.Close()
+    End Sub
+
+    <Fact>
+    Public Sub AnAccountThatAnotherNamesIsNotRemoved()
+        Dim service As Service = FreshService()
+        service.NewAccount(New AccountItem With {.AccountName = "Savings", .AccountType = "Bank", .AccountNumber = "1020", .Subaccount = True, .SubaccountOf = "Checking"})
+        Dim main As MainForm = LoggedInMain()
+        Dim list As GLAccountsForm = OpenNode(main, "Accounts")
+        Dim grid As DataGridView = Control(list, "AccountsDataGridView")
+        grid.Rows.Cast(Of DataGridViewRow)().First(Function(r) CStr(r.Cells(1).Value) = "Checking").Selected = True
+        Dim message = AnswerMessage()
+        ClickTool(main, "RemoveToolStripButton")
+        Assert.Equal("You can't remove the account 'Checking', becouse there are related data.", message())
+        Assert.NotNull(service.GetAccount("Checking"))
+        grid.Rows.Cast(Of DataGridViewRow)().First(Function(r) CStr(r.Cells(1).Value) = "Savings").Selected = True
+        ClickTool(main, "RemoveToolStripButton")
+        Assert.Null(service.GetAccount("Savings"))
+        main.Close()
+    End Sub
+
+End Class
