@@ -35,4 +35,59 @@ Public Class ProgramTests
         main.Close()
     End Sub
 
+    <Fact>
+    Public Sub ReLoginClosesTheWindowsAndAsksAgain()
+        FreshService()
+        Dim main As MainForm = LoggedInMain()
+        OpenNode(main, "Accounts")
+        OpenNode(main, "Users")
+        Dim message = AnswerLogin("admin", "wrong")
+        ClickMenu(main, "ReLoginToolStripMenuItem")
+        Assert.Empty(main.MdiChildren)
+        Assert.Equal("The user name or the password is not valid.", message())
+        Assert.Equal("", UserShown(main))
+        main.Close()
+    End Sub
+
+    ' Job 2: the window and view menus.
+    <Fact>
+    Public Sub WindowAndViewMenusArrangeCloseAndHide()
+        FreshService()
+        Dim main As MainForm = LoggedInMain()
+        Dim first As Form = OpenNode(main, "Accounts")
+        Dim second As Form = OpenNode(main, "Users")
+        ClickMenu(main, "TileVerticalToolStripMenuItem")
+        Assert.NotEqual(first.Left, second.Left)
+        ClickMenu(main, "CascadeToolStripMenuItem")
+        Assert.NotEqual(first.Top, second.Top)
+        ClickMenu(main, "CloseAllToolStripMenuItem")
+        Assert.Empty(main.MdiChildren)
+        ClickMenu(main, "ToolBarToolStripMenuItem")
+        ClickMenu(main, "StatusBarToolStripMenuItem")
+        Assert.False(Control(main, "ToolStrip").Visible)
+        Assert.False(Control(main, "StatusStrip").Visible)
+        main.Close()
+    End Sub
+
+    ' Job 3: Help > About shows the config's texts; Help > Help starts the help viewer with the help file.
+    <Fact>
+    Public Sub HelpMenuShowsAboutAndStartsTheHelpViewer()
+        FreshService()
+        Dim main As MainForm = LoggedInMain()
+        ClickMenu(main, "AboutToolStripMenuItem")
+        Dim about As AboutForm = main.ActiveMdiChild
+        Assert.Equal("Accounting Client", Control(about, "LabelProductName").Text)
+        Assert.Equal("A Windows Forms client for an accounting web service.", Control(about, "TextBoxDescription").Text)
+        Environment.SetEnvironmentVariable("PATH", AppDomain.CurrentDomain.BaseDirectory & IO.Path.PathSeparator & Environment.GetEnvironmentVariable("PATH"))
+        ClickMenu(main, "HelpToolStripMenuItem")
+        Dim viewer As String = Nothing
+        Pump(Function()
+                 viewer = IO.Directory.GetDirectories("/proc").Select(Function(d) IO.Path.Combine(d, "cmdline")).Where(Function(f) IO.File.Exists(f)).Select(Function(f) IO.File.ReadAllText(f).Replace(ChrW(0), " ")).FirstOrDefault(Function(c) c.Contains("hh.exe "))
+                 Return viewer IsNot Nothing
+             End Function)
+        Assert.EndsWith("hh.exe " & Application.StartupPath & "\Melvato Accounting OnLine.chm ", viewer)
+        Diagnostics.Process.Start("pkill", "-f hh.exe").WaitForExit()
+        main.Close()
+    End Sub
+
 End Class

@@ -124,6 +124,17 @@ Public Module Support
         Pump(Function() True)
     End Sub
 
+    ''' <summary>Clicks a menu item of the main window, as the user does.</summary>
+    Public Sub ClickMenu(ByVal main As MainForm, ByVal name As String)
+        Dim menu As MenuStrip = Control(main, "MenuStrip")
+        Items(menu.Items).First(Function(i) i.Name = name).PerformClick()
+        Pump(Function() True)
+    End Sub
+
+    Private Function Items(ByVal list As ToolStripItemCollection) As IEnumerable(Of ToolStripItem)
+        Return list.Cast(Of ToolStripItem)().SelectMany(Function(i) {i}.Concat(If(TypeOf i Is ToolStripMenuItem, Items(CType(i, ToolStripMenuItem).DropDownItems), {})))
+    End Function
+
     ''' <summary>Opens the screen of a tree node, as a click on the node does, and returns it.</summary>
     Public Function OpenNode(ByVal main As MainForm, ByVal tag As String) As Form
         Dim tree As TreeView = Control(main, "MainTreeView")
