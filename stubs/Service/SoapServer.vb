@@ -114,10 +114,9 @@ Public Class SoapServer
         If method.ReturnType IsNot GetType(Void) Then
             results.Add(New XmlReflectionMember With {.MemberName = method.Name & "Result", .MemberType = method.ReturnType, .XmlAttributes = New XmlAttributes(method.ReturnTypeCustomAttributes)})
         End If
-        Dim mappings As XmlMapping() = {
-            importer.ImportMembersMapping(method.Name, Tempuri, parameters.ToArray(), True),
-            importer.ImportMembersMapping(method.Name & "Response", Tempuri, results.ToArray(), True)}
-        pair = XmlSerializer.FromMappings(mappings)
+        ' One serializer per mapping: Mono's FromMappings fails when both mappings hold a string.
+        pair = {XmlSerializer.FromMappings({importer.ImportMembersMapping(method.Name, Tempuri, parameters.ToArray(), True)})(0),
+                XmlSerializer.FromMappings({importer.ImportMembersMapping(method.Name & "Response", Tempuri, results.ToArray(), True)})(0)}
         serializers(method.Name) = pair
         Return pair
     End Function
