@@ -213,6 +213,9 @@ Public Class ARCreditForm
         ClearDetailFields()
     End Sub
     Private Sub Calculate()
+        ' The lines grid is bound to the document's own line array: under Mono a binding source
+        ' over the document's binding source does not follow it to the lines.
+        CreditDetailsGridView.DataSource = CreditItemBindingSource.DataSource.creditDetailList
         Dim total As Double = 0
         For Each detail As MelvatoOnlineWebService.CreditDetailItem In CreditItemBindingSource.DataSource.creditDetailList
             total += detail.Amount

@@ -233,6 +233,9 @@ Public Class ARInvoiceForm
     ''' number whenever this runs.
     ''' </summary>
     Private Sub Calculate()
+        ' The lines grid is bound to the document's own line array: under Mono a binding source
+        ' over the document's binding source does not follow it to the lines.
+        InvoiceDetailsGridView.DataSource = InvoiceItemBindingSource.DataSource.InvoiceDetailList
         Dim sum As Double = 0
         For Each element As InvoiceDetailItem In InvoiceItemBindingSource.DataSource.InvoiceDetailList
             sum += element.Amount

@@ -84,7 +84,7 @@ Public Class AROrderForm
             ord.CCExpDate = DateTime.Now
             ord.OrderDate = DateTime.Now
             ord.ShipDate = DateTime.Now
-            ord.Invoiced = True
+            ord.Invoiced = False
             ' Use an empty array, not Nothing: Add, Remove and Calculate all walk OrderDetailList.
             ord.OrderDetailList = New List(Of MelvatoOnlineWebService.OrderDetailItem)().ToArray
             ' Bind only after every lookup list is loaded, so the SelectedValue bindings find
@@ -267,6 +267,9 @@ Public Class AROrderForm
 
     Private Sub Calculate()
 
+        ' The lines grid is bound to the document's own line array: under Mono a binding source
+        ' over the document's binding source does not follow it to the lines.
+        OrderDetailsGridView.DataSource = OrderItemBindingSource.DataSource.OrderDetailList
         Dim amount As Double = 0
         For Each item As MelvatoOnlineWebService.OrderDetailItem In OrderItemBindingSource.DataSource.OrderDetailList
             amount += item.Amount

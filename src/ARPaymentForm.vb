@@ -55,6 +55,9 @@ Public Class ARPaymentForm
                 Common.ToolBar(CType(Me.ParentForm, MainForm), False, True, True, True, False, False, False, False, False)
             End If
         End If
+        ' The invoices grid is bound to the payment's own lines, here and when the customer
+        ' changes: a binding source over PaymentItemBindingSource does not follow a new list.
+        PaymentDetailsDataGridView.DataSource = PaymentItemBindingSource.DataSource.PaymentDetailList
 
     End Sub
 
@@ -118,6 +121,7 @@ Public Class ARPaymentForm
                     ' Changing customer replaces every invoice row, and any amounts typed are
                     ' lost. Posted payments keep their list.
                     PaymentItemBindingSource.DataSource.PaymentDetailList = service.GetCustomerPaymentInvoicesList(CustomerComboBox.SelectedValue.ToString)
+                    PaymentDetailsDataGridView.DataSource = PaymentItemBindingSource.DataSource.PaymentDetailList
                 End If
             End If
         End If

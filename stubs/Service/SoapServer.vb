@@ -117,7 +117,9 @@ Public Class SoapServer
         Dim mappings As XmlMapping() = {
             importer.ImportMembersMapping(method.Name, Tempuri, parameters.ToArray(), True),
             importer.ImportMembersMapping(method.Name & "Response", Tempuri, results.ToArray(), True)}
-        pair = XmlSerializer.FromMappings(mappings)
+        ' One call per mapping: Mono keys the mappings of one call by their member types, so a
+        ' String parameter and a String result in the same call collide.
+        pair = mappings.Select(Function(m) XmlSerializer.FromMappings({m})(0)).ToArray()
         serializers(method.Name) = pair
         Return pair
     End Function
