@@ -27,14 +27,14 @@ Public Class ReportTests
         s.NewTax(New TaxItem With {.TaxID = "City", .Percent = 2})
         s.NewTaxGroup(New TaxGroupItem With {.TaxGroupId = "Metro", .GroupDetails = {s.GetTax("State"), s.GetTax("City")}})
         s.NewInvoice(New InvoiceItem With {.InvoiceNo = "101", .Customer = "Acme", .InvoiceDate = #2/1/2024#, .ShipDate = #2/1/2024#, .DueDate = "2024-02-15", .Posted = True, .SalesTax = "State",
-            .Subtotal = 130, .TaxTotal = 10.4, .Total = 140.4, .PayAmount = 40, .InvoiceDetailList = {
+            .Subtotal = 130, .TaxTotal = 10.4, .Total = 140.4, .InvoiceDetailList = {
             New InvoiceDetailItem With {.Item = "Widget", .Quantity = 3, .Rate = 10, .Amount = 30}, New InvoiceDetailItem With {.Item = "Setup", .Quantity = 2, .Rate = 50, .Amount = 100}}})
         s.NewInvoice(New InvoiceItem With {.InvoiceNo = "102", .Customer = "Birch", .InvoiceDate = today, .DueDate = today.AddDays(30).ToString("yyyy-MM-dd"), .Posted = True,
             .Subtotal = 50, .Total = 50, .InvoiceDetailList = {New InvoiceDetailItem With {.Item = "Widget", .Quantity = 5, .Rate = 10, .Amount = 50}}})
         s.NewInvoice(New InvoiceItem With {.InvoiceNo = "103", .Customer = "Acme", .InvoiceDate = today, .Subtotal = 1000, .Total = 1000,
             .InvoiceDetailList = {New InvoiceDetailItem With {.Item = "Widget", .Quantity = 100, .Rate = 10, .Amount = 1000}}})
         s.NewCredit(New CreditItem With {.CreditNo = "C1", .Customer = "Birch", .CreditDate = today, .Posted = True, .Total = 5})
-        s.NewPayment(New PaymentItem With {.Reference = "P1", .Customer = "Acme", .PaymentDate = today, .Posted = True, .PaymentAmount = 40})
+        s.NewPayment(New PaymentItem With {.Reference = "P1", .Customer = "Acme", .PaymentDate = today, .PaymentDetailList = {New PaymentDetailItem With {.FID = "101", .TextboxAmount = 40, .Checked = True}}})
         s.NewOrder(New OrderItem With {.OrderNo = "O1", .Customer = "Birch", .OrderDate = today, .DueDate = today, .ShipDate = today, .CCExpDate = today, .Total = 20, .OrderDetailList = {New OrderDetailItem With {.Item = "Widget", .Quantity = 2, .Rate = 10, .Amount = 20}}})
         s.NewVendor(New VendorItem With {.Vendor = "Ace Supply", .City = "Oslo"})
         s.NewVendor(New VendorItem With {.Vendor = "Bolt Co", .City = "Bergen"})

@@ -234,7 +234,7 @@ Public Class SalesTests
             Pump(Function() True)
         End If
         ClickTool(main, button)
-        Dim shown As ReportsForm = Application.OpenForms.OfType(Of ReportsForm)().Single()
+        Dim shown As ReportsForm = main.MdiChildren.OfType(Of ReportsForm)().Single()
         Assert.Equal({report, docNo}, {shown.report, shown.docNo})
         main.Close()
     End Sub

@@ -77,8 +77,8 @@ Partial Public Class Operations
 
     ''' <summary>What a posted invoice still waits for: its total less what was paid on it.</summary>
     Private Function OpenInvoices() As IEnumerable(Of (Invoice As InvoiceItem, Open As Double, Due As Date))
-        Return Store.All(Of InvoiceItem)().Where(Function(i) i.Posted AndAlso Not i.Paid AndAlso i.Total - i.PayAmount > 0).
-            Select(Function(i) (i, i.Total - i.PayAmount, If(IsDate(i.DueDate), CDate(i.DueDate), i.InvoiceDate)))
+        Return Store.All(Of InvoiceItem)().Where(Function(i) i.Posted AndAlso Not i.Paid AndAlso i.Total - i.PaymentAmount > 0).
+            Select(Function(i) (i, i.Total - i.PaymentAmount, If(IsDate(i.DueDate), CDate(i.DueDate), i.InvoiceDate)))
     End Function
 
     Private Shared ReadOnly Ages As String() = {"Current", "1 - 30 days past due", "31 - 60 days past due", "61 - 90 days past due", "Over 90 days past due"}
@@ -138,7 +138,7 @@ Partial Public Class Operations
     Public Function RepArRegister(ByVal root As String) As String
         Dim rows = Store.All(Of InvoiceItem)().Where(Function(i) i.Posted).Select(Function(i) Row(i.InvoiceDate, "Invoice", i.InvoiceNo, i.Customer, i.Memo, i.Total)).
             Concat(Store.All(Of CreditItem)().Where(Function(c) c.Posted).Select(Function(c) Row(c.CreditDate, "Credit", c.CreditNo, c.Customer, c.Memo, -c.Total))).
-            Concat(Store.All(Of PaymentItem)().Where(Function(p) p.Posted).Select(Function(p) Row(p.PaymentDate, "Payment", p.Reference, p.Customer, p.Memo, -p.PaymentAmount)))
+            Concat(Store.All(Of PaymentItem)().Select(Function(p) Row(p.PaymentDate, "Payment", p.Reference, p.Customer, p.Memo, -p.PaymentAmount)))
         Return Page(root, "A/R Register", Table({"Date", "Type", "Number", "Customer", "Memo", "Amount"}, rows.OrderBy(Function(r) CDate(r(0))), {5}, -1, "Balance"))
     End Function
 
