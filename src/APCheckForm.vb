@@ -30,6 +30,11 @@ Public Class APCheckForm
         Else
             Me.CheckItemBindingSource.DataSource = service.GetCheck(check)
         End If
+        ' Under Mono the designer's binding of the lines to the check does not hold, so the lines
+        ' are bound here and the grid bound again to map its columns to their fields.
+        Me.CheckDetailListBindingSource.DataSource = CheckItemBindingSource.DataSource.CheckDetailList
+        Me.VoucherDetailsGridView.DataSource = Nothing
+        Me.VoucherDetailsGridView.DataSource = Me.CheckDetailListBindingSource
         Me.CheckNumberTextBox.Enabled = False
         ' DataSource holds the service result, read late-bound; "f" shows two decimals, so 1234.5
         ' appears as 1234.50.

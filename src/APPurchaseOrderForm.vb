@@ -39,6 +39,7 @@ Public Class APPurchaseOrderForm
             item.ShipVia = ShipViaComboBox.SelectedValue.ToString
             item.PODate = Date.Now
             item.ReceiveBy = Date.Now
+            item.DueDate = Date.Now
             ' An empty array rather than Nothing, so Calculate and the add and remove handlers can
             ' loop over the detail list without a null check.
             item.PurchaseOrderDetailList = New List(Of MelvatoOnlineWebService.PurchaseOrderDetailItem)().ToArray
@@ -61,6 +62,11 @@ Public Class APPurchaseOrderForm
                 Common.ToolBar(Me.ParentForm, False, True, True, True, False, True, False, False, True)
             End If
         End If
+        ' Under Mono the designer's binding of the lines to the order does not hold, so the lines
+        ' are bound here and the grid bound again to map its columns to their fields.
+        PurchaseOrderDetailListBindingSource.DataSource = PurchaseOrderItemBindingSource.DataSource.PurchaseOrderDetailList
+        PurchaseOrderDetailsGridView.DataSource = Nothing
+        PurchaseOrderDetailsGridView.DataSource = PurchaseOrderDetailListBindingSource
 
         Calculate()
         ClearDetailFields()

@@ -42,6 +42,11 @@ Public Class APReceivePurchaseOrderForm
             ' The Term, DueDate and Received accesses on DataSource below are late-bound, so the
             ' object returned here must expose those members.
             PurchaseOrderItemBindingSource.DataSource = service.GetPurchaseOrder(purchaseOrder)
+            ' Under Mono the designer's binding of the lines to the order does not hold, so the
+            ' lines are bound here and the grid bound again to map its columns to their fields.
+            PurchaseOrderDetailListBindingSource.DataSource = PurchaseOrderItemBindingSource.DataSource.PurchaseOrderDetailList
+            PurchaseOrderDetailsGridView.DataSource = Nothing
+            PurchaseOrderDetailsGridView.DataSource = PurchaseOrderDetailListBindingSource
             PONumberTextBox.Enabled = False
             ' Needs at least one term, because SelectedIndex = 0 throws on an empty list.
             TermsComboBox.SelectedIndex = 0
@@ -71,7 +76,7 @@ Public Class APReceivePurchaseOrderForm
 
             ' The due date is today plus the term's days until net due, for example 30 days later
             ' for a value of 30.
-            DueDateDateTimePicker.Text = Date.Now.AddDays(TermsComboBox.SelectedItem.SDayTillNetDue).ToString("")
+            DueDateDateTimePicker.Value = Date.Now.AddDays(TermsComboBox.SelectedItem.SDayTillNetDue)
             PurchaseOrderItemBindingSource.DataSource.DueDate = Date.Now.AddDays(TermsComboBox.SelectedItem.SDayTillNetDue).ToString("")
 
         End If

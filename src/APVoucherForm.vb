@@ -65,6 +65,11 @@ Public Class APVoucherForm
                 Common.ToolBar(CType(Me.ParentForm, MainForm), False, True, True, True, False, False, False, True, True)
             End If
         End If
+        ' Under Mono the designer's binding of the lines to the voucher does not hold, so the lines
+        ' are bound here and the grid bound again to map its columns to their fields.
+        VoucherDetailListBindingSource.DataSource = VoucherItemBindingSource.DataSource.VoucherDetailList
+        VoucherDetailsGridView.DataSource = Nothing
+        VoucherDetailsGridView.DataSource = VoucherDetailListBindingSource
         'Calculating.
         Calculate()
         ' SelectedIndex = 0 requires both the account and project lists to be non-empty.
@@ -75,7 +80,7 @@ Public Class APVoucherForm
         'Checking if binding it is Ok .
         If TermsComboBox.SelectedItem IsNot Nothing And VoucherItemBindingSource.Current IsNot Nothing Then
             'Selting default value to the Due Date.
-            DueDateDateTimePicker.Text = DateTime.Now.AddDays(TermsComboBox.SelectedItem.SDayTillNetDue).ToString("")
+            DueDateDateTimePicker.Value = DateTime.Now.AddDays(TermsComboBox.SelectedItem.SDayTillNetDue)
             ' The due date is today plus the term's SDayTillNetDue, so a 30-day term gives a date
             ' 30 days from now. The guard skips this while the binding source has no current
             ' voucher, as happens when the term list is first bound during load.

@@ -117,7 +117,8 @@ Public Class SoapServer
         Dim mappings As XmlMapping() = {
             importer.ImportMembersMapping(method.Name, Tempuri, parameters.ToArray(), True),
             importer.ImportMembersMapping(method.Name & "Response", Tempuri, results.ToArray(), True)}
-        pair = XmlSerializer.FromMappings(mappings)
+        ' One call each: Mono's FromMappings fails on two mappings of the same type (a string in, a string out).
+        pair = {XmlSerializer.FromMappings({mappings(0)})(0), XmlSerializer.FromMappings({mappings(1)})(0)}
         serializers(method.Name) = pair
         Return pair
     End Function
