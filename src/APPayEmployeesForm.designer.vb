@@ -241,7 +241,7 @@ Partial Class APPayEmployeesForm
         Me.Icon = CType(resources.GetObject("$this.Icon"), System.Drawing.Icon)
         Me.Name = "APPayEmployeesForm"
         Me.Tag = "APPayMultipleVendorsForm"
-        Me.Text = "Pay Multiple Vendors"
+        Me.Text = "Pay Employees"
         CType(Me.ErrorProvider, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.PayEmployeesGridView, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.PayEmployeeDetailItemBindingSource, System.ComponentModel.ISupportInitialize).EndInit()

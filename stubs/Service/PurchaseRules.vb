@@ -171,8 +171,10 @@ Partial Public Class Operations
             p.Key.CheckID = check.CheckID
             AddToVendor(p.Key.Vendor, -p.Value)
         Next
+        ' The screens open a bill payment as its check by the check's ID (APBillPaymentsForm, find
+        ' transaction), so that is what its CheckNo holds.
         Store.Add(New BillPaymentItem With {.Reference = Store.NextNumber("BP"), .Account = check.Account, .Vendor = check.Payee,
-                  .BillPaymentDate = check.CheckDate, .CheckNo = check.CheckNo, .Amount = check.Amount, .Memo = check.Memo})
+                  .BillPaymentDate = check.CheckDate, .CheckNo = check.CheckID.ToString(), .Amount = check.Amount, .Memo = check.Memo})
     End Sub
 #End Region
 
