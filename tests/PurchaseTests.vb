@@ -14,14 +14,19 @@ Public Class PurchaseTests
         Return service
     End Function
 
-    Private Shared Function Order(ByVal service As Service, ByVal quantity As Double) As PurchaseOrderItem
-        Dim po As New PurchaseOrderItem With {.PORef = "PO1", .Vendor = "Acme", .PODate = Date.Today, .ReceiveBy = Date.Today, .DueDate = Date.Today, .Total = quantity * 12.5,
-            .PurchaseOrderDetailList = {New PurchaseOrderDetailItem With {.PORef = "PO1", .Item = "Widget", .Quantity = quantity, .Rate = 12.5, .Amount = quantity * 12.5, .Project = "Main"}}}
+    ''' <summary>An order PO1 of three widgets.</summary>
+    Private Shared Function Order(ByVal service As Service) As PurchaseOrderItem
+        Dim po As New PurchaseOrderItem With {.PORef = "PO1", .Vendor = "Acme", .PODate = Date.Today, .ReceiveBy = Date.Today, .DueDate = Date.Today, .Total = 37.5,
+            .PurchaseOrderDetailList = {New PurchaseOrderDetailItem With {.PORef = "PO1", .Item = "Widget", .Quantity = 3, .Rate = 12.5, .Amount = 37.5, .Project = "Main"}}}
         service.NewPurchaseOrder(po)
         Return po
     End Function
 
-    ''' <summary>Opens a document's report from the toolbar. Its HTML is the reports' part of the stand-in, which may not answer yet here.</summary>
+    ''' <summary>
+    ''' Opens a document's report from the toolbar. Its HTML is the reports' part of the stand-in, which
+    ''' may not answer yet here; under Mono a fault in the report's Load closes the main window, so
+    ''' the tests print last.
+    ''' </summary>
     Private Shared Function Report(ByVal main As MainForm, ByVal tool As String) As ReportsForm
         Try
             ClickTool(main, tool)
@@ -31,12 +36,11 @@ Public Class PurchaseTests
     End Function
 
     ''' <summary>A posted voucher of the vendor, for the amount.</summary>
-    Private Shared Function Bill(ByVal service As Service, ByVal reference As String, ByVal vendor As String, ByVal amount As Double, Optional ByVal daysAgo As Integer = 0) As VoucherItem
+    Private Shared Sub Bill(ByVal service As Service, ByVal reference As String, ByVal vendor As String, ByVal amount As Double, Optional ByVal daysAgo As Integer = 0)
         service.NewVoucher(New VoucherItem With {.Reference = reference, .Vendor = vendor, .VoucherDate = Date.Today.AddDays(-daysAgo), .DueDate = Date.Today, .Amount = amount,
             .VoucherDetailList = {New VoucherDetailItem With {.Account = "Office Expense", .Amount = amount}}})
         service.PostVoucher(reference)
-        Return service.GetVoucher(reference)
-    End Function
+    End Sub
 
     ''' <summary>Selects the first row of the list's grid and double-clicks it, and returns the screen it opens.</summary>
     Private Shared Function DoubleClickFirst(ByVal main As MainForm, ByVal list As Form, ByVal grid As String) As Form
@@ -76,7 +80,7 @@ Public Class PurchaseTests
     <Fact>
     Public Sub ReceivingEveryLineMarksTheOrderReceived()
         Dim service As Service = Seeded()
-        Order(service, 3)
+        Order(service)
         Dim main As MainForm = LoggedInMain()
         OpenNode(main, "ReceivePurchases")
         ClickTool(main, "ReceiveToolStripButton")
@@ -166,7 +170,7 @@ Public Class PurchaseTests
         service.NewCheck(New CheckItem With {.CheckNo = "101", .Payee = "Acme", .Account = "Checking", .CheckDate = Date.Today, .Amount = 30})
         Dim main As MainForm = LoggedInMain()
         Dim list As APPrintChecksForm = OpenNode(main, "PrintChecks")
-        Dim view As APCheckForm = DoubleClickFirst(main, list, "ChecksDataGridView")
+        Assert.IsType(Of APCheckForm)(DoubleClickFirst(main, list, "ChecksDataGridView"))
         Dim reports As ReportsForm = Report(main, "PrintToolStripButton")
         Assert.Equal({"CheckPrint", service.GetCheck("101").CheckID.ToString()}, {reports.report, reports.docNo})
         Assert.Empty(service.GetPrintChecksList())
@@ -222,7 +226,7 @@ Public Class PurchaseTests
     <InlineData(3.0, 2.0, True)>
     Public Sub AnOrderIsReceivedOnlyWhenEveryLineIs(ByVal first As Double, ByVal second As Double, ByVal received As Boolean)
         Dim service As Service = Seeded()
-        Dim po As PurchaseOrderItem = Order(service, 3)
+        Dim po As PurchaseOrderItem = Order(service)
         po.PurchaseOrderDetailList = {po.PurchaseOrderDetailList(0), New PurchaseOrderDetailItem With {.Item = "Widget", .Quantity = 2}}
         po.PurchaseOrderDetailList(0).ReceivedQty = first
         po.PurchaseOrderDetailList(1).ReceivedQty = second
