@@ -96,7 +96,7 @@ Public Class GLFindTransactionGeneralResultForm
             AddResult(result, cmbTransType)
         End If
 
-        ResultBindingSource.DataSource = result
+        ResultDataGridView.DataSource = result
 
     End Sub
 

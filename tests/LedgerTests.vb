@@ -1,0 +1,263 @@
+' Jobs 27–33: the general ledger, through MainForm's tree, toolbar and the screens' own buttons; and
+' job 5's account register, opened from the chart of accounts.
+Imports System.Reflection
+
+Public Class LedgerTests
+
+    <Fact>
+    Public Sub JournalEntryPostedFromTheToolbarMovesBalancesAndOpensReadOnlyFromTheRegister()
+        Dim service As Service = FreshService()
+        Dim main As MainForm = LoggedInMain()
+        OpenNode(main, "GLEntries")
+        ClickTool(main, "NewToolStripButton")
+        Dim editor As GLJournalEntryForm = main.ActiveMdiChild
+        Enter(editor, "EntryNoTextBox", "JE1")
+        AddLine(editor, "Checking", "100.00", "0.00")
+        AddLine(editor, "Sales", "0.00", "100.00")
+        ClickTool(main, "SaveToolStripButton")
+        ClickTool(main, "PostToolStripButton")
+        Assert.True(service.GetJournalEntry("JE1").Posted)
+        Assert.EndsWith(" - Posted", editor.Text)
+        Assert.Equal(100.0, service.GetAccount("Checking").Balance)
+        Assert.Equal(100.0, service.GetAccount("Sales").Balance)
+
+        Dim register As DataGridView = OpenRegister(main, "Checking")
+        Assert.Equal({"JE1", "Journal Entry", "100", "Sales"}, RowText(register.Rows(0), 0, 1, 6, 5))
+        DoubleClick(register, 0)
+        Dim opened As GLJournalEntryForm = main.ActiveMdiChild
+        Assert.Equal("JE1", opened.journalEntry)
+        Assert.False(Control(opened, "JournalEntryDetailsGroupBox").Enabled)
+        main.Close()
+    End Sub
+
+    <Fact>
+    Public Sub TransferPostedFromTheToolbarMovesBothBankBalances()
+        Dim service As Service = FreshService()
+        service.NewAccount(New AccountItem With {.AccountName = "Savings", .AccountType = "Bank", .AccountNumber = "1010"})
+        Dim main As MainForm = LoggedInMain()
+        OpenNode(main, "Transfer")
+        ClickTool(main, "NewToolStripButton")
+        Dim editor As GLTransferForm = main.ActiveMdiChild
+        Enter(editor, "ReferenceTextBox", "T1")
+        Pick(editor, "FromAccountComboBox", "Checking")
+        Pick(editor, "ToAccountComboBox", "Savings")
+        Enter(editor, "AmountTextBox", "40.00")
+        ClickTool(main, "SaveToolStripButton")
+        ClickTool(main, "PostToolStripButton")
+        Assert.True(service.GetTransfer("T1").Posted)
+        Assert.Equal({"-40.00", "40.00"}, {Control(editor, "Ballance1TextBox").Text, Control(editor, "Ballance2TextBox").Text})
+        Assert.False(Control(editor, "FromAccountComboBox").Enabled)
+        Assert.Equal({"T1", "Transfer", "40", "Checking"}, RowText(OpenRegister(main, "Savings").Rows(0), 0, 1, 6, 5))
+        main.Close()
+    End Sub
+
+    <Fact>
+    Public Sub AdjustmentPostedFromTheToolbarBooksItsValueAndTheItemsNewQuantity()
+        Dim service As Service = FreshService()
+        service.NewItem(New ItemItem With {.ItemName = "Widget", .QuantityOnHand = 4, .TotalValue = 120, .PurchaseDescription = "A widget"})
+        Dim main As MainForm = LoggedInMain()
+        OpenNode(main, "Adjustments")
+        ClickTool(main, "NewToolStripButton")
+        Dim editor As GLAdjustmentForm = main.ActiveMdiChild
+        Enter(editor, "RefNumberTextBox", "A1")
+        Pick(editor, "AdjustmentAccountComboBox", "Office Expense")
+        Enter(editor, "NewQtyTextBox", "3")
+        Press(Control(editor, "AddButton"))
+        ClickTool(main, "SaveToolStripButton")
+        ClickTool(main, "PostToolStripButton")
+        Assert.True(service.GetAdjustment("A1").Posted)
+        Assert.Equal(90.0, service.GetAccount("Office Expense").Balance)
+        Assert.Equal({3.0, 90.0}, {service.GetItem("Widget").QuantityOnHand, service.GetItem("Widget").TotalValue})
+        Assert.False(Control(editor, "AdjustmentDetailsGroupBox").Enabled)
+        Assert.Equal({"A1", "Inv Adjust", "90"}, RowText(OpenRegister(main, "Office Expense").Rows(0), 0, 1, 6))
+        main.Close()
+    End Sub
+
+    <Fact>
+    Public Sub AccountsSummaryShowsTheBalancesPostingLeft()
+        Dim service As Service = FreshService()
+        service.NewJournalEntry(New JournalEntryItem With {.EntryNo = "JE1", .EntryDate = Date.Today, .JournalEntryDetailList = {
+            New JournalEntryDetailItem With {.Account = "Checking", .Debit = 75}, New JournalEntryDetailItem With {.Account = "Accounts Payable", .Credit = 75}}})
+        service.PostJournalEntry("JE1")
+        Dim main As MainForm = LoggedInMain()
+        Dim summary As Form = OpenNode(main, "Summary")
+        Assert.Equal({"Checking", "75"}, RowText(CType(Control(summary, "BankAccountsDataGridView"), DataGridView).Rows(0), 1, 2))
+        Assert.Equal({"Accounts Payable", "75"}, RowText(CType(Control(summary, "AccountsPayableDataGridView"), DataGridView).Rows(0), 1, 2))
+        main.Close()
+    End Sub
+
+    <Fact>
+    Public Sub OpeningBalanceSavedFromTheGridSetsTheAccountsBalance()
+        Dim service As Service = FreshService()
+        Dim main As MainForm = LoggedInMain()
+        Dim form As Form = OpenNode(main, "OpeningBalances")
+        Dim grid As DataGridView = Control(form, "OpeningBalancessDataGridView")
+        grid.Rows(0).Cells(2).Value = 500.0
+        ClickTool(main, "SaveToolStripButton")
+        Assert.Equal({500.0, 500.0}, {service.GetAccount("Checking").OpeningBalance, service.GetAccount("Checking").Balance})
+        Assert.Equal("500", RowText(grid.Rows(0), 2)(0))
+        main.Close()
+    End Sub
+
+    <Fact>
+    Public Sub BankStatementReconciledFromItsScreenLeavesOnlyTheUnclearedItems()
+        Dim service As Service = FreshService()
+        service.NewAccount(New AccountItem With {.AccountName = "Savings", .AccountType = "Bank", .AccountNumber = "1010"})
+        PostedTransfer(service, "T1", "Savings", "Checking", 300, Date.Today, "")
+        PostedTransfer(service, "T2", "Checking", "Savings", 120, Date.Today, "")
+        service.NewCheck(New CheckItem With {.CheckID = 7, .CheckNo = "101", .Account = "Checking", .DebitAccount = "Office Expense", .Amount = 50, .CheckDate = Date.Today})
+        Dim main As MainForm = LoggedInMain()
+        Dim form As Form = OpenNode(main, "ReconcileStatements")
+        Dim credits As DataGridView = Control(form, "CreditsDataGridView")
+        Dim debits As DataGridView = Control(form, "DebitsDataGridView")
+        Assert.Equal({"Transfer", "300"}, RowText(credits.Rows(0), 2, 3))
+        Assert.Equal({"Transfer 120", "Check 50"}, debits.Rows.Cast(Of DataGridViewRow)().Select(Function(r) String.Join(" ", RowText(r, 2, 3))))
+        credits.Rows(0).Cells(0).Value = True
+        debits.Rows(1).Cells(0).Value = True
+        ClickTool(main, "SaveToolStripButton")
+        Assert.Empty(service.GetBankRecCredits("Checking"))
+        Assert.Equal("T2", service.GetBankRecDebits("Checking").Single().Reference)
+        Assert.True(service.GetChecksList().Single().Cleared)
+        Assert.Equal({0, 1}, {credits.Rows.Count, debits.Rows.Count})
+        ' Checking holds 300 - 120 = 180; only T2 is still outstanding, so the book started at 180 + 120.
+        Assert.Equal("300.00", Control(form, "BookStartingBalanceTextBox").Text)
+        main.Close()
+    End Sub
+
+    <Fact>
+    Public Sub FindTransactionFindsOneDocumentOrNoneAndOpensWhatItFound()
+        Dim service As Service = SearchableCompany()
+        Dim main As MainForm = LoggedInMain()
+        Dim find As Form = OpenNode(main, "FindTransaction")
+        CType(Control(find, "EqualDateRadioButton"), RadioButton).Checked = True
+        CType(Control(find, "EqualDateDateTimePicker"), DateTimePicker).Value = Date.Today
+        CType(Control(find, "ContainsMemoRadioButton"), RadioButton).Checked = True
+        Enter(find, "MemoTextBox", "rent")
+        Press(Control(find, "GeneralSubmitButton"))
+        Dim found As DataGridView = Control(main.ActiveMdiChild, "ResultDataGridView")
+        Assert.Equal({"Transfer T1"}, found.Rows.Cast(Of DataGridViewRow)().Select(Function(r) String.Join(" ", RowText(r, 0, 1))))
+        DoubleClick(found, 0)
+        Assert.Equal("T1", CType(main.ActiveMdiChild, GLTransferForm).transfer)
+
+        find.Activate()
+        Enter(find, "MemoTextBox", "no such memo")
+        Press(Control(find, "GeneralSubmitButton"))
+        Assert.Equal(0, CType(Control(main.ActiveMdiChild, "ResultDataGridView"), DataGridView).Rows.Count)
+
+        find.Activate()
+        CType(Control(find, "BetweenPONumberRadioButton"), RadioButton).Checked = True
+        Enter(find, "FromPONumberTextBox", "10")
+        Enter(find, "ToPONumberTextBox", "20")
+        Press(Control(find, "BillingSubmitButton"))
+        Dim billing As Form = main.ActiveMdiChild
+        Assert.Equal("12", RowText(CType(Control(billing, "PurchaseOrdersDataGridView"), DataGridView).Rows(0), 0)(0))
+        Assert.Equal(0, CType(Control(billing, "InvoicesDataGridView"), DataGridView).Rows.Count)
+        main.Close()
+    End Sub
+
+    ''' <summary>Transfer T1 (40.00, today, "Office rent", Checking to Savings), T2 (250.00, 1 June 2025, "Groceries", Checking to Petty Cash 1020), journal entry JE1 (2024).</summary>
+    <Theory>
+    <InlineData("EqualRadioButton AmountTextBox=40", "T1")>
+    <InlineData("MoreRadioButton AmountTextBox=100.00", "T2")>
+    <InlineData("LessRadioButton AmountTextBox=40", "")>
+    <InlineData("EqualDateRadioButton EqualDateDateTimePicker=today", "T1")>
+    <InlineData("FromToDateRadioButton FromDateDateTimePicker=2025-01-01 ToDateDateTimePicker=2025-06-01", "T2")>
+    <InlineData("IsMemoRadioButton MemoTextBox=groceries", "T2")>
+    <InlineData("AccountTextBox=Savings", "T1")>
+    <InlineData("AccountTextBox=1020", "T2")>
+    <InlineData("TransactionTypeComboBox=15 FromToDateRadioButton FromDateDateTimePicker=2024-01-01 ToDateDateTimePicker=today", "JE1")>
+    <InlineData("EqualRadioButton AmountTextBox=1.5", "Incorrect Amount.")>
+    Public Sub GeneralSearchCriteriaSelectTheDocumentsThatMeetThem(ByVal criteria As String, ByVal expected As String)
+        SearchableCompany()
+        Dim main As MainForm = LoggedInMain()
+        Dim find As Form = OpenNode(main, "FindTransaction")
+        CType(Control(find, "TransactionTypeComboBox"), ComboBox).SelectedValue = 3
+        For Each criterion As String In criteria.Split(" "c)
+            Dim parts As String() = criterion.Split("="c)
+            Dim field As Control = Control(find, parts(0))
+            If TypeOf field Is RadioButton Then
+                CType(field, RadioButton).Checked = True
+            ElseIf TypeOf field Is DateTimePicker Then
+                CType(field, DateTimePicker).Value = If(parts(1) = "today", Date.Today, Date.Parse(parts(1), Globalization.CultureInfo.InvariantCulture))
+            ElseIf TypeOf field Is ComboBox Then
+                CType(field, ComboBox).SelectedValue = CInt(parts(1))
+            Else
+                Enter(find, parts(0), parts(1))
+            End If
+        Next
+        Press(Control(find, "GeneralSubmitButton"))
+        If main.ActiveMdiChild Is find Then
+            Assert.Equal(expected, GetErrorOf(find, "AmountTextBox"))
+        Else
+            Dim found As DataGridView = Control(main.ActiveMdiChild, "ResultDataGridView")
+            Assert.Equal(expected, String.Join(" ", found.Rows.Cast(Of DataGridViewRow)().Select(Function(r) RowText(r, 1)(0))))
+        End If
+        main.Close()
+    End Sub
+
+    ' ---- helpers of this file ----
+
+    Private Sub PostedTransfer(ByVal service As Service, ByVal reference As String, ByVal from As String, ByVal [to] As String, ByVal amount As Double, ByVal day As Date, ByVal memo As String)
+        service.NewTransfer(New TransferItem With {.Reference = reference, .FromAccount = from, .ToAccount = [to], .Amount = amount, .TransferDate = day, .Memo = memo})
+        service.PostTransfer(reference, amount, from, [to])
+    End Sub
+
+    ''' <summary>A company whose find-transaction screen can open (its lists are not empty) and has documents to find.</summary>
+    Private Function SearchableCompany() As Service
+        Dim service As Service = FreshService()
+        service.NewClass(New ClassItem With {.Name = "Main"})
+        service.NewItem(New ItemItem With {.ItemName = "Widget"})
+        service.NewTerm(New TermItem With {.Term = "Net 30"})
+        service.NewCustomerType(New CustomerTypeItem With {.CustomerType = "Retail"})
+        service.NewVendorType(New VendorTypeItem With {.VendorType = "Supplier"})
+        service.NewVendor(New VendorItem With {.Vendor = "Acme", .VendorType = "Supplier"})
+        service.NewPurchaseOrder(New PurchaseOrderItem With {.PORef = "12", .Vendor = "Acme", .PODate = Date.Today, .Total = 99})
+        service.NewAccount(New AccountItem With {.AccountName = "Savings", .AccountType = "Bank", .AccountNumber = "1010"})
+        service.NewAccount(New AccountItem With {.AccountName = "Petty Cash", .AccountType = "Bank", .AccountNumber = "1020"})
+        service.NewTransfer(New TransferItem With {.Reference = "T1", .FromAccount = "Checking", .ToAccount = "Savings", .Amount = 40, .TransferDate = Date.Now, .Memo = "Office rent"})
+        service.NewTransfer(New TransferItem With {.Reference = "T2", .FromAccount = "Checking", .ToAccount = "Petty Cash", .Amount = 250, .TransferDate = New Date(2025, 6, 1), .Memo = "Groceries"})
+        service.NewJournalEntry(New JournalEntryItem With {.EntryNo = "JE1", .EntryDate = New Date(2024, 3, 1)})
+        Return service
+    End Function
+
+    Private Function GetErrorOf(ByVal form As Form, ByVal name As String) As String
+        Dim provider As ErrorProvider = form.GetType().GetProperty("ErrorProvider", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(form, Nothing)
+        Return provider.GetError(Control(form, name))
+    End Function
+
+    Private Sub Pick(ByVal form As Form, ByVal name As String, ByVal value As String)
+        Dim box As ComboBox = Control(form, name)
+        box.SelectedValue = value
+        For Each binding As Binding In box.DataBindings
+            binding.WriteValue()
+        Next
+    End Sub
+
+    Private Sub AddLine(ByVal editor As GLJournalEntryForm, ByVal account As String, ByVal debit As String, ByVal credit As String)
+        Pick(editor, "AccountComboBox", account)
+        Enter(editor, "DebitTextBox", debit)
+        Enter(editor, "CreditTextBox", credit)
+        Press(Control(editor, "AddButton"))
+    End Sub
+
+    ''' <summary>Opens an account's register as a click on its name in the chart of accounts does.</summary>
+    Private Function OpenRegister(ByVal main As MainForm, ByVal account As String) As DataGridView
+        Dim grid As DataGridView = Control(OpenNode(main, "Accounts"), "AccountsDataGridView")
+        Dim row As DataGridViewRow = grid.Rows.Cast(Of DataGridViewRow)().First(Function(r) CStr(r.Cells(1).Value) = account)
+        row.Selected = True
+        GetType(DataGridView).GetMethod("OnCellContentClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(grid, {New DataGridViewCellEventArgs(1, row.Index)})
+        Pump(Function() True)
+        Return Control(main.ActiveMdiChild, "TransfersDataGridView")
+    End Function
+
+    Private Sub DoubleClick(ByVal grid As DataGridView, ByVal row As Integer)
+        grid.Rows(row).Selected = True
+        GetType(Control).GetMethod("OnMouseDoubleClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(grid, {New MouseEventArgs(MouseButtons.Left, 2, 0, 0, 0)})
+        Pump(Function() True)
+    End Sub
+
+    Private Function RowText(ByVal row As DataGridViewRow, ByVal ParamArray columns As Integer()) As String()
+        Return columns.Select(Function(c) Convert.ToString(row.Cells(c).Value, Globalization.CultureInfo.InvariantCulture)).ToArray()
+    End Function
+
+End Class
