@@ -12,8 +12,8 @@ Public Class GLBankReconcilationForm
     Public Sub Save()
         ' Commit any pending grid edit first so that a box ticked but not yet committed still
         ' counts as checked.
-        BankReconcilationCreditItemBindingSource.EndEdit()
-        BankReconcilationDebitItemBindingSource.EndEdit()
+        CreditsDataGridView.EndEdit()
+        DebitsDataGridView.EndEdit()
 
         ' Only checked items are sent, one call each. If a call throws, the loop stops, and items
         ' already sent stay updated.
@@ -38,11 +38,13 @@ Public Class GLBankReconcilationForm
         ' AccountNumber.
         BankReconcilationCreditItemBindingSource.DataSource = service.GetBankRecCredits(AccountComboBox.SelectedItem.AccountName.ToString)
         PosTotalCreditsTextBox.Text = "0.00"
+        ClearedCreditsOSTextBox.Text = "0.00"
         For Each Item As MelvatoOnlineWebService.BankReconcilationItem In BankReconcilationCreditItemBindingSource.DataSource
             PosTotalCreditsTextBox.Text = (Double.Parse(PosTotalCreditsTextBox.Text) + Item.Amount).ToString
         Next
         BankReconcilationDebitItemBindingSource.DataSource = service.GetBankRecDebits(AccountComboBox.SelectedItem.AccountName.ToString)
         NegTotalDebitsTextBox.Text = "0.00"
+        ClearedDebitsOSTextBox.Text = "0.00"
         For Each Item As MelvatoOnlineWebService.BankReconcilationItem In BankReconcilationDebitItemBindingSource.DataSource
             NegTotalDebitsTextBox.Text = (Double.Parse(NegTotalDebitsTextBox.Text) + Item.Amount).ToString
         Next

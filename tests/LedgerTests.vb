@@ -105,22 +105,25 @@ Public Class LedgerTests
         service.NewAccount(New AccountItem With {.AccountName = "Savings", .AccountType = "Bank", .AccountNumber = "1010"})
         PostedTransfer(service, "T1", "Savings", "Checking", 300, Date.Today, "")
         PostedTransfer(service, "T2", "Checking", "Savings", 120, Date.Today, "")
+        PostedTransfer(service, "T3", "Savings", "Checking", 30, Date.Today, "")
         service.NewCheck(New CheckItem With {.CheckID = 7, .CheckNo = "101", .Account = "Checking", .DebitAccount = "Office Expense", .Amount = 50, .CheckDate = Date.Today})
         Dim main As MainForm = LoggedInMain()
         Dim form As Form = OpenNode(main, "ReconcileStatements")
         Dim credits As DataGridView = Control(form, "CreditsDataGridView")
         Dim debits As DataGridView = Control(form, "DebitsDataGridView")
-        Assert.Equal({"Transfer", "300"}, RowText(credits.Rows(0), 2, 3))
+        Assert.Equal({"Transfer 300", "Transfer 30"}, credits.Rows.Cast(Of DataGridViewRow)().Select(Function(r) String.Join(" ", RowText(r, 2, 3))))
         Assert.Equal({"Transfer 120", "Check 50"}, debits.Rows.Cast(Of DataGridViewRow)().Select(Function(r) String.Join(" ", RowText(r, 2, 3))))
-        credits.Rows(0).Cells(0).Value = True
-        debits.Rows(1).Cells(0).Value = True
+        Tick(debits, 0)
+        Tick(debits, 1)
+        Tick(credits, 0)
         ClickTool(main, "SaveToolStripButton")
-        Assert.Empty(service.GetBankRecCredits("Checking"))
-        Assert.Equal("T2", service.GetBankRecDebits("Checking").Single().Reference)
+        Assert.Equal("T3", service.GetBankRecCredits("Checking").Single().Reference)
+        Assert.Empty(service.GetBankRecDebits("Checking"))
         Assert.True(service.GetChecksList().Single().Cleared)
-        Assert.Equal({0, 1}, {credits.Rows.Count, debits.Rows.Count})
-        ' Checking holds 300 - 120 = 180; only T2 is still outstanding, so the book started at 180 + 120.
-        Assert.Equal("300.00", Control(form, "BookStartingBalanceTextBox").Text)
+        Assert.Equal({1, 0}, {credits.Rows.Count, debits.Rows.Count})
+        ' Checking holds 300 - 120 + 30 = 210; only T3 is outstanding: the book started at 210 - 30,
+        ' and the bank holds that until T3 clears.
+        Assert.Equal({"180.00", "180.00"}, {Control(form, "BookStartingBalanceTextBox").Text, Control(form, "BankBalanceTextBox").Text})
         main.Close()
     End Sub
 
@@ -196,6 +199,14 @@ Public Class LedgerTests
     End Sub
 
     ' ---- helpers of this file ----
+
+    ''' <summary>Ticks a row's Clear box as a click does, leaving the grid in its edit.</summary>
+    Private Sub Tick(ByVal grid As DataGridView, ByVal row As Integer)
+        grid.CurrentCell = grid.Rows(row).Cells(0)
+        grid.BeginEdit(False)
+        CType(grid.CurrentCell, IDataGridViewEditingCell).EditingCellFormattedValue = True
+        grid.NotifyCurrentCellDirty(True)
+    End Sub
 
     Private Sub PostedTransfer(ByVal service As Service, ByVal reference As String, ByVal from As String, ByVal [to] As String, ByVal amount As Double, ByVal day As Date, ByVal memo As String)
         service.NewTransfer(New TransferItem With {.Reference = reference, .FromAccount = from, .ToAccount = [to], .Amount = amount, .TransferDate = day, .Memo = memo})

@@ -39,10 +39,14 @@ Partial Public Class Operations
         Return If(creditNormal, credit - debit, debit - credit)
     End Function
 
-    Private Sub Book(ByVal account As String, ByVal debit As Double, ByVal credit As Double)
-        Dim item As AccountItem = AccountOf(account)
-        If item Is Nothing Then Throw New ArgumentException("The account '" & account & "' is not present.")
-        AddToBalance(item.AccountName, Movement(account, debit, credit))
+    ''' <summary>Books (account, debit, credit) triples; nothing moves unless every account is present.</summary>
+    Private Sub Book(ByVal ParamArray lines As Object()())
+        For Each line As Object() In lines
+            If AccountOf(CStr(line(0))) Is Nothing Then Throw New ArgumentException("The account '" & CStr(line(0)) & "' is not present.")
+        Next
+        For Each line As Object() In lines
+            AddToBalance(AccountOf(CStr(line(0))).AccountName, Movement(CStr(line(0)), CDbl(line(1)), CDbl(line(2))))
+        Next
     End Sub
 #End Region
 
@@ -57,24 +61,21 @@ Partial Public Class Operations
     ''' <summary>Books each line's debit and credit on its account; the entry is then Posted.</summary>
     Public Sub PostJournalEntry(ByVal id As String)
         Dim entry As JournalEntryItem = Unposted(Of JournalEntryItem)(id, "journal entry")
-        For Each line As JournalEntryDetailItem In If(entry.JournalEntryDetailList, {})
-            Book(line.Account, line.Debit, line.Credit)
-        Next
+        Book(If(entry.JournalEntryDetailList, {}).Select(Function(l As JournalEntryDetailItem) New Object() {l.Account, l.Debit, l.Credit}).ToArray())
         entry.Posted = True
     End Sub
 
     ''' <summary>Moves the amount from one account to the other, as the transfer screen sends them.</summary>
     Public Sub PostTransfer(ByVal id As String, ByVal amount As Double, ByVal fromaccount As String, ByVal toaccount As String)
         Dim transfer As TransferItem = Unposted(Of TransferItem)(id, "transfer")
-        Book(fromaccount, 0, amount)
-        Book(toaccount, amount, 0)
+        Book({fromaccount, 0.0, amount}, {toaccount, amount, 0.0})
         transfer.Posted = True
     End Sub
 
     ''' <summary>Debits the adjustment account with the value; each line's item takes its new quantity and value.</summary>
     Public Sub PostAdjustment(ByVal id As String, ByVal value As Double, ByVal accountID As String)
         Dim adjustment As AdjustmentItem = Unposted(Of AdjustmentItem)(id, "adjustment")
-        Book(accountID, value, 0)
+        Book({accountID, value, 0.0})
         For Each line As AdjustmentDetailItem In If(adjustment.AdjustmentDetailList, {})
             Dim item As ItemItem = Store.Find(Of ItemItem)(line.Item)
             If item Is Nothing Then Continue For
