@@ -40,6 +40,8 @@ Public Class GLTransferForm
 
         Else
             TransferItemBindingSource.DataSource = service.GetTransfer(transfer)
+            Ballance1TextBox.Text = service.GetAccount(CType(TransferItemBindingSource.DataSource, Object).FromAccount).Balance.ToString("f")
+            Ballance2TextBox.Text = service.GetAccount(CType(TransferItemBindingSource.DataSource, Object).ToAccount).Balance.ToString("f")
             ReferenceTextBox.Enabled = False
 
             ' Posted is looked up late-bound on the bound item. A posted transfer keeps both

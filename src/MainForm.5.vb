@@ -203,6 +203,9 @@ Partial Public Class MainForm
                 Case "GLBankReconcilationForm"
                     Dim myChild As GLBankReconcilationForm = CType(Me.ActiveMdiChild, GLBankReconcilationForm)
                     myChild.RefreshForm()
+                Case "GLAccountRegisterForm"
+                    Dim myChild As GLAccountRegisterForm = CType(Me.ActiveMdiChild, GLAccountRegisterForm)
+                    myChild.RefreshForm()
 
                 ' These are the receivables windows, covering orders, invoices, credits, payments
                 ' and the order-processing screens. Each processing screen reloads only itself, so

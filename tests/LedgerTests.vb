@@ -45,8 +45,11 @@ Public Class LedgerTests
         ClickTool(main, "SaveToolStripButton")
         ClickTool(main, "PostToolStripButton")
         Assert.True(service.GetTransfer("T1").Posted)
-        Assert.Equal({"-40.00", "40.00"}, {Control(editor, "Ballance1TextBox").Text, Control(editor, "Ballance2TextBox").Text})
-        Assert.False(Control(editor, "FromAccountComboBox").Enabled)
+        Assert.EndsWith(" - Posted", editor.Text)
+        DoubleClick(Control(OpenNode(main, "Transfer"), "TransfersDataGridView"), 0)
+        Dim opened As GLTransferForm = main.ActiveMdiChild
+        Assert.Equal({"-40.00", "40.00"}, {Control(opened, "Ballance1TextBox").Text, Control(opened, "Ballance2TextBox").Text})
+        Assert.False(Control(opened, "FromAccountComboBox").Enabled)
         Assert.Equal({"T1", "Transfer", "40", "Checking"}, RowText(OpenRegister(main, "Savings").Rows(0), 0, 1, 6, 5))
         main.Close()
     End Sub
@@ -195,6 +198,62 @@ Public Class LedgerTests
             Dim found As DataGridView = Control(main.ActiveMdiChild, "ResultDataGridView")
             Assert.Equal(expected, String.Join(" ", found.Rows.Cast(Of DataGridViewRow)().Select(Function(r) RowText(r, 1)(0))))
         End If
+        main.Close()
+    End Sub
+
+    <Theory>
+    <InlineData("", "40.00", "ReferenceTextBox", "Reference is required.")>
+    <InlineData("T1", "40.00", "ReferenceTextBox", "Reference allready exist.")>
+    <InlineData("T2", "12.5", "AmountTextBox", "Incorrect Amount.")>
+    Public Sub TransferThatFailsItsChecksIsNotSaved(ByVal reference As String, ByVal amount As String, ByVal field As String, ByVal expected As String)
+        Dim service As Service = FreshService()
+        service.NewTransfer(New TransferItem With {.Reference = "T1", .FromAccount = "Checking", .ToAccount = "Checking", .Amount = 1})
+        Dim main As MainForm = LoggedInMain()
+        OpenNode(main, "Transfer")
+        ClickTool(main, "NewToolStripButton")
+        Dim editor As GLTransferForm = main.ActiveMdiChild
+        Enter(editor, "ReferenceTextBox", reference)
+        Enter(editor, "AmountTextBox", amount)
+        ClickTool(main, "SaveToolStripButton")
+        Assert.Equal(expected, GetErrorOf(editor, field))
+        Assert.Equal("", editor.transfer)
+        Assert.Single(service.GetTransfersList())
+        main.Close()
+    End Sub
+
+    ''' <summary>Documents the other screens keep name accounts too; the open register shows them on Refresh.</summary>
+    <Theory>
+    <InlineData("Check", "Checking", "7 Check -50 Office Expense")>
+    <InlineData("Check", "Office Expense", "7 Check 50 Checking")>
+    <InlineData("Void Check", "Checking", "7 Void Check 0 Office Expense")>
+    <InlineData("Bill Pmt", "Checking", "8 Bill Pmt -30 Accounts Payable")>
+    <InlineData("Cust Pmt", "Checking", "P1 Cust Pmt 200 ")>
+    <InlineData("Voucher", "Office Expense", "V1 Voucher 80 ")>
+    <InlineData("Invoice", "Sales", "I1 Invoice 25 ")>
+    <InlineData("Cust Credit", "Sales", "C1 Cust Credit -25 ")>
+    Public Sub RegisterListsEveryDocumentThatNamesTheAccount(ByVal kind As String, ByVal account As String, ByVal expected As String)
+        Dim service As Service = FreshService()
+        Dim main As MainForm = LoggedInMain()
+        Dim register As DataGridView = OpenRegister(main, account)
+        Assert.Equal(0, register.Rows.Count)
+        service.NewService(New ServiceItem With {.ItemName = "Repair", .Account = "Sales"})
+        Select Case kind
+            Case "Check", "Void Check"
+                service.NewCheck(New CheckItem With {.CheckID = 7, .CheckNo = "101", .Account = "Checking", .DebitAccount = "Office Expense", .Amount = 50, .Voided = kind = "Void Check"})
+            Case "Bill Pmt"
+                service.NewCheck(New CheckItem With {.CheckID = 8, .CheckNo = "102", .Account = "Checking", .DebitAccount = "Accounts Payable", .Amount = 30,
+                    .CheckDetailList = {New CheckDetailItem With {.BillID = "V1", .Amount = 30}}})
+            Case "Cust Pmt"
+                service.NewPayment(New PaymentItem With {.Reference = "P1", .Account = "Checking", .PaymentAmount = 200})
+            Case "Voucher"
+                service.NewVoucher(New VoucherItem With {.Reference = "V1", .VoucherDetailList = {New VoucherDetailItem With {.Account = "Office Expense", .Amount = 80}}})
+            Case "Invoice"
+                service.NewInvoice(New InvoiceItem With {.InvoiceNo = "I1", .InvoiceDetailList = {New InvoiceDetailItem With {.Item = "Repair", .Amount = 25}}})
+            Case "Cust Credit"
+                service.NewCredit(New CreditItem With {.CreditNo = "C1", .creditDetailList = {New CreditDetailItem With {.Item = "Repair", .Amount = 25}}})
+        End Select
+        ClickTool(main, "RefreshToolStripButton")
+        Assert.Equal(expected, String.Join(" ", RowText(register.Rows(0), 0, 1, 6, 5)))
         main.Close()
     End Sub
 

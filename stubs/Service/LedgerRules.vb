@@ -130,11 +130,13 @@ Partial Public Class Operations
         Next
         For Each c As CheckItem In Store.All(Of CheckItem)()
             Dim amount As Double = If(c.Voided, 0, c.Amount)
-            Dim type As String = If(c.Voided, "Void Check", "Check")
+            Dim type As String = If(c.Voided, "Void Check", If(If(c.CheckDetailList, {}).Length > 0, "Bill Pmt", "Check"))
             add(type, c.CheckID.ToString(), c.CheckNo, c.CheckDate, c.Memo, c.DebitAccount, amount, 0, c)
             add(type, c.CheckID.ToString(), c.CheckNo, c.CheckDate, c.Memo, c.Account, 0, amount, c)
         Next
         For Each b As BillPaymentItem In Store.All(Of BillPaymentItem)()
+            ' A bill payment kept as its check is counted once, as that check.
+            If Not String.IsNullOrEmpty(b.CheckNo) AndAlso Store.All(Of CheckItem)().Any(Function(c) c.CheckNo = b.CheckNo AndAlso SameAccount(c.Account, b.Account)) Then Continue For
             add("Bill Pmt", b.Reference, b.CheckNo, b.BillPaymentDate, b.Memo, b.Account, 0, b.Amount, b)
         Next
         For Each p As PaymentItem In Store.All(Of PaymentItem)()
