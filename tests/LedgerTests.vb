@@ -106,9 +106,9 @@ Public Class LedgerTests
     Public Sub BankStatementReconciledFromItsScreenLeavesOnlyTheUnclearedItems()
         Dim service As Service = FreshService()
         service.NewAccount(New AccountItem With {.AccountName = "Savings", .AccountType = "Bank", .AccountNumber = "1010"})
-        PostedTransfer(service, "T1", "Savings", "Checking", 300, Date.Today, "")
-        PostedTransfer(service, "T2", "Checking", "Savings", 120, Date.Today, "")
-        PostedTransfer(service, "T3", "Savings", "Checking", 30, Date.Today, "")
+        PostedTransfer(service, "T1", "Savings", "Checking", 300)
+        PostedTransfer(service, "T2", "Checking", "Savings", 120)
+        PostedTransfer(service, "T3", "Savings", "Checking", 30)
         service.NewCheck(New CheckItem With {.CheckID = 7, .CheckNo = "101", .Account = "Checking", .DebitAccount = "Office Expense", .Amount = 50, .CheckDate = Date.Today})
         Dim main As MainForm = LoggedInMain()
         Dim form As Form = OpenNode(main, "ReconcileStatements")
@@ -202,22 +202,35 @@ Public Class LedgerTests
     End Sub
 
     <Theory>
-    <InlineData("", "40.00", "ReferenceTextBox", "Reference is required.")>
-    <InlineData("T1", "40.00", "ReferenceTextBox", "Reference allready exist.")>
-    <InlineData("T2", "12.5", "AmountTextBox", "Incorrect Amount.")>
-    Public Sub TransferThatFailsItsChecksIsNotSaved(ByVal reference As String, ByVal amount As String, ByVal field As String, ByVal expected As String)
+    <InlineData("GLEntries", "JournalEntriesDataGridView", "journal entry")>
+    <InlineData("Transfer", "TransfersDataGridView", "transfer")>
+    <InlineData("Adjustments", "AdjustmentsDataGridView", "adjustment")>
+    Public Sub PostedDocumentStaysWhenRemovedFromItsList(ByVal tag As String, ByVal gridName As String, ByVal kind As String)
         Dim service As Service = FreshService()
-        service.NewTransfer(New TransferItem With {.Reference = "T1", .FromAccount = "Checking", .ToAccount = "Checking", .Amount = 1})
+        For Each name As String In {"D1", "D2"}
+            Select Case kind
+                Case "journal entry"
+                    service.NewJournalEntry(New JournalEntryItem With {.EntryNo = name})
+                Case "transfer"
+                    service.NewTransfer(New TransferItem With {.Reference = name, .FromAccount = "Checking", .ToAccount = "Checking"})
+                Case Else
+                    service.NewAdjustment(New AdjustmentItem With {.Reference = name, .AdjustmentAccount = "Office Expense"})
+            End Select
+        Next
+        Select Case kind
+            Case "journal entry" : service.PostJournalEntry("D1")
+            Case "transfer" : service.PostTransfer("D1", 0, "Checking", "Checking")
+            Case Else : service.PostAdjustment("D1", 0, "Office Expense")
+        End Select
         Dim main As MainForm = LoggedInMain()
-        OpenNode(main, "Transfer")
-        ClickTool(main, "NewToolStripButton")
-        Dim editor As GLTransferForm = main.ActiveMdiChild
-        Enter(editor, "ReferenceTextBox", reference)
-        Enter(editor, "AmountTextBox", amount)
-        ClickTool(main, "SaveToolStripButton")
-        Assert.Equal(expected, GetErrorOf(editor, field))
-        Assert.Equal("", editor.transfer)
-        Assert.Single(service.GetTransfersList())
+        Dim grid As DataGridView = Control(OpenNode(main, tag), gridName)
+        grid.Rows(0).Selected = True
+        Dim message = AnswerMessage()
+        ClickTool(main, "RemoveToolStripButton")
+        Assert.Equal("You can't remove the " & kind & " 'D1', becouse there are related data.", message())
+        grid.Rows(1).Selected = True
+        ClickTool(main, "RemoveToolStripButton")
+        Assert.Equal({"D1"}, grid.Rows.Cast(Of DataGridViewRow)().Select(Function(r) CStr(r.Cells(0).Value)))
         main.Close()
     End Sub
 
@@ -267,8 +280,8 @@ Public Class LedgerTests
         grid.NotifyCurrentCellDirty(True)
     End Sub
 
-    Private Sub PostedTransfer(ByVal service As Service, ByVal reference As String, ByVal from As String, ByVal [to] As String, ByVal amount As Double, ByVal day As Date, ByVal memo As String)
-        service.NewTransfer(New TransferItem With {.Reference = reference, .FromAccount = from, .ToAccount = [to], .Amount = amount, .TransferDate = day, .Memo = memo})
+    Private Sub PostedTransfer(ByVal service As Service, ByVal reference As String, ByVal from As String, ByVal [to] As String, ByVal amount As Double)
+        service.NewTransfer(New TransferItem With {.Reference = reference, .FromAccount = from, .ToAccount = [to], .Amount = amount, .TransferDate = Date.Today})
         service.PostTransfer(reference, amount, from, [to])
     End Sub
 

@@ -84,6 +84,26 @@ Partial Public Class Operations
         Next
         adjustment.Posted = True
     End Sub
+
+    ''' <summary>A posted document has its ledger lines: like a document another names, it is kept.</summary>
+    Private Function RemoveUnposted(Of T)(ByVal name As String) As Boolean
+        Dim item As Object = Store.Find(Of T)(name)
+        If item Is Nothing OrElse item.Posted OrElse Store.IsNamed(item) Then Return False
+        Store.Remove(item)
+        Return True
+    End Function
+
+    Public Function RemoveJournalEntry(ByVal journalEntryName As String) As Object
+        Return RemoveUnposted(Of JournalEntryItem)(journalEntryName)
+    End Function
+
+    Public Function RemoveTransfer(ByVal transferName As String) As Object
+        Return RemoveUnposted(Of TransferItem)(transferName)
+    End Function
+
+    Public Function RemoveAdjustment(ByVal adjustmentName As String) As Object
+        Return RemoveUnposted(Of AdjustmentItem)(adjustmentName)
+    End Function
 #End Region
 
 #Region "Opening balances"
@@ -185,10 +205,11 @@ Partial Public Class Operations
         Return result.OrderBy(Function(r) r.TransferDate).ToArray()
     End Function
 
-    ''' <summary>True once a document is in the books: posted where it can be posted, and not voided.</summary>
+    ''' <summary>True once a document is in the books: posted where the service posts its kind, and not voided.</summary>
     Private Shared Function Booked(ByVal document As Object) As Boolean
-        Dim posted = document.GetType().GetProperty("Posted")
-        If posted IsNot Nothing AndAlso Not CBool(posted.GetValue(document, Nothing)) Then Return False
+        Dim kind As String = document.GetType().Name
+        If GetType(Service).GetMethod("Post" & kind.Substring(0, kind.Length - "Item".Length)) IsNot Nothing AndAlso
+           Not CBool(document.GetType().GetProperty("Posted").GetValue(document, Nothing)) Then Return False
         Return Not (TypeOf document Is CheckItem AndAlso CType(document, CheckItem).Voided)
     End Function
 
