@@ -109,7 +109,7 @@ Public Class LedgerTests
         PostedTransfer(service, "T1", "Savings", "Checking", 300)
         PostedTransfer(service, "T2", "Checking", "Savings", 120)
         PostedTransfer(service, "T3", "Savings", "Checking", 30)
-        service.NewCheck(New CheckItem With {.CheckID = 7, .CheckNo = "101", .Account = "Checking", .DebitAccount = "Office Expense", .Amount = 50, .CheckDate = Date.Today})
+        service.NewCheck(New CheckItem With {.CheckNo = "101", .Account = "Checking", .DebitAccount = "Office Expense", .Amount = 50, .CheckDate = Date.Today})
         Dim main As MainForm = LoggedInMain()
         Dim form As Form = OpenNode(main, "ReconcileStatements")
         Dim credits As DataGridView = Control(form, "CreditsDataGridView")
@@ -124,9 +124,9 @@ Public Class LedgerTests
         Assert.Empty(service.GetBankRecDebits("Checking"))
         Assert.True(service.GetChecksList().Single().Cleared)
         Assert.Equal({1, 0}, {credits.Rows.Count, debits.Rows.Count})
-        ' Checking holds 300 - 120 + 30 = 210; only T3 is outstanding: the book started at 210 - 30,
+        ' Checking holds 300 - 120 + 30 - 50 = 160; only T3 is outstanding: the book started at 160 - 30,
         ' and the bank holds that until T3 clears.
-        Assert.Equal({"180.00", "180.00"}, {Control(form, "BookStartingBalanceTextBox").Text, Control(form, "BankBalanceTextBox").Text})
+        Assert.Equal({"130.00", "130.00"}, {Control(form, "BookStartingBalanceTextBox").Text, Control(form, "BankBalanceTextBox").Text})
         main.Close()
     End Sub
 
@@ -236,10 +236,10 @@ Public Class LedgerTests
 
     ''' <summary>Documents the other screens keep name accounts too; the open register shows them on Refresh.</summary>
     <Theory>
-    <InlineData("Check", "Checking", "7 Check -50 Office Expense")>
-    <InlineData("Check", "Office Expense", "7 Check 50 Checking")>
-    <InlineData("Void Check", "Checking", "7 Void Check 0 Office Expense")>
-    <InlineData("Bill Pmt", "Checking", "8 Bill Pmt -30 Accounts Payable")>
+    <InlineData("Check", "Checking", "1 Check -50 Office Expense")>
+    <InlineData("Check", "Office Expense", "1 Check 50 Checking")>
+    <InlineData("Void Check", "Checking", "1 Void Check 0 Office Expense")>
+    <InlineData("Bill Pmt", "Checking", "1 Bill Pmt -30 Accounts Payable")>
     <InlineData("Cust Pmt", "Checking", "P1 Cust Pmt 200 ")>
     <InlineData("Voucher", "Office Expense", "V1 Voucher 80 ")>
     <InlineData("Invoice", "Sales", "I1 Invoice 25 ")>
@@ -252,12 +252,13 @@ Public Class LedgerTests
         service.NewService(New ServiceItem With {.ItemName = "Repair", .Account = "Sales"})
         Select Case kind
             Case "Check", "Void Check"
-                service.NewCheck(New CheckItem With {.CheckID = 7, .CheckNo = "101", .Account = "Checking", .DebitAccount = "Office Expense", .Amount = 50, .Voided = kind = "Void Check"})
+                service.NewCheck(New CheckItem With {.CheckNo = "101", .Account = "Checking", .DebitAccount = "Office Expense", .Amount = 50, .Voided = kind = "Void Check"})
             Case "Bill Pmt"
-                service.NewCheck(New CheckItem With {.CheckID = 8, .CheckNo = "102", .Account = "Checking", .DebitAccount = "Accounts Payable", .Amount = 30,
+                service.NewCheck(New CheckItem With {.CheckNo = "102", .Account = "Checking", .DebitAccount = "Accounts Payable", .Amount = 30,
                     .CheckDetailList = {New CheckDetailItem With {.BillID = "V1", .Amount = 30}}})
             Case "Cust Pmt"
-                service.NewPayment(New PaymentItem With {.Reference = "P1", .Account = "Checking", .PaymentAmount = 200})
+                service.NewInvoice(New InvoiceItem With {.InvoiceNo = "I9", .Total = 200, .Posted = True})
+                service.NewPayment(New PaymentItem With {.Reference = "P1", .Account = "Checking", .PaymentDetailList = {New PaymentDetailItem With {.FID = "I9", .TextboxAmount = 200, .Checked = True}}})
             Case "Voucher"
                 service.NewVoucher(New VoucherItem With {.Reference = "V1", .VoucherDetailList = {New VoucherDetailItem With {.Account = "Office Expense", .Amount = 80}}})
             Case "Invoice"

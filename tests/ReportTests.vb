@@ -44,9 +44,9 @@ Public Class ReportTests
             New PurchaseOrderDetailItem With {.Item = "Widget", .Quantity = 5, .Rate = 4, .Amount = 20}, New PurchaseOrderDetailItem With {.Item = "Manual", .Quantity = 1, .Rate = 15, .Amount = 15}}})
         s.NewVoucher(New VoucherItem With {.Reference = "V1", .Vendor = "Ace Supply", .VoucherDate = today.AddDays(-75), .DueDate = today.AddDays(-45), .Posted = True, .Amount = 120})
         s.NewVoucher(New VoucherItem With {.Reference = "V2", .Vendor = "Bolt Co", .VoucherDate = today, .DueDate = today, .Posted = True, .Amount = 35, .PayAmount = 35})
-        s.NewCheck(New CheckItem With {.CheckID = 7, .CheckNo = "1007", .Account = "Checking", .Payee = "Bolt Co", .CheckDate = today, .Amount = 35,
+        s.NewCheck(New CheckItem With {.CheckNo = "1007", .Account = "Checking", .Payee = "Bolt Co", .CheckDate = today, .Amount = 35,
             .CheckDetailList = {New CheckDetailItem With {.InvRef = "V2", .InvOrigAmount = 35, .Amount = 35}}})
-        s.NewCheck(New CheckItem With {.CheckID = 8, .CheckNo = "1008", .Account = "Checking", .Payee = "Ace Supply", .CheckDate = today, .Amount = 60, .Voided = True})
+        s.NewCheck(New CheckItem With {.CheckNo = "1008", .Account = "Checking", .Payee = "Ace Supply", .CheckDate = today, .Amount = 60, .Voided = True})
         s.NewTimeTrack(New TimeTrackItem With {.Reference = "T1", .Employee = "Jane", .Project = "Roof", .StartDate = today, .Duration = 2.5})
         s.NewTimeTrack(New TimeTrackItem With {.Reference = "T2", .Employee = "Jane", .Project = "Roof", .StartDate = today, .Duration = 1.5})
         s.NewTimeTrack(New TimeTrackItem With {.Reference = "T3", .Employee = "Tom", .Project = "Fence", .StartDate = today, .Duration = 3})
@@ -134,7 +134,7 @@ Public Class ReportTests
 
     ''' <summary>Job 59: Print Preview from an open document shows that document.</summary>
     <Theory>
-    <InlineData("CheckPrint", "RepCheck", "7", "<td>1007</td><td>", "<td>V2</td>")>
+    <InlineData("CheckPrint", "RepCheck", "1", "<td>1007</td><td>", "<td>V2</td>")>
     <InlineData("PurchaseOrderPrint", "RepPurchaseOrder", "PO2", "<td>Bolt Co</td>", "<td>Manual</td>")>
     <InlineData("OrderPrint", "RepOrder", "O1", "<td>Birch</td>", "<td>Widget</td><td></td><td>2.00</td><td>10.00</td><td>20.00</td>")>
     <InlineData("InvoicePrint", "RepInvoice", "101", "<td>Acme</td><td>2024-02-15</td>", "<td>Setup</td><td></td><td>2.00</td><td>50.00</td><td>100.00</td>")>

@@ -236,6 +236,8 @@ Public Class SalesTests
         ClickTool(main, button)
         Dim shown As ReportsForm = main.MdiChildren.OfType(Of ReportsForm)().Single()
         Assert.Equal({report, docNo}, {shown.report, shown.docNo})
+        ' The document reports' HTML is checked in ReportTests; the billing report lists the billed order.
+        If docNo = "" Then Assert.Contains("<td>7</td>", service.RepBillingReport(WebServiceRoot))
         main.Close()
     End Sub
 

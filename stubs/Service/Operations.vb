@@ -12,8 +12,6 @@ Partial Public Class Operations
     End Sub
 
     Public Function Invoke(ByVal method As MethodInfo, ByVal args As Object()) As Object
-        ' A check is printed once its CheckPrint report is fetched (PurchaseRules.vb).
-        If method.Name = "RepCheck" Then CheckPrinted(CStr(args(1)))
         Dim own As MethodInfo = GetType(Operations).GetMethod(method.Name, BindingFlags.Public Or BindingFlags.Instance Or BindingFlags.DeclaredOnly)
         If own IsNot Nothing Then Return own.Invoke(Me, args)
         Return Generic(method, args)

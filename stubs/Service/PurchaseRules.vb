@@ -70,7 +70,7 @@ Partial Public Class Operations
         Return Store.All(Of CheckItem)().Where(Function(c) Not c.Voided AndAlso Not printedChecks.Contains(c.CheckID)).ToArray()
     End Function
 
-    ''' <summary>The check's CheckPrint report is fetched: the check is printed.</summary>
+    ''' <summary>The check's CheckPrint report is fetched (RepCheck): the check is printed.</summary>
     Friend Sub CheckPrinted(ByVal checkID As String)
         Dim id As Integer
         If Integer.TryParse(checkID, id) Then printedChecks.Add(id)

@@ -28,15 +28,15 @@ Partial Public Class Operations
     Private Shared Function Table(ByVal columns As String(), ByVal rows As IEnumerable(Of Object()), Optional ByVal sums As Integer() = Nothing,
                                   Optional ByVal group As Integer = -1, Optional ByVal total As String = "Total") As String
         sums = If(sums, New Integer() {})
-        Dim html As New Text.StringBuilder("<table border=""1"">" & Line(columns, "th"))
+        Dim html As New Text.StringBuilder("<table border=""1"">" & RowHtml(columns, "th"))
         Dim groups As IEnumerable(Of List(Of Object())) = If(group < 0, {rows.ToList()}, rows.GroupBy(Function(r) Cell(r(group))).Select(Function(g) g.ToList()))
         For Each part As List(Of Object()) In groups
             For Each r As Object() In part
-                html.Append(Line(r, "td"))
+                html.Append(RowHtml(r, "td"))
             Next
-            If group >= 0 AndAlso sums.Length > 0 Then html.Append(Line(Totals(columns.Length, part, sums, "Total " & Cell(part(0)(group))), "th"))
+            If group >= 0 AndAlso sums.Length > 0 Then html.Append(RowHtml(Totals(columns.Length, part, sums, "Total " & Cell(part(0)(group))), "th"))
         Next
-        If total IsNot Nothing AndAlso sums.Length > 0 Then html.Append(Line(Totals(columns.Length, rows, sums, total), "th"))
+        If total IsNot Nothing AndAlso sums.Length > 0 Then html.Append(RowHtml(Totals(columns.Length, rows, sums, total), "th"))
         Return html.Append("</table>").ToString()
     End Function
 
@@ -49,7 +49,7 @@ Partial Public Class Operations
         Return cells
     End Function
 
-    Private Shared Function Line(ByVal cells As Object(), ByVal tag As String) As String
+    Private Shared Function RowHtml(ByVal cells As Object(), ByVal tag As String) As String
         Return "<tr>" & String.Concat(cells.Select(Function(c) "<" & tag & ">" & WebUtility.HtmlEncode(Cell(c)) & "</" & tag & ">")) & "</tr>"
     End Function
 
@@ -294,9 +294,15 @@ Partial Public Class Operations
     Public Function RepCheck(ByVal root As String, ByVal docNo As String) As String
         Dim c As CheckItem = Store.Find(Of CheckItem)(docNo)
         If c Is Nothing Then Return Missing(root, "Check", docNo)
+        CheckPrinted(docNo)
         Return Page(root, "Check " & c.CheckNo,
             Table({"Check No", "Date", "Pay To", "Address", "Account", "Memo", "Voided", "Amount"}, {Row(c.CheckNo, c.CheckDate, c.Payee, c.Address, c.Account, c.Memo, c.Voided, c.Amount)}),
             Table({"Bill", "Date", "Original Amount", "Paid"}, Lines(c.CheckDetailList).Select(Function(l) Row(l.InvRef, l.InvDate, l.InvOrigAmount, l.Amount)), {3}))
+    End Function
+
+    Public Function RepBillingReport(ByVal root As String) As String
+        Return Page(root, "Billing Report", Table({"Order", "Date", "Customer", "Card", "Approval", "Total"},
+            GetBillingReportOrdersList().Select(Function(o) Row(o.OrderNo, o.OrderDate, o.Customer, o.CCNumber, o.ApprovalNumber, o.Total)), {5}))
     End Function
 
     Public Function RepPurchaseOrder(ByVal root As String, ByVal docNo As String) As String
