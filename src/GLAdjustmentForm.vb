@@ -53,6 +53,11 @@ Public Class GLAdjustmentForm
                 Common.ToolBar(Me.ParentForm, False, True, True, True, False, False, False, True, False)
             End If
         End If
+        ' Under Mono the designer's binding of the lines to the document does not hold, so the lines
+        ' are bound here and the grid bound again to map its columns to their fields.
+        AdjustmentDetailListBindingSource.DataSource = AdjustmentItemBindingSource.DataSource.AdjustmentDetailList
+        AdjustmentDetailsGridView.DataSource = Nothing
+        AdjustmentDetailsGridView.DataSource = AdjustmentDetailListBindingSource
 
         Calculate()
         ClearDetailFields()

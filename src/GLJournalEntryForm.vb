@@ -38,6 +38,11 @@ Public Class GLJournalEntryForm
                 Common.ToolBar(CType(Me.ParentForm, MainForm), False, True, True, True, False, False, False, True, False)
             End If
         End If
+        ' Under Mono the designer's binding of the lines to the document does not hold, so the lines
+        ' are bound here and the grid bound again to map its columns to their fields.
+        JournalEntryDetailListBindingSource.DataSource = JournalEntryItemBindingSource.DataSource.JournalEntryDetailList
+        JournalEntryDetailsGridView.DataSource = Nothing
+        JournalEntryDetailsGridView.DataSource = JournalEntryDetailListBindingSource
 
         Calculate()
         ClearDetailFields()

@@ -15,7 +15,7 @@ Partial Public Class MainForm
     ''' its concrete type before the call. To make a new child window refreshable, add a Case with
     ''' its Name and a cast to its class.
     ''' </summary>
-    Private Sub RefreshToolStripButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RefreshToolStripButton.Click
+    Private Sub RefreshToolStripButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RefreshToolStripButton.Click, RefreshToolStripMenuItem.Click
         ' With no child window open, the click does nothing.
         If Not Me.ActiveMdiChild Is Nothing Then
             Dim myChildFormName As String

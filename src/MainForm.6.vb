@@ -6,7 +6,7 @@ Partial Public Class MainForm
     ''' property, not its type. A child whose Name matches no case is ignored, so Remove does
     ''' nothing there.
     ''' </summary>
-    Private Sub RemoveToolStripButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RemoveToolStripButton.Click
+    Private Sub RemoveToolStripButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RemoveToolStripButton.Click, RemoveToolStripMenuItem.Click
         ' With no child open there is nothing to remove, so the click is a no-op.
         If Me.ActiveMdiChild IsNot Nothing Then
             ' Each case label must equal the Name set on that form exactly. If a form's Name is
@@ -241,7 +241,7 @@ Partial Public Class MainForm
     ''' Opens a receiving detail screen for the purchase order selected in the receiving list. This
     ''' only happens when that list is the active child.
     ''' </summary>
-    Private Sub ReceiveToolStripButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ReceiveToolStripButton.Click
+    Private Sub ReceiveToolStripButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ReceiveToolStripButton.Click, ReceiveToolStripMenuItem.Click
         If Me.ActiveMdiChild IsNot Nothing Then
             ' Only the receiving list screen responds to Receive. From any other child the click
             ' does nothing.

@@ -96,7 +96,7 @@ Partial Public Class MainForm
 
     End Sub
 
-    Private Sub VoidToolStripButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles VoidToolStripButton.Click
+    Private Sub VoidToolStripButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles VoidToolStripButton.Click, VoidToolStripMenuItem.Click
 
         If Not Me.ActiveMdiChild Is Nothing Then
 
@@ -116,7 +116,7 @@ Partial Public Class MainForm
 
     End Sub
 
-    Private Sub PostToolStripButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PostToolStripButton.Click
+    Private Sub PostToolStripButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PostToolStripButton.Click, PostToolStripMenuItem.Click
 
         If Not Me.ActiveMdiChild Is Nothing Then
 
@@ -166,7 +166,7 @@ Partial Public Class MainForm
 
     End Sub
 
-    Private Sub MemorizeStripButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MemorizeStripButton.Click
+    Private Sub MemorizeStripButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MemorizeStripButton.Click, MemorizeToolStripMenuItem.Click
 
         If Not Me.ActiveMdiChild Is Nothing Then
 
