@@ -47,15 +47,16 @@ Public Class SetupItemForm
         IncomeAccountComboBox.ValueMember = "AccountName"
 
 
-        ' An empty item means a new record. Each list must be non-empty, since SelectedValue is
-        ' Nothing on an empty list and ToString would throw.
+        ' An empty item means a new record. Each list but Subitem Of must be non-empty, since
+        ' SelectedValue is Nothing on an empty list and ToString would throw; the first item has no
+        ' item to be a subitem of.
         If String.IsNullOrEmpty(item) Then
             'populate Item binding source
             Dim newItem As New MelvatoOnlineWebService.ItemItem
             newItem.ItemType = MelvatoOnlineWebService.ItemTypeEnum.Inventory
             newItem.Category = CategoryComboBox.SelectedValue.ToString
 
-            newItem.SubitemOf = SubitemOfComboBox.SelectedValue.ToString
+            newItem.SubitemOf = CStr(SubitemOfComboBox.SelectedValue)
             newItem.AssetAccount = AssetAccountComboBox.SelectedValue.ToString
             newItem.AccountCOGS = COGSAccountComboBox.SelectedValue.ToString
             newItem.PreferredVendor = PreferredVendorComboBox.SelectedValue.ToString
@@ -104,7 +105,7 @@ Public Class SetupItemForm
     Public Sub RemoveItem()
 
         ' A False result keeps the form open and reports related data.
-        If Not service.RemoveVendor(item) Then
+        If Not service.RemoveItem(item) Then
 
             MessageBox.Show(String.Format("You can't remove the item '{0}', becouse there are related data.", item), _
                             "Removing Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
