@@ -360,7 +360,7 @@ Partial Class SetupCompanyForm
         '
         'SalesTaxforShoppingCartComboBox
         '
-        Me.SalesTaxforShoppingCartComboBox.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.CompanyBindingSource, "SalesTaxForShoppingCart", True))
+        Me.SalesTaxforShoppingCartComboBox.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.CompanyBindingSource, "SalesTaxForShoppingCart", True) With {.DataSourceNullValue = Nothing})
         Me.SalesTaxforShoppingCartComboBox.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
         Me.SalesTaxforShoppingCartComboBox.FormattingEnabled = True
         Me.SalesTaxforShoppingCartComboBox.Location = New System.Drawing.Point(159, 233)
@@ -416,7 +416,7 @@ Partial Class SetupCompanyForm
         '
         'DefaultShippingMethodComboBox
         '
-        Me.DefaultShippingMethodComboBox.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.CompanyBindingSource, "DefaultShippingMethod", True))
+        Me.DefaultShippingMethodComboBox.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.CompanyBindingSource, "DefaultShippingMethod", True) With {.DataSourceNullValue = Nothing})
         Me.DefaultShippingMethodComboBox.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
         Me.DefaultShippingMethodComboBox.FormattingEnabled = True
         Me.DefaultShippingMethodComboBox.Location = New System.Drawing.Point(502, 259)

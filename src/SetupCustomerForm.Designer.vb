@@ -793,8 +793,7 @@ Partial Class SetupCustomerForm
         '
         'CustomerShipToListBindingSource
         '
-        Me.CustomerShipToListBindingSource.DataMember = "CustomerShipToList"
-        Me.CustomerShipToListBindingSource.DataSource = Me.CustomerItemBindingSource
+        Me.CustomerShipToListBindingSource.DataSource = GetType(ObleVik.MelvatoOnlineWebService.CustomerShipToItem)
         '
         'ShipToCityLabel
         '

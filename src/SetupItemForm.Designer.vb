@@ -105,7 +105,7 @@ Partial Class SetupItemForm
         '
         'SubitemOfComboBox
         '
-        Me.SubitemOfComboBox.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.ItemItemBindingSource, "SubitemOf", True))
+        Me.SubitemOfComboBox.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.ItemItemBindingSource, "SubitemOf", True) With {.DataSourceNullValue = Nothing})
         Me.SubitemOfComboBox.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
         Me.SubitemOfComboBox.FormattingEnabled = True
         Me.SubitemOfComboBox.Location = New System.Drawing.Point(124, 60)
