@@ -23,6 +23,8 @@ Public Class LedgerAccountTests
     Public Sub AnAccountThatAnotherNamesIsNotRemoved()
         Dim service As Service = FreshService()
         service.NewAccount(New AccountItem With {.AccountName = "Savings", .AccountType = "Bank", .AccountNumber = "1020", .Subaccount = True, .SubaccountOf = "Checking"})
+        ' Not a subaccount: its SubaccountOf, as the editor fills it, does not hold Savings.
+        service.NewAccount(New AccountItem With {.AccountName = "Till", .AccountType = "Bank", .AccountNumber = "1030", .SubaccountOf = "Savings"})
         Dim main As MainForm = LoggedInMain()
         Dim list As GLAccountsForm = OpenNode(main, "Accounts")
         Dim grid As DataGridView = Control(list, "AccountsDataGridView")

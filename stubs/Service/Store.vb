@@ -91,6 +91,9 @@ Public Class Store
     Private Shared Function Names(ByVal other As Object, ByVal name As String, ByVal skipKey As Boolean) As Boolean
         For Each p As PropertyInfo In other.GetType().GetProperties()
             If skipKey AndAlso KeyFields(other.GetType().Name) = p.Name Then Continue For
+            ' A SubitemOf or SubaccountOf names its parent only while its Subitem or Subaccount is set.
+            Dim flag As PropertyInfo = If(p.Name.EndsWith("Of"), other.GetType().GetProperty(p.Name.Substring(0, p.Name.Length - 2)), Nothing)
+            If flag IsNot Nothing AndAlso flag.PropertyType Is GetType(Boolean) AndAlso Not CBool(flag.GetValue(other, Nothing)) Then Continue For
             Dim value As Object = p.GetValue(other, Nothing)
             If TypeOf value Is String AndAlso String.Equals(CStr(value), name, StringComparison.OrdinalIgnoreCase) Then Return True
             If TypeOf value Is Array Then
