@@ -117,7 +117,9 @@ Public Class SoapServer
         Dim mappings As XmlMapping() = {
             importer.ImportMembersMapping(method.Name, Tempuri, parameters.ToArray(), True),
             importer.ImportMembersMapping(method.Name & "Response", Tempuri, results.ToArray(), True)}
-        pair = XmlSerializer.FromMappings(mappings)
+        ' One serializer per mapping: Mono's FromMappings refuses two mappings that share a
+        ' primitive type, such as the string in and the string out of GetNewDocumentNumber.
+        pair = mappings.Select(Function(m) XmlSerializer.FromMappings({m})(0)).ToArray()
         serializers(method.Name) = pair
         Return pair
     End Function
