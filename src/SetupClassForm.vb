@@ -14,6 +14,10 @@ Public Class SetupClassForm
         SubitemOfComboBox.DataSource = service.GetClassesList()
         SubitemOfComboBox.DisplayMember = "Name"
         SubitemOfComboBox.ValueMember = "Name"
+        ' A class under no other class has no SubitemOf. Mono writes an empty box back as DBNull,
+        ' which a string refuses, and then the box can't be left nor the form closed; so it is
+        ' written back as Nothing.
+        SubitemOfComboBox.DataBindings("SelectedValue").DataSourceNullValue = Nothing
 
         If String.IsNullOrEmpty(classI) Then
             Dim newClass As New MelvatoOnlineWebService.ClassItem

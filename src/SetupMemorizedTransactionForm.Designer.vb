@@ -75,7 +75,6 @@ Partial Public Class SetupMemorizedTransactionForm
         Me.TrTypeTextBox.ReadOnly = True
         Me.TrTypeTextBox.Size = New System.Drawing.Size(200, 20)
         Me.TrTypeTextBox.TabIndex = 150
-        Me.TrTypeTextBox.TabStop = False
         '
         'TransIDLabel
         '
@@ -94,7 +93,6 @@ Partial Public Class SetupMemorizedTransactionForm
         Me.TransIDTextBox.ReadOnly = True
         Me.TransIDTextBox.Size = New System.Drawing.Size(200, 20)
         Me.TransIDTextBox.TabIndex = 152
-        Me.TransIDTextBox.TabStop = False
         '
         'SetupMemorizedTransactionForm
         '

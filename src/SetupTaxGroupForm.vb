@@ -28,8 +28,12 @@ Public Class SetupTaxGroupForm
         End If
 
         ' The grid's binding source is pointed straight at the current GroupDetails array, because
-        ' Add, Remove and Clear replace that array rather than changing it in place.
+        ' Add, Remove and Clear replace that array rather than changing it in place. Mono's grid
+        ' maps its columns to the lines' fields only when its own DataSource is set, so it is set
+        ' again here; otherwise every line's cells stay blank.
         GroupDetailsBindingSource.DataSource = TaxGroupItemBindingSource.DataSource.GroupDetails
+        GroupDetailsGridView.DataSource = Nothing
+        GroupDetailsGridView.DataSource = GroupDetailsBindingSource
     End Sub
 
 #End Region
