@@ -29,12 +29,10 @@ Public Class LedgerAccountTests
         Dim list As GLAccountsForm = OpenNode(main, "Accounts")
         Dim grid As DataGridView = Control(list, "AccountsDataGridView")
         grid.Rows.Cast(Of DataGridViewRow)().First(Function(r) CStr(r.Cells(1).Value) = "Checking").Selected = True
-        Dim message = AnswerMessage()
-        ClickTool(main, "RemoveToolStripButton")
-        Assert.Equal("You can't remove the account 'Checking', becouse there are related data.", message())
+        Assert.Equal("You can't remove the account 'Checking', becouse there are related data.", MessageOf(Sub() ClickTool(main, "RemoveToolStripButton")))
         Assert.NotNull(service.GetAccount("Checking"))
         grid.Rows.Cast(Of DataGridViewRow)().First(Function(r) CStr(r.Cells(1).Value) = "Savings").Selected = True
-        ClickTool(main, "RemoveToolStripButton")
+        Assert.Null(MessageOf(Sub() ClickTool(main, "RemoveToolStripButton")))
         Assert.Null(service.GetAccount("Savings"))
         main.Close()
     End Sub

@@ -225,9 +225,7 @@ Public Class LedgerTests
         Dim main As MainForm = LoggedInMain()
         Dim grid As DataGridView = Control(OpenNode(main, tag), gridName)
         grid.Rows(0).Selected = True
-        Dim message = AnswerMessage()
-        ClickTool(main, "RemoveToolStripButton")
-        Assert.Equal("You can't remove the " & kind & " 'D1', becouse there are related data.", message())
+        Assert.Equal("You can't remove the " & kind & " 'D1', becouse there are related data.", MessageOf(Sub() ClickTool(main, "RemoveToolStripButton")))
         grid.Rows(1).Selected = True
         ClickTool(main, "RemoveToolStripButton")
         Assert.Equal({"D1"}, grid.Rows.Cast(Of DataGridViewRow)().Select(Function(r) CStr(r.Cells(0).Value)))

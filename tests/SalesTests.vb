@@ -208,9 +208,7 @@ Public Class SalesTests
         SetCell(screen, "2", If(tag = "Ship", "TrackingNumber", "AppNumber"), "X-2")
         SetCell(screen, "2", "Checked", True)
         SetCell(screen, "1", "Checked", True)
-        Dim message = AnswerMessage()
-        ClickTool(main, "SaveToolStripButton")
-        Assert.Equal(expected, message())
+        Assert.Equal(expected, MessageOf(Sub() ClickTool(main, "SaveToolStripButton")))
         Assert.Equal({False, False}, {service.GetOrder("2").Shipped, service.GetOrder("2").Billed})
         main.Close()
     End Sub

@@ -51,22 +51,6 @@ Public Class SetupTests
         Pump(Function() True)
     End Sub
 
-    ''' <summary>Runs the action, answering any message box it shows, and returns that box's text.</summary>
-    Private Shared Function MessageOf(ByVal action As Action) As String
-        Dim message As String = Nothing
-        Dim timer As New Timer With {.Interval = 50}
-        AddHandler timer.Tick, Sub()
-                                   Dim box As Form = Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(f) f.Visible AndAlso f.GetType().Name = "MessageBoxForm")
-                                   If box Is Nothing Then Return
-                                   message = box.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(box)
-                                   box.DialogResult = DialogResult.OK
-                               End Sub
-        timer.Start()
-        action()
-        timer.Dispose()
-        Return message
-    End Function
-
     Private Shared Function ErrorOf(ByVal form As Form, ByVal box As String) As String
         Dim provider As ErrorProvider = form.GetType().GetProperty("ErrorProvider", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(form, Nothing)
         Return provider.GetError(Control(form, box))

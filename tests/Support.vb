@@ -67,15 +67,20 @@ Public Module Support
         Return Function() message
     End Function
 
-    ''' <summary>Answers the next message box with the result, and returns its text once it has shown.</summary>
-    Public Function AnswerMessage(Optional ByVal result As DialogResult = DialogResult.OK) As Func(Of String)
+    ''' <summary>Runs the action, answering any message box it shows, and returns that box's text.</summary>
+    Public Function MessageOf(ByVal action As Action) As String
         Dim message As String = Nothing
-        WhenShown(Function(f) f.GetType().Name = "MessageBoxForm",
-                  Sub(box)
-                      message = box.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(box)
-                      box.DialogResult = result
-                  End Sub)
-        Return Function() message
+        Dim timer As New Timer With {.Interval = 50}
+        AddHandler timer.Tick, Sub()
+                                   Dim box As Form = Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(f) f.Visible AndAlso f.GetType().Name = "MessageBoxForm")
+                                   If box Is Nothing Then Return
+                                   message = box.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(box)
+                                   box.DialogResult = DialogResult.OK
+                               End Sub
+        timer.Start()
+        action()
+        timer.Dispose()
+        Return message
     End Function
 
     ''' <summary>The program's main window, shown and logged in with the seeded user.</summary>
