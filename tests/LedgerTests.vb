@@ -332,12 +332,6 @@ Public Class LedgerTests
         Return Control(main.ActiveMdiChild, "TransfersDataGridView")
     End Function
 
-    Private Sub DoubleClick(ByVal grid As DataGridView, ByVal row As Integer)
-        grid.Rows(row).Selected = True
-        GetType(Control).GetMethod("OnMouseDoubleClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(grid, {New MouseEventArgs(MouseButtons.Left, 2, 0, 0, 0)})
-        Pump(Function() True)
-    End Sub
-
     Private Function RowText(ByVal row As DataGridViewRow, ByVal ParamArray columns As Integer()) As String()
         Return columns.Select(Function(c) Convert.ToString(row.Cells(c).Value, Globalization.CultureInfo.InvariantCulture)).ToArray()
     End Function

@@ -44,10 +44,7 @@ Public Class PurchaseTests
 
     ''' <summary>Selects the first row of the list's grid and double-clicks it, and returns the screen it opens.</summary>
     Private Shared Function DoubleClickFirst(ByVal main As MainForm, ByVal list As Form, ByVal grid As String) As Form
-        Dim view As DataGridView = Control(list, grid)
-        view.Rows(0).Selected = True
-        GetType(Control).GetMethod("OnMouseDoubleClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(view, {New MouseEventArgs(MouseButtons.Left, 2, 0, 0, 0)})
-        Pump(Function() True)
+        DoubleClick(Control(list, grid), 0)
         Return main.ActiveMdiChild
     End Function
 

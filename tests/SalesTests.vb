@@ -227,9 +227,7 @@ Public Class SalesTests
         Dim main As MainForm = LoggedInMain()
         Dim list As Form = OpenNode(main, tag)
         If docNo <> "" Then
-            Grid(list).Rows(0).Selected = True
-            GetType(Control).GetMethod("OnMouseDoubleClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(Grid(list), {New MouseEventArgs(MouseButtons.Left, 2, 0, 0, 0)})
-            Pump(Function() True)
+            DoubleClick(Grid(list), 0)
         End If
         ClickTool(main, button)
         Dim shown As ReportsForm = main.MdiChildren.OfType(Of ReportsForm)().Single()

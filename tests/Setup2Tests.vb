@@ -43,15 +43,8 @@ Public Class Setup2Tests
 
     ''' <summary>Selects the row of the name and double-clicks it, as the user does to edit.</summary>
     Private Shared Function DoubleClick(ByVal main As MainForm, ByVal list As Form, ByVal name As String) As Form
-        Row(list, name).Selected = True
-        GetType(Control).GetMethod("OnMouseDoubleClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(Grid(list), {New MouseEventArgs(MouseButtons.Left, 2, 5, 5, 0)})
-        Pump(Function() True)
+        Support.DoubleClick(Grid(list), Row(list, name).Index)
         Return main.ActiveMdiChild
-    End Function
-
-    Private Shared Function ErrorOf(ByVal form As Form, ByVal box As String) As String
-        Dim provider As ErrorProvider = form.GetType().GetProperty("ErrorProvider", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(form, Nothing)
-        Return provider.GetError(Control(form, box))
     End Function
 
     Private Shared Function Stored(ByVal service As Service, ByVal getter As String, ByVal name As String) As Object

@@ -46,15 +46,10 @@ Public Class SetupTests
     Private Shared Sub Pick(ByVal list As Form, ByVal grid As DataGridView, ByVal name As String, Optional ByVal open As Boolean = False)
         list.Activate()
         grid.ClearSelection()
-        grid.Rows.Cast(Of DataGridViewRow)().First(Function(r) CStr(r.Cells(0).Value) = name).Selected = True
-        If open Then GetType(Control).GetMethod("OnMouseDoubleClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(grid, {New MouseEventArgs(MouseButtons.Left, 2, 5, 5, 0)})
-        Pump(Function() True)
+        Dim row As DataGridViewRow = grid.Rows.Cast(Of DataGridViewRow)().First(Function(r) CStr(r.Cells(0).Value) = name)
+        row.Selected = True
+        If open Then DoubleClick(grid, row.Index) Else Pump(Function() True)
     End Sub
-
-    Private Shared Function ErrorOf(ByVal form As Form, ByVal box As String) As String
-        Dim provider As ErrorProvider = form.GetType().GetProperty("ErrorProvider", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(form, Nothing)
-        Return provider.GetError(Control(form, box))
-    End Function
 
     <Fact>
     Public Sub CompanyEditedAndSavedIsKept()

@@ -119,6 +119,19 @@ Public Module Support
         Next
     End Sub
 
+    ''' <summary>Double-clicks a row of a grid, as the user does to open it.</summary>
+    Public Sub DoubleClick(ByVal grid As DataGridView, ByVal row As Integer)
+        grid.Rows(row).Selected = True
+        GetType(Control).GetMethod("OnMouseDoubleClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(grid, {New MouseEventArgs(MouseButtons.Left, 2, 5, 5, 0)})
+        Pump(Function() True)
+    End Sub
+
+    ''' <summary>The validation error a form shows beside a field.</summary>
+    Public Function ErrorOf(ByVal form As Form, ByVal field As String) As String
+        Dim provider As ErrorProvider = form.GetType().GetProperty("ErrorProvider", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(form, Nothing)
+        Return provider.GetError(Control(form, field))
+    End Function
+
     Public Function Control(ByVal form As Form, ByVal name As String) As Control
         Return form.Controls.Find(name, True).Single()
     End Function
