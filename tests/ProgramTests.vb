@@ -69,6 +69,18 @@ Public Class ProgramTests
         main.Close()
     End Sub
 
+    <Fact>
+    Public Sub EditMenuReachesTheSameDispatchAsTheToolbar()
+        Dim service As Service = FreshService()
+        Dim main As MainForm = LoggedInMain()
+        Dim list As GLAccountsForm = OpenNode(main, "Accounts")
+        service.NewAccount(New AccountItem With {.AccountName = "Till", .AccountType = "Bank", .AccountNumber = "1030"})
+        ClickMenu(main, "RefreshToolStripMenuItem")
+        Dim grid As DataGridView = Control(list, "AccountsDataGridView")
+        Assert.Contains("Till", grid.Rows.Cast(Of DataGridViewRow)().Select(Function(r) CStr(r.Cells(1).Value)))
+        main.Close()
+    End Sub
+
     ' Job 3: Help > About shows the config's texts; Help > Help starts the help viewer with the help file.
     <Fact>
     Public Sub HelpMenuShowsAboutAndStartsTheHelpViewer()
