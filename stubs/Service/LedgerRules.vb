@@ -45,7 +45,7 @@ Partial Public Class Operations
             If AccountOf(CStr(line(0))) Is Nothing Then Throw New ArgumentException("The account '" & CStr(line(0)) & "' is not present.")
         Next
         For Each line As Object() In lines
-            AddToBalance(AccountOf(CStr(line(0))).AccountName, Movement(CStr(line(0)), CDbl(line(1)), CDbl(line(2))))
+            AddToBalance(CStr(line(0)), Movement(CStr(line(0)), CDbl(line(1)), CDbl(line(2))))
         Next
     End Sub
 #End Region

@@ -54,9 +54,9 @@ Partial Public Class Operations
         Return result
     End Function
 
-    ''' <summary>Adds the amount to an account's balance; the caller gives the sign.</summary>
+    ''' <summary>Adds the amount to an account's balance, found by its name or number; the caller gives the sign.</summary>
     Friend Sub AddToBalance(ByVal accountName As String, ByVal amount As Double)
-        Dim account As AccountItem = Store.Find(Of AccountItem)(accountName)
+        Dim account As AccountItem = AccountOf(accountName)
         If account IsNot Nothing Then account.Balance += amount
     End Sub
 

@@ -82,8 +82,8 @@ Partial Public Class Operations
         If check Is Nothing Then Throw New ArgumentException("The check " & id & " is not present.")
         If check.Voided Then Return
         check.Voided = True
-        AddToBalance(AccountNamed(check.Account), check.Amount)
-        If Not String.IsNullOrEmpty(check.DebitAccount) Then AddToBalance(AccountNamed(check.DebitAccount), -check.Amount)
+        AddToBalance(check.Account, check.Amount)
+        If Not String.IsNullOrEmpty(check.DebitAccount) Then AddToBalance(check.DebitAccount, -check.Amount)
         For Each invoice As String In paidCommissions.Where(Function(p) p.Value = id).Select(Function(p) p.Key).ToList()
             paidCommissions.Remove(invoice)
         Next
@@ -102,16 +102,10 @@ Partial Public Class Operations
         check.CheckID = Store.All(Of CheckItem)().Select(Function(c) c.CheckID).DefaultIfEmpty(0).Max() + 1
         If check.CheckDetailList Is Nothing Then check.CheckDetailList = New CheckDetailItem() {}
         Store.Add(check)
-        AddToBalance(AccountNamed(check.Account), -check.Amount)
-        If Not String.IsNullOrEmpty(check.DebitAccount) Then AddToBalance(AccountNamed(check.DebitAccount), check.Amount)
+        AddToBalance(check.Account, -check.Amount)
+        If Not String.IsNullOrEmpty(check.DebitAccount) Then AddToBalance(check.DebitAccount, check.Amount)
     End Sub
 
-    ''' <summary>The account's name, where the screens give its number (the company uses account numbers).</summary>
-    Private Function AccountNamed(ByVal nameOrNumber As String) As String
-        If Store.Find(Of AccountItem)(nameOrNumber) IsNot Nothing Then Return nameOrNumber
-        Dim account As AccountItem = Store.All(Of AccountItem)().FirstOrDefault(Function(a) a.AccountNumber = nameOrNumber)
-        Return If(account Is Nothing, nameOrNumber, account.AccountName)
-    End Function
 #End Region
 
 #Region "Paying bills"
