@@ -52,8 +52,7 @@ Partial Public Class Operations
 
 #Region "Posting"
     Private Function Unposted(Of T)(ByVal id As String, ByVal what As String) As T
-        Dim item As Object = Store.Find(Of T)(id)
-        If item Is Nothing Then Throw New ArgumentException("The " & what & " '" & id & "' is not present.")
+        Dim item As Object = Store.Stored(Of T)(id)
         If item.Posted Then Throw New InvalidOperationException("The " & what & " '" & id & "' is already posted.")
         Return item
     End Function

@@ -22,8 +22,7 @@ Partial Public Class Operations
 
     ''' <summary>Posts the voucher once: its lines' accounts and its vendor's balance take its amounts.</summary>
     Public Sub PostVoucher(ByVal id As String)
-        Dim voucher As VoucherItem = Store.Find(Of VoucherItem)(id)
-        If voucher Is Nothing Then Throw New ArgumentException("The voucher '" & id & "' is not present.")
+        Dim voucher As VoucherItem = Store.Stored(Of VoucherItem)(id)
         If voucher.Posted Then Return
         voucher.Posted = True
         voucher.DueAmount = voucher.Amount - voucher.PayAmount
@@ -78,8 +77,7 @@ Partial Public Class Operations
 
     ''' <summary>Voids the check once: its bank and debit accounts, and the bills or commissions it paid, are as before it.</summary>
     Public Sub VoidCheck(ByVal id As Integer)
-        Dim check As CheckItem = Store.Find(Of CheckItem)(id.ToString())
-        If check Is Nothing Then Throw New ArgumentException("The check " & id & " is not present.")
+        Dim check As CheckItem = Store.Stored(Of CheckItem)(id.ToString())
         If check.Voided Then Return
         check.Voided = True
         AddToBalance(check.Account, check.Amount)

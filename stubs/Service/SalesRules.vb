@@ -9,12 +9,6 @@ Partial Public Class Operations
         Return Store.All(Of OrderItem)().Where(rule).ToArray()
     End Function
 
-    Private Function StoredOrder(ByVal orderNo As String) As OrderItem
-        Dim order As OrderItem = Store.Find(Of OrderItem)(orderNo)
-        If order Is Nothing Then Throw New ArgumentException("The order '" & orderNo & "' is not present.")
-        Return order
-    End Function
-
     Public Function GetOrdersByCustomer(ByVal customer As String) As OrderItem()
         Return OrdersWhere(Function(o) String.Equals(o.Customer, customer, StringComparison.OrdinalIgnoreCase))
     End Function
@@ -26,7 +20,7 @@ Partial Public Class Operations
     End Function
 
     Public Sub SavePickOrder(ByVal pickOrderNo As String)
-        StoredOrder(pickOrderNo).Picked = True
+        Store.Stored(Of OrderItem)(pickOrderNo).Picked = True
     End Sub
 
     ''' <summary>The orders picked and not yet shipped.</summary>
@@ -36,7 +30,7 @@ Partial Public Class Operations
     End Function
 
     Public Sub SaveShipOrder(ByVal shipOrderNo As String, ByVal trackingNumber As String)
-        Dim order As OrderItem = StoredOrder(shipOrderNo)
+        Dim order As OrderItem = Store.Stored(Of OrderItem)(shipOrderNo)
         order.Shipped = True
         order.TrackingNumber = trackingNumber
     End Sub
@@ -49,7 +43,7 @@ Partial Public Class Operations
     End Function
 
     Public Sub SaveBillOrder(ByVal billOrderNo As String, ByVal appNumber As String)
-        Dim order As OrderItem = StoredOrder(billOrderNo)
+        Dim order As OrderItem = Store.Stored(Of OrderItem)(billOrderNo)
         order.Billed = True
         order.ApprovalNumber = appNumber
     End Sub
@@ -102,8 +96,7 @@ Partial Public Class Operations
 
     ''' <summary>Posts the invoice once: the customer then owes its total.</summary>
     Public Sub PostInvoice(ByVal id As String)
-        Dim invoice As InvoiceItem = Store.Find(Of InvoiceItem)(id)
-        If invoice Is Nothing Then Throw New ArgumentException("The invoice '" & id & "' is not present.")
+        Dim invoice As InvoiceItem = Store.Stored(Of InvoiceItem)(id)
         If invoice.Posted Then Return
         invoice.Posted = True
         AddToCustomer(invoice.Customer, invoice.Total)
@@ -111,8 +104,7 @@ Partial Public Class Operations
 
     ''' <summary>Posts the credit once: the customer then owes its total less.</summary>
     Public Sub PostCredit(ByVal id As String)
-        Dim credit As CreditItem = Store.Find(Of CreditItem)(id)
-        If credit Is Nothing Then Throw New ArgumentException("The credit '" & id & "' is not present.")
+        Dim credit As CreditItem = Store.Stored(Of CreditItem)(id)
         If credit.Posted Then Return
         credit.Posted = True
         AddToCustomer(credit.Customer, -credit.Total)

@@ -61,6 +61,13 @@ Public Class Store
         Return CType(Find(GetType(T), name), T)
     End Function
 
+    ''' <summary>The stored item of the name; the call is refused when there is none.</summary>
+    Public Function Stored(Of T)(ByVal name As String) As T
+        Dim item As T = Find(Of T)(name)
+        If item Is Nothing Then Throw New ArgumentException("The " & GetType(T).Name & " '" & name & "' is not present.")
+        Return item
+    End Function
+
     Public Sub Add(ByVal item As Object)
         If String.IsNullOrEmpty(KeyOf(item)) Then Throw New ArgumentException("The " & item.GetType().Name & " has no name.")
         If Find(item.GetType(), KeyOf(item)) IsNot Nothing Then Throw New ArgumentException("'" & KeyOf(item) & "' is already present.")
