@@ -8,6 +8,12 @@ Partial Public Class MainForm
     Private Sub SaveToolStripButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SaveToolStripButton.Click, SaveToolStripMenuItem.Click
         ' With no child window open there is nothing to save, and the click is ignored.
         If Not Me.ActiveMdiChild Is Nothing Then
+            ' A binding takes a typed value when its field is validated, as the focus leaves it, and
+            ' a click here moves no focus. So the focus leaves the child's active field for the tree
+            ' and comes back, as Tab would, and the value being edited reaches the record first. A
+            ' field that refuses its value keeps the focus. (Mono does not implement Form.Validate.)
+            Dim field As Control = Me.ActiveMdiChild.ActiveControl
+            If field IsNot Nothing AndAlso MainTreeView.Focus() Then field.Focus()
             ' Dispatch goes by the child's Name property, not by its type. Each name and the class
             ' cast beside it must agree, or CType throws InvalidCastException. A child whose Name
             ' matches no case is left unsaved, with no message.

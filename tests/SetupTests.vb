@@ -133,6 +133,32 @@ Public Class SetupTests
         main.Close()
     End Sub
 
+    ''' <summary>Save from the toolbar keeps the edit of the field that still has the focus, even where no other field takes it.</summary>
+    <Theory>
+    <InlineData("Users", "admin", "PasswordTextBox", "secret", "GetUser", "Password")>
+    <InlineData("CustomerType", "Retail", "IsInactiveCheckBox", "True", "GetCustomerType", "Inactive")>
+    <InlineData("Message", "Thanks", "ClassIsInactiveCheckBox", "True", "GetCustomerMessage", "MessageIsInactive")>
+    <InlineData("Employees", "Ann", "PhoneTextBox", "555-0100", "GetEmployee", "Phone")>
+    Public Sub FocusedEditIsSavedFromTheToolbar(ByVal tag As String, ByVal name As String, ByVal box As String, ByVal value As String, ByVal getter As String, ByVal field As String)
+        Dim service As Service = SeededService()
+        service.NewCustomerMessage(New CustomerMessageItem With {.Message = "Thanks"})
+        Dim main As MainForm = LoggedInMain()
+        Dim list As Form = OpenNode(main, tag)
+        Pick(list, ListGrid(list), name, True)
+        Dim editor As Form = main.ActiveMdiChild
+        Dim edited As Control = Control(editor, box)
+        edited.Focus()
+        Pump(Function() edited.Focused)
+        If TypeOf edited Is CheckBox Then CType(edited, CheckBox).Checked = CBool(value) Else edited.Text = value
+        ClickTool(main, "SaveToolStripButton")
+        Assert.Equal(value, CStr(CallByName(CallByName(service, getter, CallType.Method, name), field, CallType.Get)))
+        editor.Close()
+        Pick(list, ListGrid(list), name, True)
+        edited = Control(main.ActiveMdiChild, box)
+        Assert.Equal(value, If(TypeOf edited Is CheckBox, CType(edited, CheckBox).Checked.ToString(), edited.Text))
+        main.Close()
+    End Sub
+
     ''' <summary>The editor's checks: a name the service already has, or a required field left empty, blocks the save.</summary>
     <Theory>
     <InlineData("Users", "UserNameTextBox=Admin;PasswordTextBox=pw", "UserNameTextBox", "User Name allready exist.")>
