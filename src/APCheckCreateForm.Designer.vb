@@ -147,7 +147,7 @@ Partial Class APCheckCreateForm
         '
         'AmountTextBox
         '
-        Me.AmountTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.CheckItemBindingSource, "Amount", True))
+        Me.AmountTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.CheckItemBindingSource, "Amount", True) With {.FormattingEnabled = True, .FormatString = "0.00"})
         Me.AmountTextBox.Location = New System.Drawing.Point(437, 62)
         Me.AmountTextBox.Name = "AmountTextBox"
         Me.AmountTextBox.Size = New System.Drawing.Size(200, 20)

@@ -534,7 +534,7 @@ Partial Class APPurchaseOrderForm
         '
         'DiscountTextBox
         '
-        Me.DiscountTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.PurchaseOrderItemBindingSource, "Discount", True))
+        Me.DiscountTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.PurchaseOrderItemBindingSource, "Discount", True) With {.FormattingEnabled = True, .FormatString = "0.00"})
         Me.DiscountTextBox.Location = New System.Drawing.Point(549, 115)
         Me.DiscountTextBox.Name = "DiscountTextBox"
         Me.DiscountTextBox.Size = New System.Drawing.Size(80, 20)
@@ -570,7 +570,7 @@ Partial Class APPurchaseOrderForm
         '
         'FreightTextBox
         '
-        Me.FreightTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.PurchaseOrderItemBindingSource, "Freight", True))
+        Me.FreightTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.PurchaseOrderItemBindingSource, "Freight", True) With {.FormattingEnabled = True, .FormatString = "0.00"})
         Me.FreightTextBox.Location = New System.Drawing.Point(549, 141)
         Me.FreightTextBox.Name = "FreightTextBox"
         Me.FreightTextBox.Size = New System.Drawing.Size(80, 20)
@@ -588,7 +588,7 @@ Partial Class APPurchaseOrderForm
         '
         'MiscChargesTextBox
         '
-        Me.MiscChargesTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.PurchaseOrderItemBindingSource, "OtherCharges", True))
+        Me.MiscChargesTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.PurchaseOrderItemBindingSource, "OtherCharges", True) With {.FormattingEnabled = True, .FormatString = "0.00"})
         Me.MiscChargesTextBox.Location = New System.Drawing.Point(387, 141)
         Me.MiscChargesTextBox.Name = "MiscChargesTextBox"
         Me.MiscChargesTextBox.Size = New System.Drawing.Size(80, 20)

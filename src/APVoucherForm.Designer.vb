@@ -408,7 +408,7 @@ Partial Class APVoucherForm
         '
         'DiscountTextBox
         '
-        Me.DiscountTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.VoucherItemBindingSource, "Discount", True))
+        Me.DiscountTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.VoucherItemBindingSource, "Discount", True) With {.FormattingEnabled = True, .FormatString = "0.00"})
         Me.DiscountTextBox.Location = New System.Drawing.Point(549, 90)
         Me.DiscountTextBox.Name = "DiscountTextBox"
         Me.DiscountTextBox.Size = New System.Drawing.Size(80, 20)
@@ -444,7 +444,7 @@ Partial Class APVoucherForm
         '
         'FreightTextBox
         '
-        Me.FreightTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.VoucherItemBindingSource, "Freight", True))
+        Me.FreightTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.VoucherItemBindingSource, "Freight", True) With {.FormattingEnabled = True, .FormatString = "0.00"})
         Me.FreightTextBox.Location = New System.Drawing.Point(549, 116)
         Me.FreightTextBox.Name = "FreightTextBox"
         Me.FreightTextBox.Size = New System.Drawing.Size(80, 20)
@@ -462,7 +462,7 @@ Partial Class APVoucherForm
         '
         'MiscChargesTextBox
         '
-        Me.MiscChargesTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.VoucherItemBindingSource, "OtherCharges", True))
+        Me.MiscChargesTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.VoucherItemBindingSource, "OtherCharges", True) With {.FormattingEnabled = True, .FormatString = "0.00"})
         Me.MiscChargesTextBox.Location = New System.Drawing.Point(387, 116)
         Me.MiscChargesTextBox.Name = "MiscChargesTextBox"
         Me.MiscChargesTextBox.Size = New System.Drawing.Size(80, 20)

@@ -474,7 +474,7 @@ Partial Class ARCreditForm
         '
         'DiscountTextBox
         '
-        Me.DiscountTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.CreditItemBindingSource, "Discount", True))
+        Me.DiscountTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.CreditItemBindingSource, "Discount", True) With {.FormattingEnabled = True, .FormatString = "0.00"})
         Me.DiscountTextBox.Location = New System.Drawing.Point(549, 90)
         Me.DiscountTextBox.Name = "DiscountTextBox"
         Me.DiscountTextBox.Size = New System.Drawing.Size(80, 20)
@@ -529,7 +529,7 @@ Partial Class ARCreditForm
         '
         'FreightTextBox
         '
-        Me.FreightTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.CreditItemBindingSource, "Freight", True))
+        Me.FreightTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.CreditItemBindingSource, "Freight", True) With {.FormattingEnabled = True, .FormatString = "0.00"})
         Me.FreightTextBox.Location = New System.Drawing.Point(549, 116)
         Me.FreightTextBox.Name = "FreightTextBox"
         Me.FreightTextBox.Size = New System.Drawing.Size(80, 20)
@@ -547,7 +547,7 @@ Partial Class ARCreditForm
         '
         'HandlingTextBox
         '
-        Me.HandlingTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.CreditItemBindingSource, "Handling", True))
+        Me.HandlingTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.CreditItemBindingSource, "Handling", True) With {.FormattingEnabled = True, .FormatString = "0.00"})
         Me.HandlingTextBox.Location = New System.Drawing.Point(387, 116)
         Me.HandlingTextBox.Name = "HandlingTextBox"
         Me.HandlingTextBox.Size = New System.Drawing.Size(80, 20)

@@ -634,7 +634,7 @@ Partial Class ARInvoiceForm
         '
         'DiscountTextBox
         '
-        Me.DiscountTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InvoiceItemBindingSource, "Discount", True))
+        Me.DiscountTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InvoiceItemBindingSource, "Discount", True) With {.FormattingEnabled = True, .FormatString = "0.00"})
         Me.DiscountTextBox.Location = New System.Drawing.Point(549, 167)
         Me.DiscountTextBox.Name = "DiscountTextBox"
         Me.DiscountTextBox.Size = New System.Drawing.Size(80, 20)
@@ -689,7 +689,7 @@ Partial Class ARInvoiceForm
         '
         'FreightTextBox
         '
-        Me.FreightTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InvoiceItemBindingSource, "Freight", True))
+        Me.FreightTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InvoiceItemBindingSource, "Freight", True) With {.FormattingEnabled = True, .FormatString = "0.00"})
         Me.FreightTextBox.Location = New System.Drawing.Point(549, 193)
         Me.FreightTextBox.Name = "FreightTextBox"
         Me.FreightTextBox.Size = New System.Drawing.Size(80, 20)
@@ -707,7 +707,7 @@ Partial Class ARInvoiceForm
         '
         'HandlingTextBox
         '
-        Me.HandlingTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InvoiceItemBindingSource, "Handling", True))
+        Me.HandlingTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InvoiceItemBindingSource, "Handling", True) With {.FormattingEnabled = True, .FormatString = "0.00"})
         Me.HandlingTextBox.Location = New System.Drawing.Point(387, 193)
         Me.HandlingTextBox.Name = "HandlingTextBox"
         Me.HandlingTextBox.Size = New System.Drawing.Size(80, 20)

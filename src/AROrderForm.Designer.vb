@@ -673,7 +673,7 @@ Partial Class AROrderForm
         '
         'DiscountTextBox
         '
-        Me.DiscountTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.OrderItemBindingSource, "Discount", True))
+        Me.DiscountTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.OrderItemBindingSource, "Discount", True) With {.FormattingEnabled = True, .FormatString = "0.00"})
         Me.DiscountTextBox.Location = New System.Drawing.Point(549, 219)
         Me.DiscountTextBox.Name = "DiscountTextBox"
         Me.DiscountTextBox.Size = New System.Drawing.Size(80, 20)
@@ -728,7 +728,7 @@ Partial Class AROrderForm
         '
         'FreightTextBox
         '
-        Me.FreightTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.OrderItemBindingSource, "Freight", True))
+        Me.FreightTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.OrderItemBindingSource, "Freight", True) With {.FormattingEnabled = True, .FormatString = "0.00"})
         Me.FreightTextBox.Location = New System.Drawing.Point(549, 245)
         Me.FreightTextBox.Name = "FreightTextBox"
         Me.FreightTextBox.Size = New System.Drawing.Size(80, 20)
@@ -746,7 +746,7 @@ Partial Class AROrderForm
         '
         'HandlingTextBox
         '
-        Me.HandlingTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.OrderItemBindingSource, "Handling", True))
+        Me.HandlingTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.OrderItemBindingSource, "Handling", True) With {.FormattingEnabled = True, .FormatString = "0.00"})
         Me.HandlingTextBox.Location = New System.Drawing.Point(387, 245)
         Me.HandlingTextBox.Name = "HandlingTextBox"
         Me.HandlingTextBox.Size = New System.Drawing.Size(80, 20)

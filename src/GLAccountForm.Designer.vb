@@ -173,7 +173,7 @@ Partial Class GLAccountForm
         '
         'OpeningBalanceTextBox
         '
-        Me.OpeningBalanceTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.AccountBindingSource, "OpeningBalance", True))
+        Me.OpeningBalanceTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.AccountBindingSource, "OpeningBalance", True) With {.FormattingEnabled = True, .FormatString = "0.00"})
         Me.OpeningBalanceTextBox.Location = New System.Drawing.Point(433, 35)
         Me.OpeningBalanceTextBox.Name = "OpeningBalanceTextBox"
         Me.OpeningBalanceTextBox.Size = New System.Drawing.Size(200, 20)

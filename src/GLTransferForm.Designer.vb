@@ -159,7 +159,7 @@ Partial Class GLTransferForm
         '
         'AmountTextBox
         '
-        Me.AmountTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.TransferItemBindingSource, "Amount", True))
+        Me.AmountTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.TransferItemBindingSource, "Amount", True) With {.FormattingEnabled = True, .FormatString = "0.00"})
         Me.AmountTextBox.Location = New System.Drawing.Point(427, 90)
         Me.AmountTextBox.Name = "AmountTextBox"
         Me.AmountTextBox.Size = New System.Drawing.Size(200, 20)

@@ -486,7 +486,7 @@ Partial Class SetupCustomerForm
         '
         'CreditLimitTextBox
         '
-        Me.CreditLimitTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.CustomerItemBindingSource, "CreditLimit", True))
+        Me.CreditLimitTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.CustomerItemBindingSource, "CreditLimit", True) With {.FormattingEnabled = True, .FormatString = "0.00"})
         Me.CreditLimitTextBox.Location = New System.Drawing.Point(80, 375)
         Me.CreditLimitTextBox.Name = "CreditLimitTextBox"
         Me.CreditLimitTextBox.Size = New System.Drawing.Size(200, 20)
@@ -503,7 +503,7 @@ Partial Class SetupCustomerForm
         '
         'OpeningBalanceTextBox
         '
-        Me.OpeningBalanceTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.CustomerItemBindingSource, "OpeningBalance", True))
+        Me.OpeningBalanceTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.CustomerItemBindingSource, "OpeningBalance", True) With {.FormattingEnabled = True, .FormatString = "0.00"})
         Me.OpeningBalanceTextBox.Location = New System.Drawing.Point(434, 349)
         Me.OpeningBalanceTextBox.Name = "OpeningBalanceTextBox"
         Me.OpeningBalanceTextBox.Size = New System.Drawing.Size(200, 20)

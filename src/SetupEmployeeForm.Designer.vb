@@ -350,7 +350,7 @@ Partial Class SetupEmployeeForm
         '
         'CommissionRateTextBox
         '
-        Me.CommissionRateTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.EmployeeItemBindingSource, "CommissionRate", True))
+        Me.CommissionRateTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.EmployeeItemBindingSource, "CommissionRate", True) With {.FormattingEnabled = True, .FormatString = "0.00"})
         Me.CommissionRateTextBox.Location = New System.Drawing.Point(99, 247)
         Me.CommissionRateTextBox.Name = "CommissionRateTextBox"
         Me.CommissionRateTextBox.Size = New System.Drawing.Size(200, 20)

@@ -133,7 +133,7 @@ Partial Class SetupItemForm
         '
         'WeightTextBox
         '
-        Me.WeightTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.ItemItemBindingSource, "Weight", True))
+        Me.WeightTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.ItemItemBindingSource, "Weight", True) With {.FormattingEnabled = True, .FormatString = "0.00"})
         Me.WeightTextBox.Location = New System.Drawing.Point(440, 60)
         Me.WeightTextBox.Name = "WeightTextBox"
         Me.WeightTextBox.Size = New System.Drawing.Size(200, 20)
@@ -226,7 +226,7 @@ Partial Class SetupItemForm
         '
         'CostTextBox
         '
-        Me.CostTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.ItemItemBindingSource, "Cost", True))
+        Me.CostTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.ItemItemBindingSource, "Cost", True) With {.FormattingEnabled = True, .FormatString = "0.00"})
         Me.CostTextBox.Location = New System.Drawing.Point(123, 138)
         Me.CostTextBox.Name = "CostTextBox"
         Me.CostTextBox.Size = New System.Drawing.Size(200, 20)
@@ -369,7 +369,7 @@ Partial Class SetupItemForm
         '
         'SalesPriceTextBox
         '
-        Me.SalesPriceTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.ItemItemBindingSource, "SalesPrice", True))
+        Me.SalesPriceTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.ItemItemBindingSource, "SalesPrice", True) With {.FormattingEnabled = True, .FormatString = "0.00"})
         Me.SalesPriceTextBox.Location = New System.Drawing.Point(123, 242)
         Me.SalesPriceTextBox.Name = "SalesPriceTextBox"
         Me.SalesPriceTextBox.Size = New System.Drawing.Size(200, 20)

@@ -189,7 +189,7 @@ Partial Class SetupNonStockForm
         '
         'SalesPriceTextBox
         '
-        Me.SalesPriceTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.NonStockItemBindingSource, "SalesPrice", True))
+        Me.SalesPriceTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.NonStockItemBindingSource, "SalesPrice", True) With {.FormattingEnabled = True, .FormatString = "0.00"})
         Me.SalesPriceTextBox.Location = New System.Drawing.Point(427, 37)
         Me.SalesPriceTextBox.Name = "SalesPriceTextBox"
         Me.SalesPriceTextBox.Size = New System.Drawing.Size(200, 20)

@@ -189,7 +189,7 @@ Partial Class SetupServiceForm
         '
         'RateTextBox
         '
-        Me.RateTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.ServiceItemBindingSource, "Rate", True))
+        Me.RateTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.ServiceItemBindingSource, "Rate", True) With {.FormattingEnabled = True, .FormatString = "0.00"})
         Me.RateTextBox.Location = New System.Drawing.Point(427, 37)
         Me.RateTextBox.Name = "RateTextBox"
         Me.RateTextBox.Size = New System.Drawing.Size(200, 20)

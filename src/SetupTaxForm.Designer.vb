@@ -75,7 +75,7 @@ Partial Class SetupTaxForm
         '
         'PercentTextBox
         '
-        Me.PercentTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.TaxItemBindingSource, "Percent", True))
+        Me.PercentTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.TaxItemBindingSource, "Percent", True) With {.FormattingEnabled = True, .FormatString = "0.00"})
         Me.PercentTextBox.Location = New System.Drawing.Point(69, 38)
         Me.PercentTextBox.Name = "PercentTextBox"
         Me.PercentTextBox.Size = New System.Drawing.Size(200, 20)

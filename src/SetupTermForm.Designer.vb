@@ -58,7 +58,7 @@ Partial Class SetupTermForm
         '
         'Discount2TextBox
         '
-        Me.Discount2TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.TermItemBindingSource, "SDiscount", True))
+        Me.Discount2TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.TermItemBindingSource, "SDiscount", True) With {.FormattingEnabled = True, .FormatString = "0.00"})
         Me.Discount2TextBox.Location = New System.Drawing.Point(482, 92)
         Me.Discount2TextBox.Name = "Discount2TextBox"
         Me.Discount2TextBox.Size = New System.Drawing.Size(100, 20)
@@ -181,7 +181,7 @@ Partial Class SetupTermForm
         '
         'DiscountTextBox
         '
-        Me.DiscountTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.TermItemBindingSource, "DdDiscount", True))
+        Me.DiscountTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.TermItemBindingSource, "DdDiscount", True) With {.FormattingEnabled = True, .FormatString = "0.00"})
         Me.DiscountTextBox.Location = New System.Drawing.Point(199, 118)
         Me.DiscountTextBox.Name = "DiscountTextBox"
         Me.DiscountTextBox.Size = New System.Drawing.Size(100, 20)

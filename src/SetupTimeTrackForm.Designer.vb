@@ -158,7 +158,7 @@ Partial Class SetupTimeTrackForm
         '
         'DurationTextBox
         '
-        Me.DurationTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.TimeTrackItemBindingSource, "Duration", True))
+        Me.DurationTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.TimeTrackItemBindingSource, "Duration", True) With {.FormattingEnabled = True, .FormatString = "0.00"})
         Me.DurationTextBox.Location = New System.Drawing.Point(427, 66)
         Me.DurationTextBox.Name = "DurationTextBox"
         Me.DurationTextBox.Size = New System.Drawing.Size(200, 20)

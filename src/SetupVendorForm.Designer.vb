@@ -423,7 +423,7 @@ Partial Class SetupVendorForm
         '
         'CreditLimitTextBox
         '
-        Me.CreditLimitTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.VendorItemBindingSource, "CreditLimit", True))
+        Me.CreditLimitTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.VendorItemBindingSource, "CreditLimit", True) With {.FormattingEnabled = True, .FormatString = "0.00"})
         Me.CreditLimitTextBox.Location = New System.Drawing.Point(99, 350)
         Me.CreditLimitTextBox.Name = "CreditLimitTextBox"
         Me.CreditLimitTextBox.Size = New System.Drawing.Size(200, 20)
@@ -440,7 +440,7 @@ Partial Class SetupVendorForm
         '
         'OpeningBalanceTextBox
         '
-        Me.OpeningBalanceTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.VendorItemBindingSource, "OpeningBalance", True))
+        Me.OpeningBalanceTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.VendorItemBindingSource, "OpeningBalance", True) With {.FormattingEnabled = True, .FormatString = "0.00"})
         Me.OpeningBalanceTextBox.Location = New System.Drawing.Point(440, 323)
         Me.OpeningBalanceTextBox.Name = "OpeningBalanceTextBox"
         Me.OpeningBalanceTextBox.Size = New System.Drawing.Size(200, 20)

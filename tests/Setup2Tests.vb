@@ -96,6 +96,28 @@ Public Class Setup2Tests
         main.Close()
     End Sub
 
+    ''' <summary>An amount saved with two decimals is shown again with both, so the record saves again when another field is changed.</summary>
+    <Theory>
+    <InlineData("Items", "Widget", "CostTextBox", "12.50", "SalesDescriptionTextBox", "GetItem", "SalesDescription")>
+    <InlineData("Terms", "Net 30", "DiscountTextBox", "1.50", "DayTillNetDueTextBox", "GetTerm", "SDayTillNetDue")>
+    <InlineData("Taxes", "Seed tax", "PercentTextBox", "7.50", "DescriptionTextBox", "GetTax", "Description")>
+    <InlineData("TimeTracking", "Seed track", "DurationTextBox", "2.50", "MemoTextBox", "GetTimeTrack", "Memo")>
+    Public Sub TwoDecimalAmountIsShownAgainAndSavesAgain(ByVal tag As String, ByVal name As String, ByVal amountBox As String, ByVal amount As String, ByVal otherBox As String, ByVal getter As String, ByVal otherField As String)
+        Dim service As Service = Seeded()
+        Dim main As MainForm = LoggedInMain()
+        Dim list As Form = OpenNode(main, tag)
+        Dim editor As Form = DoubleClick(main, list, name)
+        Enter(editor, amountBox, amount)
+        ClickTool(main, "SaveToolStripButton")
+        editor.Close()
+        editor = DoubleClick(main, list, name)
+        Assert.Equal(amount, Control(editor, amountBox).Text)
+        Enter(editor, otherBox, "7")
+        ClickTool(main, "SaveToolStripButton")
+        Assert.Equal("7", CStr(CallByName(Stored(service, getter, name), otherField, CallType.Get)))
+        main.Close()
+    End Sub
+
     ''' <summary>A missing name, then a name already stored, keep Save from sending the item.</summary>
     <Theory>
     <InlineData("Terms", "TermTextBox", "net 30", "Term")>
