@@ -84,7 +84,7 @@ Public Class AROrderForm
             ord.CCExpDate = DateTime.Now
             ord.OrderDate = DateTime.Now
             ord.ShipDate = DateTime.Now
-            ord.Invoiced = False
+            ord.Invoiced = True
             ' Use an empty array, not Nothing: Add, Remove and Calculate all walk OrderDetailList.
             ord.OrderDetailList = New List(Of MelvatoOnlineWebService.OrderDetailItem)().ToArray
             ' Bind only after every lookup list is loaded, so the SelectedValue bindings find

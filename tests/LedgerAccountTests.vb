@@ -20,6 +20,18 @@ Public Class LedgerAccountTests
     End Sub
 
     <Fact>
+    Public Sub ASeededAccountOpensInItsEditorWithItsOpeningBalanceDate()
+        FreshService()
+        Dim main As MainForm = LoggedInMain()
+        Dim grid As DataGridView = Control(OpenNode(main, "Accounts"), "AccountsDataGridView")
+        DoubleClick(grid, grid.Rows.Cast(Of DataGridViewRow)().First(Function(r) CStr(r.Cells(1).Value) = "Checking").Index)
+        Dim editor As GLAccountForm = main.ActiveMdiChild
+        Assert.Equal("Checking", Control(editor, "NameTextBox").Text)
+        Assert.Equal(#1/1/2024#, CType(Control(editor, "DateDateTimePicker"), DateTimePicker).Value)
+        main.Close()
+    End Sub
+
+    <Fact>
     Public Sub AnAccountThatAnotherNamesIsNotRemoved()
         Dim service As Service = FreshService()
         service.NewAccount(New AccountItem With {.AccountName = "Savings", .AccountType = "Bank", .AccountNumber = "1020", .Subaccount = True, .SubaccountOf = "Checking"})

@@ -201,27 +201,27 @@ Public Class LedgerTests
         main.Close()
     End Sub
 
+    ''' <summary>A posted document is kept when removed from its list, as its lines are in the books; an unposted one goes.</summary>
     <Theory>
     <InlineData("GLEntries", "JournalEntriesDataGridView", "journal entry")>
     <InlineData("Transfer", "TransfersDataGridView", "transfer")>
     <InlineData("Adjustments", "AdjustmentsDataGridView", "adjustment")>
+    <InlineData("Invoices", "InvoicesDataGridView", "invoice")>
+    <InlineData("Credits", "CreditsDataGridView", "credit")>
+    <InlineData("Vouchers", "VouchersDataGridView", "voucher")>
     Public Sub PostedDocumentStaysWhenRemovedFromItsList(ByVal tag As String, ByVal gridName As String, ByVal kind As String)
         Dim service As Service = FreshService()
         For Each name As String In {"D1", "D2"}
+            Dim posted As Boolean = name = "D1"
             Select Case kind
-                Case "journal entry"
-                    service.NewJournalEntry(New JournalEntryItem With {.EntryNo = name})
-                Case "transfer"
-                    service.NewTransfer(New TransferItem With {.Reference = name, .FromAccount = "Checking", .ToAccount = "Checking"})
-                Case Else
-                    service.NewAdjustment(New AdjustmentItem With {.Reference = name, .AdjustmentAccount = "Office Expense"})
+                Case "journal entry" : service.NewJournalEntry(New JournalEntryItem With {.EntryNo = name, .Posted = posted})
+                Case "transfer" : service.NewTransfer(New TransferItem With {.Reference = name, .FromAccount = "Checking", .ToAccount = "Checking", .Posted = posted})
+                Case "adjustment" : service.NewAdjustment(New AdjustmentItem With {.Reference = name, .AdjustmentAccount = "Office Expense", .Posted = posted})
+                Case "invoice" : service.NewInvoice(New InvoiceItem With {.InvoiceNo = name, .Posted = posted})
+                Case "credit" : service.NewCredit(New CreditItem With {.CreditNo = name, .Posted = posted})
+                Case Else : service.NewVoucher(New VoucherItem With {.Reference = name, .Posted = posted})
             End Select
         Next
-        Select Case kind
-            Case "journal entry" : service.PostJournalEntry("D1")
-            Case "transfer" : service.PostTransfer("D1", 0, "Checking", "Checking")
-            Case Else : service.PostAdjustment("D1", 0, "Office Expense")
-        End Select
         Dim main As MainForm = LoggedInMain()
         Dim grid As DataGridView = Control(OpenNode(main, tag), gridName)
         grid.Rows(0).Selected = True
@@ -232,40 +232,78 @@ Public Class LedgerTests
         main.Close()
     End Sub
 
-    ''' <summary>Documents the other screens keep name accounts too; the open register shows them on Refresh.</summary>
-    <Theory>
-    <InlineData("Check", "Checking", "1 Check -50 Office Expense")>
-    <InlineData("Check", "Office Expense", "1 Check 50 Checking")>
-    <InlineData("Void Check", "Checking", "1 Void Check 0 Office Expense")>
-    <InlineData("Bill Pmt", "Checking", "1 Bill Pmt -30 Accounts Payable")>
-    <InlineData("Cust Pmt", "Checking", "P1 Cust Pmt 200 ")>
-    <InlineData("Voucher", "Office Expense", "V1 Voucher 80 ")>
-    <InlineData("Invoice", "Sales", "I1 Invoice 25 ")>
-    <InlineData("Cust Credit", "Sales", "C1 Cust Credit -25 ")>
-    Public Sub RegisterListsEveryDocumentThatNamesTheAccount(ByVal kind As String, ByVal account As String, ByVal expected As String)
-        Dim service As Service = FreshService()
+    ''' <summary>
+    ''' Every document posted from its screen books both its sides, by each account's normal side,
+    ''' and the balances, the register, bank reconciliation and the ledger reports read the same lines:
+    ''' invoices of 148.50 (37.50 Sales, 100.00 Hardware Sales, 11.00 tax) and 12.50, a credit of
+    ''' 12.50, a payment of 100.00 into Checking, a voucher of 80.00 + 20.00, its bill payment from
+    ''' Checking, a check of 30.00 on Checking and one of 45.00 on the Visa card.
+    ''' </summary>
+    <Fact>
+    Public Sub PostedDocumentsBookBothSidesAndTheRegisterReconciliationAndReportsAgree()
+        Dim service As Service = BookedCompany()
         Dim main As MainForm = LoggedInMain()
-        Dim register As DataGridView = OpenRegister(main, account)
-        Assert.Equal(0, register.Rows.Count)
-        service.NewService(New ServiceItem With {.ItemName = "Repair", .Account = "Sales"})
-        Select Case kind
-            Case "Check", "Void Check"
-                service.NewCheck(New CheckItem With {.CheckNo = "101", .Account = "Checking", .DebitAccount = "Office Expense", .Amount = 50, .Voided = kind = "Void Check"})
-            Case "Bill Pmt"
-                service.NewCheck(New CheckItem With {.CheckNo = "102", .Account = "Checking", .DebitAccount = "Accounts Payable", .Amount = 30,
-                    .CheckDetailList = {New CheckDetailItem With {.BillID = "V1", .Amount = 30}}})
-            Case "Cust Pmt"
-                service.NewInvoice(New InvoiceItem With {.InvoiceNo = "I9", .Total = 200, .Posted = True})
-                service.NewPayment(New PaymentItem With {.Reference = "P1", .Account = "Checking", .PaymentDetailList = {New PaymentDetailItem With {.FID = "I9", .TextboxAmount = 200, .Checked = True}}})
-            Case "Voucher"
-                service.NewVoucher(New VoucherItem With {.Reference = "V1", .VoucherDetailList = {New VoucherDetailItem With {.Account = "Office Expense", .Amount = 80}}})
-            Case "Invoice"
-                service.NewInvoice(New InvoiceItem With {.InvoiceNo = "I1", .InvoiceDetailList = {New InvoiceDetailItem With {.Item = "Repair", .Amount = 25}}})
-            Case "Cust Credit"
-                service.NewCredit(New CreditItem With {.CreditNo = "C1", .creditDetailList = {New CreditDetailItem With {.Item = "Repair", .Amount = 25}}})
-        End Select
+        Dim register As DataGridView = OpenRegister(main, "Checking")
+        Dim invoices As Form = OpenNode(main, "Invoices")
+        SaveDocument(main, {"Widget", "3", "Bolt", "2"}, "Metro")
+        ClickTool(main, "PostToolStripButton")
+        invoices.Activate()
+        SaveDocument(main, {"Widget", "1"})
+        ClickTool(main, "PostToolStripButton")
+        OpenNode(main, "Credits")
+        SaveDocument(main, {"Widget", "1"})
+        ClickTool(main, "PostToolStripButton")
+        OpenNode(main, "Payments")
+        ClickTool(main, "NewToolStripButton")
+        Dim lines As DataGridView = Control(main.ActiveMdiChild, "PaymentDetailsDataGridView")
+        lines.Rows(0).Cells(lines.Columns.Cast(Of DataGridViewColumn)().First(Function(c) c.DataPropertyName = "TextboxAmount").Index).Value = 100.0
+        lines.Rows(0).Cells(lines.Columns.Cast(Of DataGridViewColumn)().First(Function(c) c.DataPropertyName = "Checked").Index).Value = True
+        ClickTool(main, "SaveToolStripButton")
+        OpenNode(main, "Vouchers")
+        ClickTool(main, "NewToolStripButton")
+        Dim voucher As Form = main.ActiveMdiChild
+        For Each line As String() In {({"Office Expense", "80.00"}), ({"Rent", "20.00"})}
+            CType(Control(voucher, "AccountComboBox"), ComboBox).SelectedValue = line(0)
+            Enter(voucher, "AmountTextBox", line(1))
+            Press(Control(voucher, "AddButton"))
+        Next
+        ClickTool(main, "SaveToolStripButton")
+        ClickTool(main, "PostToolStripButton")
+        OpenNode(main, "BillPayments")
+        ClickTool(main, "NewToolStripButton")
+        CType(Control(main.ActiveMdiChild, "BillDetailsGridView"), DataGridView).Rows(0).Cells(0).Value = True
+        ClickTool(main, "SaveToolStripButton")
+        Dim checks As Form = OpenNode(main, "Checks")
+        For Each check As String() In {({"1000", "30.00"}), ({"2100", "45.00"})}
+            checks.Activate()
+            ClickTool(main, "NewToolStripButton")
+            Enter(main.ActiveMdiChild, "AccountComboBox", check(0))
+            Enter(main.ActiveMdiChild, "DebitAccountComboBox", "6000")
+            Enter(main.ActiveMdiChild, "AmountTextBox", check(1))
+            ClickTool(main, "SaveToolStripButton")
+        Next
+
+        register.FindForm().Activate()
         ClickTool(main, "RefreshToolStripButton")
-        Assert.Equal(expected, String.Join(" ", RowText(register.Rows(0), 0, 1, 6, 5)))
+        Assert.Equal({"Cust Pmt 100 Accounts Receivable", "Bill Pmt -100 Accounts Payable", "Check -30 Office Expense"},
+                     register.Rows.Cast(Of DataGridViewRow)().Select(Function(r) String.Join(" ", RowText(r, 1, 6, 5))))
+        Dim reconcile As Form = OpenNode(main, "ReconcileStatements")
+        Assert.Equal({"Cust Pmt 100"}, CType(Control(reconcile, "CreditsDataGridView"), DataGridView).Rows.Cast(Of DataGridViewRow)().Select(Function(r) String.Join(" ", RowText(r, 2, 3))))
+        Dim debits As DataGridView = Control(reconcile, "DebitsDataGridView")
+        CType(debits.Parent.Parent, TabControl).SelectedTab = debits.Parent
+        Pump(Function() True)
+        Assert.Equal({"Bill Pmt 100", "Check 30"}, debits.Rows.Cast(Of DataGridViewRow)().Select(Function(r) String.Join(" ", RowText(r, 2, 3))))
+        Dim amounts As String() = {"<td>Sales</td><td>37.50</td>", "<td>Hardware Sales</td><td>100.00</td>", "<td>Office Expense</td><td>155.00</td>", "<td>Rent</td><td>20.00</td>"}
+        Assert.All(amounts.Concat({"<tr><td>-37.50</td></tr>"}), Sub(text) Assert.Contains(text, ReportHtml(main, service, "IncomeStatement", "RepIncomeStatement")))
+        Dim balances As String() = {"<td>Checking</td><td>Bank</td><td></td><td>-30.00</td>", "<td>Accounts Receivable</td><td>Accounts Receivable</td><td></td><td>48.50</td>",
+            "<td>Accounts Payable</td><td>Accounts Payable</td><td></td><td>0.00</td>", "<td>Visa Card</td><td>Credit Card</td><td></td><td>45.00</td>",
+            "<td>Sales Tax Payable</td><td>Other Current Liability</td><td></td><td>11.00</td>", "<td>Sales</td><td>Income</td><td></td><td>37.50</td>"}
+        Assert.All(balances, Sub(text) Assert.Contains(text, ReportHtml(main, service, "ChartOfAccounts", "RepChartOfAccounts")))
+        Dim ledger As String = ReportHtml(main, service, "GLByAccount", "RepGeneralLedger")
+        Assert.All({"Checking</th><th></th><th></th><th></th><th></th><th>100.00</th><th>130.00</th>", "Accounts Receivable</th><th></th><th></th><th></th><th></th><th>161.00</th><th>112.50</th>",
+                    "Visa Card</th><th></th><th></th><th></th><th></th><th>0.00</th><th>45.00</th>", "Office Expense</th><th></th><th></th><th></th><th></th><th>155.00</th><th>0.00</th>",
+                    "<th>Total</th><th></th><th></th><th></th><th></th><th>548.50</th><th>548.50</th>"}, Sub(text) Assert.Contains(text, ledger))
+        Assert.Contains("<th>548.50</th><th>548.50</th>", ReportHtml(main, service, "GLByDate", "RepGeneralLedgerDate"))
         main.Close()
     End Sub
 
@@ -278,6 +316,52 @@ Public Class LedgerTests
         CType(grid.CurrentCell, IDataGridViewEditingCell).EditingCellFormattedValue = True
         grid.NotifyCurrentCellDirty(True)
     End Sub
+
+    ''' <summary>A company whose sales and payables screens open, with items of two income accounts, a taxed group and a card account.</summary>
+    Private Function BookedCompany() As Service
+        Dim service As Service = FreshService()
+        service.NewAccount(New AccountItem With {.AccountName = "Hardware Sales", .AccountType = "Income", .AccountNumber = "4100"})
+        service.NewAccount(New AccountItem With {.AccountName = "Rent", .AccountType = "Expense", .AccountNumber = "6100"})
+        service.NewAccount(New AccountItem With {.AccountName = "Visa Card", .AccountType = "Credit Card", .AccountNumber = "2100"})
+        service.NewAccount(New AccountItem With {.AccountName = "Sales Tax Payable", .AccountType = "Other Current Liability", .AccountNumber = "2200"})
+        service.NewCustomer(New CustomerItem With {.Customer = "Acme", .Address1 = "1 Main St"})
+        service.NewVendor(New VendorItem With {.Vendor = "Supplies Inc", .Address1 = "2 Main St"})
+        service.NewTerm(New TermItem With {.Term = "Net 30", .SDayTillNetDue = 30})
+        service.NewClass(New ClassItem With {.Name = "Retail"})
+        service.NewShippingMethod(New ShippingMethodItem With {.ShippingMethod = "Post"})
+        service.NewCustomerMessage(New CustomerMessageItem With {.Message = "Thanks"})
+        service.NewPaymentMethod(New PaymentMethodItem With {.PaymentMethod = "Visa"})
+        service.NewProject(New ProjectItem With {.Project = "Main"})
+        service.NewItem(New ItemItem With {.ItemName = "Widget", .SalesPrice = 12.5, .IncomeAccount = "Sales"})
+        service.NewItem(New ItemItem With {.ItemName = "Bolt", .SalesPrice = 50, .IncomeAccount = "Hardware Sales"})
+        service.NewTax(New TaxItem With {.TaxID = "State", .Percent = 8, .Account = "Sales Tax Payable"})
+        service.NewTaxGroup(New TaxGroupItem With {.TaxGroupId = "Metro", .TotalPercent = 8, .GroupDetails = {service.GetTax("State")}})
+        Return service
+    End Function
+
+    ''' <summary>From an invoice or credit list: New, a line of each item and quantity given in pairs, the tax group, Save.</summary>
+    Private Sub SaveDocument(ByVal main As MainForm, ByVal lines As String(), Optional ByVal taxGroup As String = Nothing)
+        ClickTool(main, "NewToolStripButton")
+        Dim editor As Form = main.ActiveMdiChild
+        For i As Integer = 0 To lines.Length - 1 Step 2
+            CType(Control(editor, "ItemComboBox"), ComboBox).SelectedValue = lines(i)
+            Enter(editor, "QuantityTextBox", lines(i + 1))
+            Press(Control(editor, "AddButton"))
+        Next
+        If taxGroup IsNot Nothing Then Pick(editor, "SalesTaxComboBox", taxGroup)
+        ClickTool(main, "SaveToolStripButton")
+    End Sub
+
+    ''' <summary>
+    ''' Opens the report of the tree node and returns the HTML of the operation its window calls (Mono's
+    ''' WebBrowser keeps no text it is given).
+    ''' </summary>
+    Private Function ReportHtml(ByVal main As MainForm, ByVal service As Service, ByVal tag As String, ByVal operation As String) As String
+        Dim report As ReportsForm = OpenNode(main, tag)
+        Assert.Equal(tag, report.report)
+        report.Close()
+        Return CallByName(service, operation, CallType.Method, WebServiceRoot)
+    End Function
 
     Private Sub PostedTransfer(ByVal service As Service, ByVal reference As String, ByVal from As String, ByVal [to] As String, ByVal amount As Double)
         service.NewTransfer(New TransferItem With {.Reference = reference, .FromAccount = from, .ToAccount = [to], .Amount = amount, .TransferDate = Date.Today})

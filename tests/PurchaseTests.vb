@@ -88,6 +88,7 @@ Public Class PurchaseTests
         Dim po As PurchaseOrderItem = service.GetPurchaseOrder("PO1")
         Assert.True(po.Received)
         Assert.Equal(3, po.PurchaseOrderDetailList.Single().ReceivedQty)
+        Assert.Equal(3, service.GetItem("Widget").QuantityOnHand)
         Assert.EndsWith(" - Received", receive.Text)
         main.Close()
     End Sub
@@ -199,7 +200,7 @@ Public Class PurchaseTests
         Dim service As Service = Seeded()
         service.NewEmployee(New EmployeeItem With {.Name = "Ann", .Commission = True, .CommissionRate = 10})
         service.NewCustomer(New CustomerItem With {.Customer = "Bob", .Rep = "Ann"})
-        service.NewInvoice(New InvoiceItem With {.InvoiceNo = "I1", .Customer = "Bob", .InvoiceDate = Date.Today, .Total = 200, .Posted = True})
+        service.NewInvoice(New InvoiceItem With {.InvoiceNo = "I1", .Customer = "Bob", .InvoiceDate = Date.Today, .Subtotal = 180, .Total = 200, .Posted = True})
         Dim main As MainForm = LoggedInMain()
         Dim pay As APPayEmployeesForm = OpenNode(main, "PayEmployees")
         Dim grid As DataGridView = Control(pay, "PayEmployeesGridView")
@@ -207,7 +208,7 @@ Public Class PurchaseTests
         ClickTool(main, "SaveToolStripButton")
         Dim check As CheckItem = service.GetChecksList().Single()
         Assert.Equal({"Ann", "Checking"}, {check.Payee, check.Account})
-        Assert.Equal({20.0, -20.0}, {check.Amount, service.GetAccount("Checking").Balance})
+        Assert.Equal({18.0, -18.0}, {check.Amount, service.GetAccount("Checking").Balance})
         Assert.Equal(0, grid.Rows.Count)
         main.Close()
     End Sub
@@ -233,11 +234,11 @@ Public Class PurchaseTests
     End Sub
 
     <Fact>
-    Public Sub OnlyPostedVouchersAreOpenAndPostingTwiceCountsOnce()
+    Public Sub OnlyPostedVouchersAreOpenAndASecondPostIsRefused()
         Dim service As Service = Seeded()
         service.NewVoucher(New VoucherItem With {.Reference = "B2", .Vendor = "Acme", .Amount = 40})
         Bill(service, "B1", "Acme", 80)
-        service.PostVoucher("B1")
+        Assert.ThrowsAny(Of Web.Services.Protocols.SoapException)(Sub() service.PostVoucher("B1"))
         Assert.Equal({"B1"}, service.GetBillPaymentDetailsList("Acme").Select(Function(d) d.Id))
         Assert.Equal({80.0, 80.0}, {service.GetAccount("Office Expense").Balance, service.GetVendor("Acme").Balance})
     End Sub
@@ -306,8 +307,8 @@ Public Class PurchaseTests
         service.NewEmployee(New EmployeeItem With {.Name = "Ann", .Commission = commission, .CommissionRate = 10})
         service.NewCustomer(New CustomerItem With {.Customer = "Bob", .Rep = "Ann"})
         service.NewCustomer(New CustomerItem With {.Customer = "Cy"})
-        service.NewInvoice(New InvoiceItem With {.InvoiceNo = "I1", .Customer = "Bob", .Total = 200, .Posted = posted})
-        service.NewInvoice(New InvoiceItem With {.InvoiceNo = "I2", .Customer = "Cy", .Total = 500, .Posted = True})
+        service.NewInvoice(New InvoiceItem With {.InvoiceNo = "I1", .Customer = "Bob", .Subtotal = 200, .Posted = posted})
+        service.NewInvoice(New InvoiceItem With {.InvoiceNo = "I2", .Customer = "Cy", .Subtotal = 500, .Posted = True})
         Dim list As PayEmployeeDetailItem() = service.GetPayEmployeeDetailsList("Ann")
         Assert.Equal(owed, list.Sum(Function(d) d.Amount))
         If owed = 0 Then Return

@@ -78,10 +78,10 @@ Public Class ReportTests
     <Theory, InlineData(False), InlineData(True)>
     Public Sub FinancialReportsShowTheAccountsAndPostedEntries(ByVal empty As Boolean)
         Check(empty,
-            {"IncomeStatement", "RepIncomeStatement", "<td>Consulting Income</td><td>1500.00</td>", "<td>Rent</td><td>400.00</td>", "<th>Total Expense</th>", "<td>1100.00</td>"},
+            {"IncomeStatement", "RepIncomeStatement", "<td>Consulting Income</td><td>1750.00</td>", "<td>Rent</td><td>480.00</td>", "<th>Total Expense</th>", "<td>1270.00</td>"},
             {"ChartOfAccounts", "RepChartOfAccounts", "<td>Consulting Income</td><td>Income</td>", "<td>Checking</td><td>Bank</td>"},
-            {"GLByAccount", "RepGeneralLedger", "<th>Total Checking</th><th></th><th></th><th></th><th>250.00</th><th>80.00</th>", "!draft"},
-            {"GLByDate", "RepGeneralLedgerDate", "<td>2024-01-03</td><td>J2</td><td>Rent</td>", "<th>330.00</th><th>330.00</th>", "!draft"})
+            {"GLByAccount", "RepGeneralLedger", "<th>Total Checking</th><th></th><th></th><th></th><th></th><th>250.00</th><th>115.00</th>", "!draft"},
+            {"GLByDate", "RepGeneralLedgerDate", "<td>2024-01-03</td><td>Journal Entry</td><td>J2</td><td>Rent</td>", "<td>Invoice</td><td>101</td><td>Accounts Receivable</td>", "!draft"})
     End Sub
 
     <Theory, InlineData(False), InlineData(True)>

@@ -13,7 +13,7 @@ Public Class SalesTests
         service.NewClass(New ClassItem With {.Name = "Retail"})
         service.NewShippingMethod(New ShippingMethodItem With {.ShippingMethod = "Post"})
         service.NewCustomerMessage(New CustomerMessageItem With {.Message = "Thanks"})
-        service.NewItem(New ItemItem With {.ItemName = "Widget", .SalesPrice = 12.5, .SalesDescription = "A widget", .Weight = 1})
+        service.NewItem(New ItemItem With {.ItemName = "Widget", .SalesPrice = 12.5, .SalesDescription = "A widget", .Weight = 1, .QuantityOnHand = 10})
         Return service
     End Function
 
@@ -78,6 +78,7 @@ Public Class SalesTests
         Dim invoice As InvoiceItem = service.GetInvoice(editor.invoice)
         Assert.Equal({"True", "37.5"}, {CStr(invoice.Posted), CStr(invoice.Total)})
         Assert.Equal(37.5, service.GetCustomer("Acme").Balance)
+        Assert.Equal(7, service.GetItem("Widget").QuantityOnHand)
         Assert.Equal({"Invoice - Posted", "False"}, {editor.Text, CStr(Control(editor, "InvoiceDetailsGroupBox").Enabled)})
         ClickTool(main, "MemorizeStripButton")
         Dim memorize As SetupMemorizedTransactionForm = main.ActiveMdiChild
@@ -190,6 +191,7 @@ Public Class SalesTests
         For i As Integer = 0 To states.Count - 1
             states(i).OrderNo = CStr(i + 1)
             service.NewOrder(states(i))
+            service.SetOrder(states(i))
         Next
         Dim main As MainForm = LoggedInMain()
         Assert.Equal(expected, String.Join(" ", Keys(OpenNode(main, tag))))

@@ -39,70 +39,59 @@ Partial Public Class Operations
         Return If(creditNormal, credit - debit, debit - credit)
     End Function
 
-    ''' <summary>Books (account, debit, credit) triples; nothing moves unless every account is present.</summary>
-    Private Sub Book(ByVal ParamArray lines As Object()())
-        For Each line As Object() In lines
-            If AccountOf(CStr(line(0))) Is Nothing Then Throw New ArgumentException("The account '" & CStr(line(0)) & "' is not present.")
-        Next
-        For Each line As Object() In lines
-            AddToBalance(CStr(line(0)), Movement(CStr(line(0)), CDbl(line(1)), CDbl(line(2))))
+    ''' <summary>The company's account of the type (its Accounts Receivable, its Accounts Payable).</summary>
+    Private Function AccountOfType(ByVal type As String) As String
+        Return AccountsOfType(type).Select(Function(a) a.AccountName).FirstOrDefault()
+    End Function
+
+    ''' <summary>Each account's balance: its opening balance and what the lines of the booked documents do to it.</summary>
+    Friend Sub SettleBalances()
+        Dim booked As List(Of Line) = Lines()
+        For Each account As AccountItem In Store.All(Of AccountItem)()
+            account.Balance = account.OpeningBalance + booked.Where(Function(l) l.Account = account.AccountName).Sum(Function(l) Movement(l.Account, l.Debit, l.Credit))
         Next
     End Sub
 #End Region
 
 #Region "Posting"
-    Private Function Unposted(Of T)(ByVal id As String, ByVal what As String) As T
-        Dim item As Object = Store.Stored(Of T)(id)
-        If item.Posted Then Throw New InvalidOperationException("The " & what & " '" & id & "' is already posted.")
-        Return item
+    ''' <summary>True when the document has a Posted field and it is set.</summary>
+    Friend Shared Function IsPosted(ByVal document As Object) As Boolean
+        Dim posted = document.GetType().GetProperty("Posted")
+        Return posted IsNot Nothing AndAlso CBool(posted.GetValue(document, Nothing))
     End Function
 
-    ''' <summary>Books each line's debit and credit on its account; the entry is then Posted.</summary>
+    ''' <summary>
+    ''' Posts the document once, and its lines (LinesOf) are then in the books; refused when it is
+    ''' posted already or a line names an account that is not present.
+    ''' </summary>
+    Private Function Post(Of T)(ByVal id As String, ByVal what As String) As T
+        Dim document As Object = Store.Stored(Of T)(id)
+        If document.Posted Then Throw New InvalidOperationException("The " & what & " '" & id & "' is already posted.")
+        Dim missing As Line = LinesOf(document).FirstOrDefault(Function(l) AccountOf(l.Account) Is Nothing)
+        If missing IsNot Nothing Then Throw New ArgumentException("The account '" & missing.Account & "' is not present.")
+        document.Posted = True
+        Return document
+    End Function
+
     Public Sub PostJournalEntry(ByVal id As String)
-        Dim entry As JournalEntryItem = Unposted(Of JournalEntryItem)(id, "journal entry")
-        Book(If(entry.JournalEntryDetailList, {}).Select(Function(l As JournalEntryDetailItem) New Object() {l.Account, l.Debit, l.Credit}).ToArray())
-        entry.Posted = True
+        Post(Of JournalEntryItem)(id, "journal entry")
     End Sub
 
-    ''' <summary>Moves the amount from one account to the other, as the transfer screen sends them.</summary>
+    ''' <summary>The transfer moves its amount from one account to the other, as it was saved with them.</summary>
     Public Sub PostTransfer(ByVal id As String, ByVal amount As Double, ByVal fromaccount As String, ByVal toaccount As String)
-        Dim transfer As TransferItem = Unposted(Of TransferItem)(id, "transfer")
-        Book({fromaccount, 0.0, amount}, {toaccount, amount, 0.0})
-        transfer.Posted = True
+        Post(Of TransferItem)(id, "transfer")
     End Sub
 
-    ''' <summary>Debits the adjustment account with the value; each line's item takes its new quantity and value.</summary>
+    ''' <summary>Debits the adjustment account with its value; each line's item takes its new quantity and value.</summary>
     Public Sub PostAdjustment(ByVal id As String, ByVal value As Double, ByVal accountID As String)
-        Dim adjustment As AdjustmentItem = Unposted(Of AdjustmentItem)(id, "adjustment")
-        Book({accountID, value, 0.0})
+        Dim adjustment As AdjustmentItem = Post(Of AdjustmentItem)(id, "adjustment")
         For Each line As AdjustmentDetailItem In If(adjustment.AdjustmentDetailList, {})
             Dim item As ItemItem = Store.Find(Of ItemItem)(line.Item)
             If item Is Nothing Then Continue For
             item.QuantityOnHand = CInt(line.NewQty)
             item.TotalValue = line.NewValue
         Next
-        adjustment.Posted = True
     End Sub
-
-    ''' <summary>A posted document has its ledger lines: like a document another names, it is kept.</summary>
-    Private Function RemoveUnposted(Of T)(ByVal name As String) As Boolean
-        Dim item As Object = Store.Find(Of T)(name)
-        If item Is Nothing OrElse item.Posted OrElse Store.IsNamed(item) Then Return False
-        Store.Remove(item)
-        Return True
-    End Function
-
-    Public Function RemoveJournalEntry(ByVal journalEntryName As String) As Object
-        Return RemoveUnposted(Of JournalEntryItem)(journalEntryName)
-    End Function
-
-    Public Function RemoveTransfer(ByVal transferName As String) As Object
-        Return RemoveUnposted(Of TransferItem)(transferName)
-    End Function
-
-    Public Function RemoveAdjustment(ByVal adjustmentName As String) As Object
-        Return RemoveUnposted(Of AdjustmentItem)(adjustmentName)
-    End Function
 #End Region
 
 #Region "Opening balances"
@@ -110,17 +99,16 @@ Partial Public Class Operations
         Return Store.All(Of AccountItem)().ToArray()
     End Function
 
-    ''' <summary>Sets an account's opening balance; its balance moves by the change.</summary>
+    ''' <summary>Sets an account's opening balance; its balance moves by the change (SettleBalances).</summary>
     Public Sub SetOpBalances(ByVal accountName As String, ByVal openingBalance As Double)
         Dim account As AccountItem = AccountOf(accountName)
         If account Is Nothing Then Throw New ArgumentException("The account '" & accountName & "' is not present.")
-        account.Balance += openingBalance - account.OpeningBalance
         account.OpeningBalance = openingBalance
     End Sub
 #End Region
 
 #Region "Register and bank reconciliation"
-    ''' <summary>One debit or credit that a stored document puts on one account.</summary>
+    ''' <summary>One debit or credit that a booked document puts on one account, named as the chart names it.</summary>
     Private Class Line
         Public Type, Id, Number, Memo, Account As String
         Public [Date] As Date
@@ -128,55 +116,104 @@ Partial Public Class Operations
         Public Document As Object
     End Class
 
-    ''' <summary>The debits and credits of every stored document, as far as the document names an account.</summary>
+    Private Shared ReadOnly DocumentTypes As Type() = {GetType(JournalEntryItem), GetType(TransferItem), GetType(AdjustmentItem), GetType(CheckItem),
+        GetType(PaymentItem), GetType(VoucherItem), GetType(InvoiceItem), GetType(CreditItem)}
+
+    ''' <summary>
+    ''' The books: the lines of every booked document. Account balances, the register, bank
+    ''' reconciliation and the general ledger reports all read them.
+    ''' </summary>
     Private Function Lines() As List(Of Line)
+        Return DocumentTypes.SelectMany(Function(type) Store.All(type)).Where(AddressOf Booked).SelectMany(AddressOf LinesOf).ToList()
+    End Function
+
+    ''' <summary>True once a document is in the books: posted, where the service posts its kind.</summary>
+    Private Shared Function Booked(ByVal document As Object) As Boolean
+        Dim kind As String = document.GetType().Name
+        Return GetType(Service).GetMethod("Post" & kind.Substring(0, kind.Length - "Item".Length)) Is Nothing OrElse IsPosted(document)
+    End Function
+
+    ''' <summary>
+    ''' The one booking rule: what a document debits and credits, each account by its normal side
+    ''' (Movement). A sale's total is on Accounts Receivable against its lines' income accounts and
+    ''' its tax group's accounts, a credit the reverse; a customer payment is on its deposit account
+    ''' against Accounts Receivable; a voucher's lines are on their accounts against Accounts
+    ''' Payable; a check is on its debit account (Accounts Payable for a bill payment) against its
+    ''' bank or card account, and a voided one is at nothing.
+    ''' </summary>
+    Private Function LinesOf(ByVal document As Object) As List(Of Line)
         Dim list As New List(Of Line)
-        Dim add = Sub(type As String, id As String, number As String, day As Date, memo As String, account As String, debit As Double, credit As Double, document As Object)
-                      If Not String.IsNullOrEmpty(account) Then list.Add(New Line With {.Type = type, .Id = id, .Number = number, .Date = day,
-                          .Memo = memo, .Account = account, .Debit = debit, .Credit = credit, .Document = document})
+        ' A debit as a positive amount, a credit as a negative one; a line that names no account books nothing.
+        Dim add = Sub(account As String, amount As Double, note As String)
+                      If String.IsNullOrEmpty(account) Then Return
+                      Dim named As AccountItem = AccountOf(account)
+                      list.Add(New Line With {.Account = If(named Is Nothing, account, named.AccountName), .Memo = note,
+                          .Debit = Math.Max(amount, 0), .Credit = Math.Max(-amount, 0), .Document = document})
                   End Sub
-        For Each e As JournalEntryItem In Store.All(Of JournalEntryItem)()
-            For Each l As JournalEntryDetailItem In If(e.JournalEntryDetailList, {})
-                add("Journal Entry", e.EntryNo, e.EntryNo, e.EntryDate, l.Memo, l.Account, l.Debit, l.Credit, e)
+        ' The total on one account against the parts on theirs; what the parts leave of the total
+        ' (discount, freight, handling) falls on the first part's account.
+        Dim against = Sub(account As String, total As Double, parts As IEnumerable(Of (Account As String, Amount As Double, Memo As String)))
+                          add(account, total, Nothing)
+                          Dim rest As Double = total - parts.Sum(Function(p) p.Amount)
+                          For Each part In parts.Where(Function(p) Not String.IsNullOrEmpty(p.Account))
+                              add(part.Account, -part.Amount - rest, part.Memo)
+                              rest = 0
+                          Next
+                      End Sub
+        Dim type As String, id As String, number As String = Nothing, day As Date, memo As String = Nothing
+        If TypeOf document Is JournalEntryItem Then
+            Dim e As JournalEntryItem = document
+            type = "Journal Entry" : id = e.EntryNo : day = e.EntryDate
+            For Each l As JournalEntryDetailItem In Lines(e.JournalEntryDetailList)
+                add(l.Account, l.Debit - l.Credit, l.Memo)
             Next
-        Next
-        For Each t As TransferItem In Store.All(Of TransferItem)()
-            add("Transfer", t.Reference, t.Reference, t.TransferDate, t.Memo, t.ToAccount, t.Amount, 0, t)
-            add("Transfer", t.Reference, t.Reference, t.TransferDate, t.Memo, t.FromAccount, 0, t.Amount, t)
-        Next
-        For Each a As AdjustmentItem In Store.All(Of AdjustmentItem)()
-            add("Inv Adjust", a.Reference, a.Reference, a.AdjDate, a.Memo, a.AdjustmentAccount, a.TotalValue, 0, a)
-        Next
-        For Each c As CheckItem In Store.All(Of CheckItem)()
-            Dim amount As Double = If(c.Voided, 0, c.Amount)
-            Dim type As String = If(c.Voided, "Void Check", If(If(c.CheckDetailList, {}).Length > 0, "Bill Pmt", "Check"))
-            add(type, c.CheckID.ToString(), c.CheckNo, c.CheckDate, c.Memo, c.DebitAccount, amount, 0, c)
-            add(type, c.CheckID.ToString(), c.CheckNo, c.CheckDate, c.Memo, c.Account, 0, amount, c)
-        Next
-        For Each b As BillPaymentItem In Store.All(Of BillPaymentItem)()
-            ' A bill payment kept as its check is counted once, as that check.
-            If Not String.IsNullOrEmpty(b.CheckNo) AndAlso Store.All(Of CheckItem)().Any(Function(c) c.CheckNo = b.CheckNo AndAlso SameAccount(c.Account, b.Account)) Then Continue For
-            add("Bill Pmt", b.Reference, b.CheckNo, b.BillPaymentDate, b.Memo, b.Account, 0, b.Amount, b)
-        Next
-        For Each p As PaymentItem In Store.All(Of PaymentItem)()
-            add("Cust Pmt", p.Reference, If(p.CheckNo, p.Reference), p.PaymentDate, p.Memo, p.Account, p.PaymentAmount, 0, p)
-        Next
-        For Each v As VoucherItem In Store.All(Of VoucherItem)()
-            For Each l As VoucherDetailItem In If(v.VoucherDetailList, {})
-                add("Voucher", v.Reference, v.Reference, v.VoucherDate, If(l.Memo, v.Memo), l.Account, l.Amount, 0, v)
-            Next
-        Next
-        For Each i As InvoiceItem In Store.All(Of InvoiceItem)()
-            For Each l As InvoiceDetailItem In If(i.InvoiceDetailList, {})
-                add("Invoice", i.InvoiceNo, i.InvoiceNo, i.InvoiceDate, i.Memo, IncomeAccountOf(l.Item), 0, l.Amount, i)
-            Next
-        Next
-        For Each c As CreditItem In Store.All(Of CreditItem)()
-            For Each l As CreditDetailItem In If(c.creditDetailList, {})
-                add("Cust Credit", c.CreditNo, c.CreditNo, c.CreditDate, c.Memo, IncomeAccountOf(l.Item), l.Amount, 0, c)
-            Next
+        ElseIf TypeOf document Is TransferItem Then
+            Dim t As TransferItem = document
+            type = "Transfer" : id = t.Reference : day = t.TransferDate : memo = t.Memo
+            add(t.ToAccount, t.Amount, Nothing)
+            add(t.FromAccount, -t.Amount, Nothing)
+        ElseIf TypeOf document Is AdjustmentItem Then
+            Dim a As AdjustmentItem = document
+            type = "Inv Adjust" : id = a.Reference : day = a.AdjDate : memo = a.Memo
+            add(a.AdjustmentAccount, a.TotalValue, Nothing)
+        ElseIf TypeOf document Is CheckItem Then
+            Dim c As CheckItem = document
+            type = If(c.Voided, "Void Check", If(Lines(c.CheckDetailList).Length > 0, "Bill Pmt", "Check"))
+            id = c.CheckID.ToString() : number = c.CheckNo : day = c.CheckDate : memo = c.Memo
+            add(c.DebitAccount, If(c.Voided, 0, c.Amount), Nothing)
+            add(c.Account, -If(c.Voided, 0, c.Amount), Nothing)
+        ElseIf TypeOf document Is PaymentItem Then
+            Dim p As PaymentItem = document
+            type = "Cust Pmt" : id = p.Reference : number = If(p.CheckNo, p.Reference) : day = p.PaymentDate : memo = p.Memo
+            add(p.Account, p.PaymentAmount, Nothing)
+            add(AccountOfType("Accounts Receivable"), -p.PaymentAmount, Nothing)
+        ElseIf TypeOf document Is VoucherItem Then
+            Dim v As VoucherItem = document
+            type = "Voucher" : id = v.Reference : day = v.VoucherDate : memo = v.Memo
+            against(AccountOfType("Accounts Payable"), -v.Amount, Lines(v.VoucherDetailList).Select(Function(l) (l.Account, -l.Amount, l.Memo)))
+        ElseIf TypeOf document Is InvoiceItem Then
+            Dim i As InvoiceItem = document
+            type = "Invoice" : id = i.InvoiceNo : day = i.InvoiceDate : memo = i.Memo
+            against(AccountOfType("Accounts Receivable"), i.Total, Lines(i.InvoiceDetailList).Select(Function(l) (IncomeAccountOf(l.Item), l.Amount, CStr(Nothing))).
+                Concat(TaxOf(i.SalesTax, i.TaxTotal)))
+        Else
+            Dim c As CreditItem = document
+            type = "Cust Credit" : id = c.CreditNo : day = c.CreditDate : memo = c.Memo
+            against(AccountOfType("Accounts Receivable"), -c.Total, Lines(c.creditDetailList).Select(Function(l) (IncomeAccountOf(l.Item), -l.Amount, CStr(Nothing))).
+                Concat(TaxOf(c.SalesTax, -c.TaxTotal)))
+        End If
+        For Each l As Line In list
+            l.Type = type : l.Id = id : l.Number = If(number, id) : l.Date = day : l.Memo = If(l.Memo, memo)
         Next
         Return list
+    End Function
+
+    ''' <summary>A sale's tax on the accounts of its tax group's taxes, in proportion to their percents.</summary>
+    Private Function TaxOf(ByVal group As String, ByVal tax As Double) As IEnumerable(Of (Account As String, Amount As Double, Memo As String))
+        Dim found As TaxGroupItem = Store.Find(Of TaxGroupItem)(group)
+        Dim taxes As TaxItem() = Lines(If(found Is Nothing, Nothing, found.GroupDetails)).Select(Function(t) If(Store.Find(Of TaxItem)(t.TaxID), t)).ToArray()
+        Dim percent As Double = taxes.Sum(Function(t) t.Percent)
+        Return taxes.Where(Function(t) percent <> 0).Select(Function(t) (t.Account, tax * t.Percent / percent, t.TaxID))
     End Function
 
     ''' <summary>The income account of a sold item, whichever kind of item it is.</summary>
@@ -189,7 +226,7 @@ Partial Public Class Operations
         Return If(service Is Nothing, Nothing, service.Account)
     End Function
 
-    ''' <summary>Each stored document that touches the account, with what it does to the account's balance.</summary>
+    ''' <summary>Each booked document that touches the account, with what it does to the account's balance.</summary>
     Public Function GetAccountRegisterList(ByVal accountName As String) As AccountRegisterItem()
         Dim all As List(Of Line) = Lines()
         Dim result As New List(Of AccountRegisterItem)
@@ -204,23 +241,15 @@ Partial Public Class Operations
         Return result.OrderBy(Function(r) r.TransferDate).ToArray()
     End Function
 
-    ''' <summary>True once a document is in the books: posted where the service posts its kind, and not voided.</summary>
-    Private Shared Function Booked(ByVal document As Object) As Boolean
-        Dim kind As String = document.GetType().Name
-        If GetType(Service).GetMethod("Post" & kind.Substring(0, kind.Length - "Item".Length)) IsNot Nothing AndAlso
-           Not CBool(document.GetType().GetProperty("Posted").GetValue(document, Nothing)) Then Return False
-        Return Not (TypeOf document Is CheckItem AndAlso CType(document, CheckItem).Voided)
-    End Function
-
     Private Function IsCleared(ByVal line As Line) As Boolean
         Dim cleared = line.Document.GetType().GetProperty("Cleared")
         If cleared IsNot Nothing Then Return CBool(cleared.GetValue(line.Document, Nothing))
         Return clearedItems.Contains(line.Type & "|" & line.Id)
     End Function
 
-    ''' <summary>The account's booked, uncleared items, each with what it does to the balance.</summary>
+    ''' <summary>The account's booked, uncleared items, voided checks aside, each with what it does to the balance.</summary>
     Private Function Uncleared(ByVal accountName As String) As IEnumerable(Of BankReconcilationItem)
-        Return Lines().Where(Function(l) SameAccount(l.Account, accountName) AndAlso Booked(l.Document) AndAlso Not IsCleared(l)).
+        Return Lines().Where(Function(l) SameAccount(l.Account, accountName) AndAlso l.Type <> "Void Check" AndAlso Not IsCleared(l)).
             GroupBy(Function(l) l.Document).
             Select(Function(d) New BankReconcilationItem With {.Reference = d.First().Id, .RecType = d.First().Type, .RecDate = d.First().Date,
                 .Amount = d.Sum(Function(l) Movement(accountName, l.Debit, l.Credit))}).ToList()

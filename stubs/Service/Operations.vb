@@ -1,6 +1,7 @@
 ' Stand-in for the accounting web service: how it answers each operation. An operation that has a
 ' method of its own name here is answered by that method; the plain Get…, Get…List, New…, Set…,
-' Remove… and …NameIsPresent operations of every item type are answered by Generic.
+' Remove… and …NameIsPresent operations of every item type are answered by Generic. The accounts'
+' balances are settled from the books before each operation.
 Imports System.Reflection
 
 Partial Public Class Operations
@@ -12,6 +13,7 @@ Partial Public Class Operations
     End Sub
 
     Public Function Invoke(ByVal method As MethodInfo, ByVal args As Object()) As Object
+        SettleBalances()
         Dim own As MethodInfo = GetType(Operations).GetMethod(method.Name, BindingFlags.Public Or BindingFlags.Instance Or BindingFlags.DeclaredOnly)
         If own IsNot Nothing Then Return own.Invoke(Me, args)
         Return Generic(method, args)
@@ -34,7 +36,7 @@ Partial Public Class Operations
             Return Nothing
         ElseIf name.StartsWith("Remove") AndAlso args.Length = 1 Then
             Dim item As Object = Store.Find(TypeOfStem(name.Substring("Remove".Length)), CStr(args(0)))
-            If item Is Nothing OrElse Store.IsNamed(item) Then Return False
+            If item Is Nothing OrElse Store.IsNamed(item) OrElse IsPosted(item) Then Return False
             Store.Remove(item)
             Return True
         End If
@@ -53,12 +55,6 @@ Partial Public Class Operations
         items.CopyTo(result, 0)
         Return result
     End Function
-
-    ''' <summary>Adds the amount to an account's balance, found by its name or number; the caller gives the sign.</summary>
-    Friend Sub AddToBalance(ByVal accountName As String, ByVal amount As Double)
-        Dim account As AccountItem = AccountOf(accountName)
-        If account IsNot Nothing Then account.Balance += amount
-    End Sub
 
 #Region "Login and company"
     Public Function ValidateConnection() As Boolean

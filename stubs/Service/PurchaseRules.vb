@@ -1,8 +1,8 @@
 ' Stand-in for the accounting web service: the payables rules, as the purchasing, receiving,
-' voucher, check and payment screens of the client use them. A posted voucher is an open bill of
-' its vendor until paid; each payment writes the check it pays with, which takes the amount from
-' its bank account; voiding the check puts back what it paid. A check is printed once its
-' CheckPrint report is fetched.
+' voucher, check and payment screens of the client use them. Receiving adds to the items' stock. A
+' posted voucher is an open bill of its vendor until paid; each payment writes the check it pays
+' with, which the books take from its bank or card account (LedgerRules' LinesOf); voiding the
+' check puts back what it paid. A check is printed once its CheckPrint report is fetched.
 
 Partial Public Class Operations
 
@@ -13,22 +13,25 @@ Partial Public Class Operations
     Private ReadOnly paidCommissions As New Dictionary(Of String, Integer)
 
 #Region "Purchase orders and vouchers"
-    ''' <summary>Receiving: keeps the received quantities, due date and term; the order is Received once every line is.</summary>
+    ''' <summary>
+    ''' Receiving: keeps the received quantities, due date and term, and the items' quantity on hand
+    ''' takes what each line received since; the order is Received once every line is.
+    ''' </summary>
     Public Sub UpdatePurchaseOrder(ByVal purchaseOrderItem As PurchaseOrderItem)
-        Dim lines As PurchaseOrderDetailItem() = If(purchaseOrderItem.PurchaseOrderDetailList, New PurchaseOrderDetailItem() {})
-        purchaseOrderItem.Received = lines.Length > 0 AndAlso lines.All(Function(l) l.ReceivedQty >= l.Quantity)
+        Dim received As PurchaseOrderDetailItem() = Lines(purchaseOrderItem.PurchaseOrderDetailList)
+        Dim before As PurchaseOrderDetailItem() = Lines(Store.Stored(Of PurchaseOrderItem)(purchaseOrderItem.PORef).PurchaseOrderDetailList)
+        For i As Integer = 0 To received.Length - 1
+            Dim item As ItemItem = Store.Find(Of ItemItem)(received(i).Item)
+            If item IsNot Nothing Then item.QuantityOnHand += CInt(received(i).ReceivedQty - If(i < before.Length, before(i).ReceivedQty, 0))
+        Next
+        purchaseOrderItem.Received = received.Length > 0 AndAlso received.All(Function(l) l.ReceivedQty >= l.Quantity)
         Store.Replace(purchaseOrderItem)
     End Sub
 
-    ''' <summary>Posts the voucher once: its lines' accounts and its vendor's balance take its amounts.</summary>
+    ''' <summary>Posts the voucher: its vendor's balance takes its amount, and it is an open bill until paid.</summary>
     Public Sub PostVoucher(ByVal id As String)
-        Dim voucher As VoucherItem = Store.Stored(Of VoucherItem)(id)
-        If voucher.Posted Then Return
-        voucher.Posted = True
+        Dim voucher As VoucherItem = Post(Of VoucherItem)(id, "voucher")
         voucher.DueAmount = voucher.Amount - voucher.PayAmount
-        For Each line As VoucherDetailItem In If(voucher.VoucherDetailList, New VoucherDetailItem() {})
-            AddToBalance(line.Account, line.Amount)
-        Next
         AddToVendor(voucher.Vendor, voucher.Amount)
     End Sub
 
@@ -75,13 +78,11 @@ Partial Public Class Operations
         If Integer.TryParse(checkID, id) Then printedChecks.Add(id)
     End Sub
 
-    ''' <summary>Voids the check once: its bank and debit accounts, and the bills or commissions it paid, are as before it.</summary>
+    ''' <summary>Voids the check once: it books nothing, and the bills or commissions it paid are as before it.</summary>
     Public Sub VoidCheck(ByVal id As Integer)
         Dim check As CheckItem = Store.Stored(Of CheckItem)(id.ToString())
         If check.Voided Then Return
         check.Voided = True
-        AddToBalance(check.Account, check.Amount)
-        If Not String.IsNullOrEmpty(check.DebitAccount) Then AddToBalance(check.DebitAccount, -check.Amount)
         For Each invoice As String In paidCommissions.Where(Function(p) p.Value = id).Select(Function(p) p.Key).ToList()
             paidCommissions.Remove(invoice)
         Next
@@ -95,13 +96,11 @@ Partial Public Class Operations
         Next
     End Sub
 
-    ''' <summary>Stores a new check under the next CheckID and takes its amount from its bank account (and to its debit account, if it names one).</summary>
+    ''' <summary>Stores a new check under the next CheckID.</summary>
     Private Sub WriteCheck(ByVal check As CheckItem)
         check.CheckID = Store.All(Of CheckItem)().Select(Function(c) c.CheckID).DefaultIfEmpty(0).Max() + 1
         If check.CheckDetailList Is Nothing Then check.CheckDetailList = New CheckDetailItem() {}
         Store.Add(check)
-        AddToBalance(check.Account, -check.Amount)
-        If Not String.IsNullOrEmpty(check.DebitAccount) Then AddToBalance(check.DebitAccount, check.Amount)
     End Sub
 
 #End Region
@@ -149,10 +148,11 @@ Partial Public Class Operations
         Next
     End Sub
 
-    ''' <summary>Writes the check for the vouchers and amounts, and its bill payment; nothing when there is nothing to pay.</summary>
+    ''' <summary>Writes the check for the vouchers and amounts against Accounts Payable, and its bill payment; nothing when there is nothing to pay.</summary>
     Private Sub PayVouchers(ByVal check As CheckItem, ByVal paying As List(Of KeyValuePair(Of VoucherItem, Double)))
         If paying.Count = 0 Then Return
         check.Amount = paying.Sum(Function(p) p.Value)
+        check.DebitAccount = AccountOfType("Accounts Payable")
         check.CheckDetailList = paying.Select(Function(p) New CheckDetailItem With {
             .InvDate = p.Key.VoucherDate, .InvRef = p.Key.Reference, .InvOrigAmount = p.Key.Amount, .Amount = p.Value, .BillID = p.Key.Reference}).ToArray()
         WriteCheck(check)
@@ -171,7 +171,7 @@ Partial Public Class Operations
 #End Region
 
 #Region "Paying employees"
-    ''' <summary>The employee's unpaid commissions: its rate on each posted invoice of the customers it is the rep of.</summary>
+    ''' <summary>The employee's unpaid commissions: its rate on the subtotal of each posted invoice of the customers it is the rep of.</summary>
     Public Function GetPayEmployeeDetailsList(ByVal employee As String) As PayEmployeeDetailItem()
         Dim person As EmployeeItem = Store.Find(Of EmployeeItem)(employee)
         If person Is Nothing OrElse Not person.Commission Then Return New PayEmployeeDetailItem() {}
@@ -180,18 +180,18 @@ Partial Public Class Operations
         For Each invoice As InvoiceItem In Store.All(Of InvoiceItem)().Where(Function(i) i.Posted AndAlso customers.Contains(i.Customer, StringComparer.OrdinalIgnoreCase) AndAlso Not paidCommissions.ContainsKey(i.InvoiceNo))
             If Not commissionInvoices.Contains(invoice.InvoiceNo) Then commissionInvoices.Add(invoice.InvoiceNo)
             result.Add(New PayEmployeeDetailItem With {.Id = commissionInvoices.IndexOf(invoice.InvoiceNo) + 1, .PayDate = invoice.InvoiceDate,
-                       .Amount = Math.Round(invoice.Total * person.CommissionRate / 100, 2)})
+                       .Amount = Math.Round(invoice.Subtotal * person.CommissionRate / 100, 2)})
         Next
         Return result.ToArray()
     End Function
 
-    ''' <summary>Pays the ticked commissions with one check to the employee.</summary>
+    ''' <summary>Pays the ticked commissions with one check to the employee, against the employee's account.</summary>
     Public Sub PayEmployeeSubmit(ByVal account As String, ByVal employee As String, ByVal totalAmount As Double, ByVal checkNo As String, ByVal payDate As Date, ByVal payList As PayEmployeeDetailItem())
         Dim paying As PayEmployeeDetailItem() = If(payList, New PayEmployeeDetailItem() {}).Where(Function(p) p.Checked AndAlso p.Id > 0 AndAlso p.Id <= commissionInvoices.Count).ToArray()
         If paying.Length = 0 Then Return
         Dim person As EmployeeItem = Store.Find(Of EmployeeItem)(employee)
         Dim check As New CheckItem With {.CheckNo = checkNo, .Payee = employee, .Account = account, .CheckDate = payDate, .Amount = paying.Sum(Function(p) p.Amount),
-            .Address = If(person Is Nothing, Nothing, person.Address1),
+            .Address = If(person Is Nothing, Nothing, person.Address1), .DebitAccount = If(person Is Nothing, Nothing, person.Account),
             .CheckDetailList = paying.Select(Function(p) New CheckDetailItem With {.InvDate = p.PayDate, .InvRef = commissionInvoices(p.Id - 1), .InvOrigAmount = p.Amount, .Amount = p.Amount}).ToArray()}
         WriteCheck(check)
         For Each p As PayEmployeeDetailItem In paying

@@ -107,20 +107,19 @@ Partial Public Class Operations
             Store.All(Of AccountItem)().Select(Function(a) Row(a.AccountNumber, a.AccountName, a.AccountType, a.Description, a.Balance))))
     End Function
 
-    ''' <summary>The lines of posted journal entries: account, date, entry, memo, debit, credit.</summary>
+    ''' <summary>The lines of the books (every booked document): account, date, type, number, memo, debit, credit.</summary>
     Private Function LedgerLines() As IEnumerable(Of Object())
-        Return Store.All(Of JournalEntryItem)().Where(Function(j) j.Posted).SelectMany(Function(j) Lines(j.JournalEntryDetailList).
-            Select(Function(l) Row(l.Account, j.EntryDate, j.EntryNo, l.Memo, l.Debit, l.Credit)))
+        Return Lines().Select(Function(l) Row(l.Account, l.Date, l.Type, l.Number, l.Memo, l.Debit, l.Credit))
     End Function
 
     Public Function RepGeneralLedger(ByVal root As String) As String
-        Return Page(root, "General Ledger By Account", Table({"Account", "Date", "Entry", "Memo", "Debit", "Credit"},
-            LedgerLines().OrderBy(Function(r) CStr(r(0))).ThenBy(Function(r) CDate(r(1))), {4, 5}, 0))
+        Return Page(root, "General Ledger By Account", Table({"Account", "Date", "Type", "Number", "Memo", "Debit", "Credit"},
+            LedgerLines().OrderBy(Function(r) CStr(r(0))).ThenBy(Function(r) CDate(r(1))), {5, 6}, 0))
     End Function
 
     Public Function RepGeneralLedgerDate(ByVal root As String) As String
-        Return Page(root, "General Ledger By Date", Table({"Date", "Entry", "Account", "Memo", "Debit", "Credit"},
-            LedgerLines().Select(Function(r) Row(r(1), r(2), r(0), r(3), r(4), r(5))).OrderBy(Function(r) CDate(r(0))), {4, 5}))
+        Return Page(root, "General Ledger By Date", Table({"Date", "Type", "Number", "Account", "Memo", "Debit", "Credit"},
+            LedgerLines().Select(Function(r) Row(r(1), r(2), r(3), r(0), r(4), r(5), r(6))).OrderBy(Function(r) CDate(r(0))), {5, 6}))
     End Function
 #End Region
 

@@ -1,10 +1,17 @@
 ' Stand-in for the accounting web service: the sales and receivables rules. An order moves on as
 ' its Picked, Shipped, Billed and Invoiced flags are set; posting an invoice or a credit moves the
-' customer's balance; a customer payment pays the invoices its ticked lines name.
+' customer's balance and puts it in the books (LedgerRules' LinesOf); a customer payment pays the
+' invoices its ticked lines name.
 
 Partial Public Class Operations
 
 #Region "Orders as they move on"
+    ''' <summary>A new order is not yet invoiced: GetInvoiceShippedOrdersList sets Invoiced when it makes the invoice.</summary>
+    Public Sub NewOrder(ByVal orderItem As OrderItem)
+        orderItem.Invoiced = False
+        Store.Add(orderItem)
+    End Sub
+
     Private Function OrdersWhere(ByVal rule As Func(Of OrderItem, Boolean)) As OrderItem()
         Return Store.All(Of OrderItem)().Where(rule).ToArray()
     End Function
@@ -94,19 +101,19 @@ Partial Public Class Operations
         If item IsNot Nothing Then item.Balance += amount
     End Sub
 
-    ''' <summary>Posts the invoice once: the customer then owes its total.</summary>
+    ''' <summary>Posts the invoice: the customer then owes its total, and the items sold leave the stock.</summary>
     Public Sub PostInvoice(ByVal id As String)
-        Dim invoice As InvoiceItem = Store.Stored(Of InvoiceItem)(id)
-        If invoice.Posted Then Return
-        invoice.Posted = True
+        Dim invoice As InvoiceItem = Post(Of InvoiceItem)(id, "invoice")
         AddToCustomer(invoice.Customer, invoice.Total)
+        For Each line As InvoiceDetailItem In Lines(invoice.InvoiceDetailList)
+            Dim item As ItemItem = Store.Find(Of ItemItem)(line.Item)
+            If item IsNot Nothing Then item.QuantityOnHand -= CInt(line.Quantity)
+        Next
     End Sub
 
-    ''' <summary>Posts the credit once: the customer then owes its total less.</summary>
+    ''' <summary>Posts the credit: the customer then owes its total less.</summary>
     Public Sub PostCredit(ByVal id As String)
-        Dim credit As CreditItem = Store.Stored(Of CreditItem)(id)
-        If credit.Posted Then Return
-        credit.Posted = True
+        Dim credit As CreditItem = Post(Of CreditItem)(id, "credit")
         AddToCustomer(credit.Customer, -credit.Total)
     End Sub
 #End Region
@@ -130,7 +137,6 @@ Partial Public Class Operations
             applied += line.TextboxAmount
         Next
         AddToCustomer(payment.Customer, -sign * applied)
-        AddToBalance(payment.Account, sign * applied)
         payment.PaymentAmount = applied
         payment.TotalApplied = applied
         payment.TotalToApply = applied
