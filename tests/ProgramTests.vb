@@ -92,13 +92,16 @@ Public Class ProgramTests
         Assert.Equal("A Windows Forms client for an accounting web service.", Control(about, "TextBoxDescription").Text)
         Environment.SetEnvironmentVariable("PATH", AppDomain.CurrentDomain.BaseDirectory & IO.Path.PathSeparator & Environment.GetEnvironmentVariable("PATH"))
         ClickMenu(main, "HelpToolStripMenuItem")
+        ' The viewer is the process this test's program started: its parent is this process.
+        Dim parent As String = "PPid:" & vbTab & Diagnostics.Process.GetCurrentProcess().Id & vbLf
         Dim viewer As String = Nothing
         Pump(Function()
-                 viewer = IO.Directory.GetDirectories("/proc").Select(Function(d) IO.Path.Combine(d, "cmdline")).Where(Function(f) IO.File.Exists(f)).Select(Function(f) IO.File.ReadAllText(f).Replace(ChrW(0), " ")).FirstOrDefault(Function(c) c.Contains("hh.exe "))
+                 viewer = IO.Directory.GetDirectories("/proc").FirstOrDefault(Function(d) IO.File.Exists(d & "/status") AndAlso
+                     IO.File.ReadAllText(d & "/status").Contains(parent) AndAlso IO.File.ReadAllText(d & "/cmdline").Contains("hh.exe"))
                  Return viewer IsNot Nothing
              End Function)
-        Assert.EndsWith("hh.exe " & Application.StartupPath & "\Melvato Accounting OnLine.chm ", viewer)
-        Diagnostics.Process.Start("pkill", "-f hh.exe").WaitForExit()
+        Assert.EndsWith("hh.exe " & Application.StartupPath & "\Melvato Accounting OnLine.chm ", IO.File.ReadAllText(viewer & "/cmdline").Replace(ChrW(0), " "))
+        Diagnostics.Process.GetProcessById(CInt(IO.Path.GetFileName(viewer))).Kill()
         main.Close()
     End Sub
 

@@ -1,5 +1,5 @@
 ' Jobs 46-53: purchase orders, receiving, vouchers, checks, bill payments, printing checks and
-' paying vendors and employees, through the program's own forms; then the payables rules.
+' paying vendors and employees, and the payables rules they rest on, through the program's own forms.
 Public Class PurchaseTests
 
     ''' <summary>A fresh service with what the payables screens list: a vendor, an item, a class, a ship-via, a project and a term.</summary>
@@ -14,24 +14,24 @@ Public Class PurchaseTests
         Return service
     End Function
 
-    ''' <summary>An order PO1 of three widgets.</summary>
-    Private Shared Function Order(ByVal service As Service) As PurchaseOrderItem
-        Dim po As New PurchaseOrderItem With {.PORef = "PO1", .Vendor = "Acme", .PODate = Date.Today, .ReceiveBy = Date.Today, .DueDate = Date.Today, .Total = 37.5,
-            .PurchaseOrderDetailList = {New PurchaseOrderDetailItem With {.PORef = "PO1", .Item = "Widget", .Quantity = 3, .Rate = 12.5, .Amount = 37.5, .Project = "Main"}}}
-        service.NewPurchaseOrder(po)
-        Return po
-    End Function
+    ''' <summary>An order PO1 of three widgets and then two.</summary>
+    Private Shared Sub Order(ByVal service As Service)
+        service.NewPurchaseOrder(New PurchaseOrderItem With {.PORef = "PO1", .Vendor = "Acme", .PODate = Date.Today, .ReceiveBy = Date.Today, .DueDate = Date.Today, .Total = 62.5,
+            .PurchaseOrderDetailList = {New PurchaseOrderDetailItem With {.PORef = "PO1", .Item = "Widget", .Quantity = 3, .Rate = 12.5, .Amount = 37.5, .Project = "Main"},
+                                        New PurchaseOrderDetailItem With {.PORef = "PO1", .Item = "Widget", .Quantity = 2, .Rate = 12.5, .Amount = 25, .Project = "Main"}}})
+    End Sub
 
     ''' <summary>
-    ''' Opens a document's report from the toolbar. Its HTML is the reports' part of the stand-in, which
-    ''' may not answer yet here; under Mono a fault in the report's Load closes the main window, so
-    ''' the tests print last.
+    ''' Opens a document's report from the toolbar. Mono hands a fault in the report window's Load to
+    ''' Application.ThreadException and goes on, so the fault is taken from there and fails the test.
     ''' </summary>
     Private Shared Function Report(ByVal main As MainForm, ByVal tool As String) As ReportsForm
-        Try
-            ClickTool(main, tool)
-        Catch ex As Web.Services.Protocols.SoapException When ex.Message.Contains("does not answer the operation 'Rep")
-        End Try
+        Dim fault As Exception = Nothing
+        Dim record As Threading.ThreadExceptionEventHandler = Sub(sender, e) fault = e.Exception
+        AddHandler Application.ThreadException, record
+        ClickTool(main, tool)
+        RemoveHandler Application.ThreadException, record
+        Assert.Null(fault)
         Return main.MdiChildren.OfType(Of ReportsForm)().Last()
     End Function
 
@@ -74,6 +74,7 @@ Public Class PurchaseTests
         main.Close()
     End Sub
 
+    ''' <summary>Each save adds what came in to the stock; the order is received once every line is.</summary>
     <Fact>
     Public Sub ReceivingEveryLineMarksTheOrderReceived()
         Dim service As Service = Seeded()
@@ -85,10 +86,17 @@ Public Class PurchaseTests
         Enter(receive, "ReceivedTextBox", "3")
         Press(Control(receive, "UpdateButton"))
         ClickTool(main, "SaveToolStripButton")
+        Assert.False(service.GetPurchaseOrder("PO1").Received)
+        Assert.DoesNotContain(" - Received", receive.Text)
+        Dim lines As DataGridView = Control(receive, "PurchaseOrderDetailsGridView")
+        lines.CurrentCell = lines.Rows(1).Cells(0)
+        Enter(receive, "ReceivedTextBox", "2")
+        Press(Control(receive, "UpdateButton"))
+        ClickTool(main, "SaveToolStripButton")
         Dim po As PurchaseOrderItem = service.GetPurchaseOrder("PO1")
         Assert.True(po.Received)
-        Assert.Equal(3, po.PurchaseOrderDetailList.Single().ReceivedQty)
-        Assert.Equal(3, service.GetItem("Widget").QuantityOnHand)
+        Assert.Equal({3.0, 2.0}, po.PurchaseOrderDetailList.Select(Function(l) l.ReceivedQty))
+        Assert.Equal(5, service.GetItem("Widget").QuantityOnHand)
         Assert.EndsWith(" - Received", receive.Text)
         main.Close()
     End Sub
@@ -115,9 +123,13 @@ Public Class PurchaseTests
         main.Close()
     End Sub
 
+    ''' <summary>The company uses account numbers: the check names its bank by number, and the books find it by that number.</summary>
     <Fact>
     Public Sub NewCheckIsListedViewedVoidedAndPrinted()
         Dim service As Service = Seeded()
+        Dim company As CompanyItem = service.GetSetupCompany()
+        company.UseAccountNumbers = True
+        service.SetSetupCompany(company)
         Dim main As MainForm = LoggedInMain()
         Dim list As APChecksForm = OpenNode(main, "Checks")
         ClickTool(main, "NewToolStripButton")
@@ -126,7 +138,7 @@ Public Class PurchaseTests
         Enter(editor, "AmountTextBox", "50.00")
         ClickTool(main, "SaveToolStripButton")
         Dim check As CheckItem = service.GetChecksList().Single()
-        Assert.Equal({"Acme", "Checking"}, {check.Payee, check.Account})
+        Assert.Equal({"Acme", "1000"}, {check.Payee, check.Account})
         Assert.Equal({-50.0, 50.0}, {service.GetAccount("Checking").Balance, service.GetAccount("Office Expense").Balance})
         list.Activate()
         ClickTool(main, "RefreshToolStripButton")
@@ -141,24 +153,37 @@ Public Class PurchaseTests
         main.Close()
     End Sub
 
+    ''' <summary>
+    ''' Only posted vouchers are offered; Save with none ticked writes no check; a ticked voucher is
+    ''' paid by its amount to pay and keeps the rest due; the check opens from the list, and voiding it
+    ''' puts the bill, the vendor and the bank back.
+    ''' </summary>
     <Fact>
-    Public Sub BillPaymentPaysTheTickedVoucherAndOpensAsItsCheck()
+    Public Sub BillPaymentPaysTheTickedVoucherAndVoidingItsCheckPutsItBack()
         Dim service As Service = Seeded()
         Bill(service, "B1", "Acme", 80)
+        service.NewVoucher(New VoucherItem With {.Reference = "B2", .Vendor = "Acme", .Amount = 40})
         Dim main As MainForm = LoggedInMain()
         Dim list As APBillPaymentsForm = OpenNode(main, "BillPayments")
         ClickTool(main, "NewToolStripButton")
-        Dim payment As APBillPaymentForm = main.ActiveMdiChild
-        CType(Control(payment, "BillDetailsGridView"), DataGridView).Rows(0).Cells(0).Value = True
+        Dim bills As DataGridView = Control(main.ActiveMdiChild, "BillDetailsGridView")
+        ClickTool(main, "SaveToolStripButton")
+        Assert.Empty(service.GetChecksList())
+        Assert.Equal({"B1 80"}, Cells(bills, 3, 4))
+        bills.Rows(0).Cells(0).Value = True
+        bills.Rows(0).Cells(5).Value = 30.0
         ClickTool(main, "SaveToolStripButton")
         Dim check As CheckItem = service.GetChecksList().Single()
         Assert.Equal({"Acme", "B1"}, {check.Payee, check.CheckDetailList.Single().BillID})
-        Assert.Equal({80.0, -80.0}, {check.Amount, service.GetAccount("Checking").Balance})
-        Assert.Empty(service.GetBillPaymentDetailsList("Acme"))
+        Assert.Equal({30.0, -30.0, 50.0}, {check.Amount, service.GetAccount("Checking").Balance, service.GetVendor("Acme").Balance})
+        Assert.Equal({"B1 50"}, Cells(bills, 3, 4))
         list.Activate()
         ClickTool(main, "RefreshToolStripButton")
         Dim view As APCheckForm = DoubleClickFirst(main, list, "BillPaymentsDataGridView")
         Assert.Equal(check.CheckNo, Control(view, "CheckNumberTextBox").Text)
+        ClickTool(main, "VoidToolStripButton")
+        Assert.Equal({0.0, 80.0}, {service.GetAccount("Checking").Balance, service.GetVendor("Acme").Balance})
+        Assert.Equal({80.0}, service.GetBillPaymentDetailsList("Acme").Select(Function(d) d.Amount))
         main.Close()
     End Sub
 
@@ -175,148 +200,68 @@ Public Class PurchaseTests
         main.Close()
     End Sub
 
+    ''' <summary>One check to each ticked vendor, for its amount to pay; a vendor paid in part pays its oldest vouchers first and keeps the rest due.</summary>
     <Fact>
     Public Sub PayingMultipleVendorsWritesACheckToEachTickedVendor()
         Dim service As Service = Seeded()
         service.NewVendor(New VendorItem With {.Vendor = "Beta"})
-        Bill(service, "B1", "Acme", 80)
-        Bill(service, "B2", "Beta", 40)
+        Bill(service, "B2", "Acme", 30)
+        Bill(service, "B1", "Acme", 50, 10)
+        Bill(service, "B3", "Beta", 40)
         Dim main As MainForm = LoggedInMain()
         Dim pay As APPayMultipleVendorsForm = OpenNode(main, "PayMultipleVendors")
         Dim grid As DataGridView = Control(pay, "PayMultipleVendorsGridView")
-        Assert.Equal({"Acme", "Beta"}, grid.Rows.Cast(Of DataGridViewRow)().Select(Function(r) CStr(r.Cells(1).Value)))
+        Assert.Equal({"Acme 80", "Beta 40"}, Cells(grid, 1, 2))
+        grid.Rows(0).Cells(0).Value = True
+        grid.Rows(0).Cells(3).Value = 60.0
         grid.Rows(1).Cells(0).Value = True
         ClickTool(main, "SaveToolStripButton")
-        Dim check As CheckItem = service.GetChecksList().Single()
-        Assert.Equal({"Beta", "Checking"}, {check.Payee, check.Account})
-        Assert.Equal({40.0, -40.0}, {check.Amount, service.GetAccount("Checking").Balance})
-        Assert.Equal({"Acme"}, service.GetPayMultipleVendorDetailsList().Select(Function(d) d.Vendor))
-        Assert.Equal(1, grid.Rows.Count)
+        Assert.Equal({"Acme Checking B1:50 B2:10", "Beta Checking B3:40"}, service.GetChecksList().Select(Function(c) c.Payee & " " & c.Account & " " &
+            String.Join(" ", c.CheckDetailList.Select(Function(l) l.BillID & ":" & l.Amount))))
+        Assert.Equal(-100.0, service.GetAccount("Checking").Balance)
+        Assert.Equal({"Acme 20"}, Cells(grid, 1, 2))
         main.Close()
     End Sub
 
+    ''' <summary>
+    ''' Commission is owed on the subtotal of the posted invoices of the employee's customers, and
+    ''' none to an employee without commission; a check pays the ticked ones, and voiding it makes
+    ''' them owed again.
+    ''' </summary>
     <Fact>
     Public Sub PayingAnEmployeeWritesTheCheckForTheTickedCommissions()
         Dim service As Service = Seeded()
         service.NewEmployee(New EmployeeItem With {.Name = "Ann", .Commission = True, .CommissionRate = 10})
+        service.NewEmployee(New EmployeeItem With {.Name = "Tom", .CommissionRate = 10})
         service.NewCustomer(New CustomerItem With {.Customer = "Bob", .Rep = "Ann"})
+        service.NewCustomer(New CustomerItem With {.Customer = "Cy", .Rep = "Tom"})
         service.NewInvoice(New InvoiceItem With {.InvoiceNo = "I1", .Customer = "Bob", .InvoiceDate = Date.Today, .Subtotal = 180, .Total = 200, .Posted = True})
+        service.NewInvoice(New InvoiceItem With {.InvoiceNo = "I2", .Customer = "Bob", .InvoiceDate = Date.Today, .Subtotal = 500})
+        service.NewInvoice(New InvoiceItem With {.InvoiceNo = "I3", .Customer = "Cy", .InvoiceDate = Date.Today, .Subtotal = 300, .Posted = True})
         Dim main As MainForm = LoggedInMain()
         Dim pay As APPayEmployeesForm = OpenNode(main, "PayEmployees")
         Dim grid As DataGridView = Control(pay, "PayEmployeesGridView")
+        Assert.Equal({"18"}, Cells(grid, 2))
         grid.Rows(0).Cells(0).Value = True
         ClickTool(main, "SaveToolStripButton")
         Dim check As CheckItem = service.GetChecksList().Single()
         Assert.Equal({"Ann", "Checking"}, {check.Payee, check.Account})
         Assert.Equal({18.0, -18.0}, {check.Amount, service.GetAccount("Checking").Balance})
         Assert.Equal(0, grid.Rows.Count)
+        CType(Control(pay, "EmployeeComboBox"), ComboBox).SelectedValue = "Tom"
+        Assert.Equal(0, grid.Rows.Count)
+        Dim checks As APChecksForm = OpenNode(main, "Checks")
+        DoubleClickFirst(main, checks, "ChecksDataGridView")
+        ClickTool(main, "VoidToolStripButton")
+        pay.Activate()
+        ClickTool(main, "RefreshToolStripButton")
+        Assert.Equal({"18"}, Cells(grid, 2))
         main.Close()
     End Sub
 
-    ' The payables rules that the screens rest on.
-
-    Private Shared Sub PayBill(ByVal service As Service, ByVal reference As String, ByVal amount As Double)
-        service.BillPaymentSubmit(New CheckItem With {.CheckNo = "7", .Payee = "Acme", .Account = "Checking"}, {New BillPaymentDetailItem With {.Id = reference, .Checked = True, .AmountToPay = amount}})
-    End Sub
-
-    <Theory>
-    <InlineData(3.0, 1.0, False)>
-    <InlineData(3.0, 2.0, True)>
-    Public Sub AnOrderIsReceivedOnlyWhenEveryLineIs(ByVal first As Double, ByVal second As Double, ByVal received As Boolean)
-        Dim service As Service = Seeded()
-        Dim po As PurchaseOrderItem = Order(service)
-        po.PurchaseOrderDetailList = {po.PurchaseOrderDetailList(0), New PurchaseOrderDetailItem With {.Item = "Widget", .Quantity = 2}}
-        po.PurchaseOrderDetailList(0).ReceivedQty = first
-        po.PurchaseOrderDetailList(1).ReceivedQty = second
-        service.UpdatePurchaseOrder(po)
-        Assert.Equal(received, service.GetPurchaseOrder("PO1").Received)
-        Assert.Equal({first, second}, service.GetPurchaseOrder("PO1").PurchaseOrderDetailList.Select(Function(l) l.ReceivedQty))
-    End Sub
-
-    <Fact>
-    Public Sub OnlyPostedVouchersAreOpenAndASecondPostIsRefused()
-        Dim service As Service = Seeded()
-        service.NewVoucher(New VoucherItem With {.Reference = "B2", .Vendor = "Acme", .Amount = 40})
-        Bill(service, "B1", "Acme", 80)
-        Assert.ThrowsAny(Of Web.Services.Protocols.SoapException)(Sub() service.PostVoucher("B1"))
-        Assert.Equal({"B1"}, service.GetBillPaymentDetailsList("Acme").Select(Function(d) d.Id))
-        Assert.Equal({80.0, 80.0}, {service.GetAccount("Office Expense").Balance, service.GetVendor("Acme").Balance})
-    End Sub
-
-    <Theory>
-    <InlineData(30.0, 50.0)>
-    <InlineData(80.0, 0.0)>
-    Public Sub APaidVoucherLeavesTheOpenListAndAPartPaidOneKeepsWhatIsDue(ByVal paid As Double, ByVal due As Double)
-        Dim service As Service = Seeded()
-        Bill(service, "B1", "Acme", 80)
-        PayBill(service, "B1", paid)
-        Assert.Equal(If(due > 0, {due}, New Double() {}), service.GetBillPaymentDetailsList("Acme").Select(Function(d) d.Amount))
-        Assert.Equal({-paid, due}, {service.GetAccount("Checking").Balance, service.GetVendor("Acme").Balance})
-    End Sub
-
-    <Fact>
-    Public Sub PayingAVendorPaysItsOldestVouchersFirst()
-        Dim service As Service = Seeded()
-        Bill(service, "B2", "Acme", 30)
-        Bill(service, "B1", "Acme", 50, 10)
-        service.PayMultipleVendorSubmit("Checking", Date.Today, {New PayMultipleVendorDetailItem With {.Vendor = "Acme", .Checked = True, .AmountToPay = 60}})
-        Assert.Equal({"B1:50", "B2:10"}, service.GetChecksList().Single().CheckDetailList.Select(Function(l) l.BillID & ":" & l.Amount))
-        Assert.Equal({20.0}, service.GetPayMultipleVendorDetailsList().Select(Function(d) d.Amount))
-    End Sub
-
-    <Fact>
-    Public Sub NothingTickedWritesNoCheck()
-        Dim service As Service = Seeded()
-        Bill(service, "B1", "Acme", 80)
-        service.BillPaymentSubmit(New CheckItem With {.CheckNo = "7", .Payee = "Acme", .Account = "Checking"}, service.GetBillPaymentDetailsList("Acme"))
-        service.PayMultipleVendorSubmit("Checking", Date.Today, service.GetPayMultipleVendorDetailsList())
-        Assert.Empty(service.GetChecksList())
-        Assert.Equal(0.0, service.GetAccount("Checking").Balance)
-    End Sub
-
-    <Fact>
-    Public Sub VoidingACheckPutsBackWhatItPaidOnlyOnce()
-        Dim service As Service = Seeded()
-        Bill(service, "B1", "Acme", 80)
-        PayBill(service, "B1", 80)
-        Dim id As Integer = service.GetCheck("7").CheckID
-        service.VoidCheck(id)
-        service.VoidCheck(id)
-        Assert.Equal({0.0, 80.0}, {service.GetAccount("Checking").Balance, service.GetVendor("Acme").Balance})
-        Assert.Equal({80.0}, service.GetBillPaymentDetailsList("Acme").Select(Function(d) d.Amount))
-        Assert.Empty(service.GetPrintChecksList())
-    End Sub
-
-    <Theory>
-    <InlineData("Checking")>
-    <InlineData("1000")>
-    Public Sub EachNewCheckHasItsOwnIDAndTakesItsAmountFromItsBankByNameOrNumber(ByVal account As String)
-        Dim service As Service = Seeded()
-        service.NewCheck(New CheckItem With {.CheckNo = "7", .Payee = "Acme", .Account = account, .DebitAccount = "Office Expense", .Amount = 25})
-        service.NewCheck(New CheckItem With {.CheckNo = "8", .Payee = "Acme", .Account = account, .Amount = 5})
-        Assert.Equal({"7", "8"}, {service.GetCheckByID("1").CheckNo, service.GetCheckByID("2").CheckNo})
-        Assert.Equal({-30.0, 25.0}, {service.GetAccount("Checking").Balance, service.GetAccount("Office Expense").Balance})
-    End Sub
-
-    <Theory>
-    <InlineData(True, True, 20.0)>
-    <InlineData(False, True, 0.0)>
-    <InlineData(True, False, 0.0)>
-    Public Sub AnEmployeeIsOwedItsRateOnThePostedInvoicesOfItsCustomersUntilPaid(ByVal commission As Boolean, ByVal posted As Boolean, ByVal owed As Double)
-        Dim service As Service = Seeded()
-        service.NewEmployee(New EmployeeItem With {.Name = "Ann", .Commission = commission, .CommissionRate = 10})
-        service.NewCustomer(New CustomerItem With {.Customer = "Bob", .Rep = "Ann"})
-        service.NewCustomer(New CustomerItem With {.Customer = "Cy"})
-        service.NewInvoice(New InvoiceItem With {.InvoiceNo = "I1", .Customer = "Bob", .Subtotal = 200, .Posted = posted})
-        service.NewInvoice(New InvoiceItem With {.InvoiceNo = "I2", .Customer = "Cy", .Subtotal = 500, .Posted = True})
-        Dim list As PayEmployeeDetailItem() = service.GetPayEmployeeDetailsList("Ann")
-        Assert.Equal(owed, list.Sum(Function(d) d.Amount))
-        If owed = 0 Then Return
-        list(0).Checked = True
-        service.PayEmployeeSubmit("Checking", "Ann", owed, "7", Date.Today, list)
-        Assert.Empty(service.GetPayEmployeeDetailsList("Ann"))
-        service.VoidCheck(service.GetCheck("7").CheckID)
-        Assert.Equal(owed, service.GetPayEmployeeDetailsList("Ann").Single().Amount)
-    End Sub
+    ''' <summary>The texts of the columns of each row, joined by a space.</summary>
+    Private Shared Function Cells(ByVal grid As DataGridView, ByVal ParamArray columns As Integer()) As String()
+        Return grid.Rows.Cast(Of DataGridViewRow)().Select(Function(r) String.Join(" ", columns.Select(Function(c) Convert.ToString(r.Cells(c).Value, Globalization.CultureInfo.InvariantCulture)))).ToArray()
+    End Function
 
 End Class

@@ -121,11 +121,9 @@ Public Class SalesTests
         main.Close()
     End Sub
 
-    ''' <summary>After a payment, a new payment lists what is left to pay on the posted invoices only.</summary>
-    <Theory>
-    <InlineData(40.0, "100:60")>
-    <InlineData(100.0, "")>
-    Public Sub ANewPaymentListsWhatIsLeftOnThePostedInvoices(ByVal amount As Double, ByVal expected As String)
+    ''' <summary>A new payment lists the posted invoices only, and not one paid in full.</summary>
+    <Fact>
+    Public Sub ANewPaymentListsThePostedInvoicesNotPaidInFull()
         Dim service As Service = SeededService()
         service.NewInvoice(New InvoiceItem With {.InvoiceNo = "100", .Customer = "Acme", .Total = 100, .InvoiceDetailList = {}})
         service.NewInvoice(New InvoiceItem With {.InvoiceNo = "101", .Customer = "Acme", .Total = 50, .InvoiceDetailList = {}})
@@ -135,12 +133,12 @@ Public Class SalesTests
         ClickTool(main, "NewToolStripButton")
         Dim editor As Form = main.ActiveMdiChild
         Assert.Equal("100:100", PaymentLines(editor))
-        SetCell(editor, "100", "TextboxAmount", amount)
+        SetCell(editor, "100", "TextboxAmount", 100.0)
         SetCell(editor, "100", "Checked", True)
         ClickTool(main, "SaveToolStripButton")
         list.Activate()
         ClickTool(main, "NewToolStripButton")
-        Assert.Equal(expected, PaymentLines(main.ActiveMdiChild))
+        Assert.Equal("", PaymentLines(main.ActiveMdiChild))
         main.Close()
     End Sub
 

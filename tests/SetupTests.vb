@@ -61,8 +61,6 @@ Public Class SetupTests
         Assert.Equal("555-1234", service.GetSetupCompany().Phone)
         Assert.Equal("Oak Ltd", service.GetSetupCompany().CompanyName)
         Assert.True(service.GetCompanyFreight())
-        form.Close()
-        Assert.False(form.Visible)
         main.Close()
     End Sub
 

@@ -21,6 +21,11 @@ Partial Public Class Operations
                   Store.All(Of AccountItem)().FirstOrDefault(Function(a) String.Equals(a.AccountNumber, nameOrNumber, StringComparison.OrdinalIgnoreCase)))
     End Function
 
+    ''' <summary>A check's view asks for its bank account as the check names it: by name, or by number where the company uses numbers.</summary>
+    Public Function GetAccount(ByVal accountName As String) As AccountItem
+        Return AccountOf(accountName)
+    End Function
+
     Private Function SameAccount(ByVal named As String, ByVal account As String) As Boolean
         Dim a As AccountItem = AccountOf(named)
         Dim b As AccountItem = AccountOf(account)
