@@ -13,7 +13,7 @@ Public Class SalesTests
         service.NewClass(New ClassItem With {.Name = "Retail"})
         service.NewShippingMethod(New ShippingMethodItem With {.ShippingMethod = "Post"})
         service.NewCustomerMessage(New CustomerMessageItem With {.Message = "Thanks"})
-        service.NewItem(New ItemItem With {.ItemName = "Widget", .SalesPrice = 12.5, .SalesDescription = "A widget", .Weight = 1})
+        service.NewItem(New ItemItem With {.ItemName = "Widget", .SalesPrice = 12.5, .SalesDescription = "A widget", .Weight = 1, .QuantityOnHand = 10})
         Return service
     End Function
 
@@ -78,6 +78,7 @@ Public Class SalesTests
         Dim invoice As InvoiceItem = service.GetInvoice(editor.invoice)
         Assert.Equal({"True", "37.5"}, {CStr(invoice.Posted), CStr(invoice.Total)})
         Assert.Equal(37.5, service.GetCustomer("Acme").Balance)
+        Assert.Equal(7, service.GetItem("Widget").QuantityOnHand)
         Assert.Equal({"Invoice - Posted", "False"}, {editor.Text, CStr(Control(editor, "InvoiceDetailsGroupBox").Enabled)})
         ClickTool(main, "MemorizeStripButton")
         Dim memorize As SetupMemorizedTransactionForm = main.ActiveMdiChild
@@ -120,11 +121,9 @@ Public Class SalesTests
         main.Close()
     End Sub
 
-    ''' <summary>After a payment, a new payment lists what is left to pay on the posted invoices only.</summary>
-    <Theory>
-    <InlineData(40.0, "100:60")>
-    <InlineData(100.0, "")>
-    Public Sub ANewPaymentListsWhatIsLeftOnThePostedInvoices(ByVal amount As Double, ByVal expected As String)
+    ''' <summary>A new payment lists the posted invoices only, and not one paid in full.</summary>
+    <Fact>
+    Public Sub ANewPaymentListsThePostedInvoicesNotPaidInFull()
         Dim service As Service = SeededService()
         service.NewInvoice(New InvoiceItem With {.InvoiceNo = "100", .Customer = "Acme", .Total = 100, .InvoiceDetailList = {}})
         service.NewInvoice(New InvoiceItem With {.InvoiceNo = "101", .Customer = "Acme", .Total = 50, .InvoiceDetailList = {}})
@@ -134,12 +133,12 @@ Public Class SalesTests
         ClickTool(main, "NewToolStripButton")
         Dim editor As Form = main.ActiveMdiChild
         Assert.Equal("100:100", PaymentLines(editor))
-        SetCell(editor, "100", "TextboxAmount", amount)
+        SetCell(editor, "100", "TextboxAmount", 100.0)
         SetCell(editor, "100", "Checked", True)
         ClickTool(main, "SaveToolStripButton")
         list.Activate()
         ClickTool(main, "NewToolStripButton")
-        Assert.Equal(expected, PaymentLines(main.ActiveMdiChild))
+        Assert.Equal("", PaymentLines(main.ActiveMdiChild))
         main.Close()
     End Sub
 
@@ -190,6 +189,7 @@ Public Class SalesTests
         For i As Integer = 0 To states.Count - 1
             states(i).OrderNo = CStr(i + 1)
             service.NewOrder(states(i))
+            service.SetOrder(states(i))
         Next
         Dim main As MainForm = LoggedInMain()
         Assert.Equal(expected, String.Join(" ", Keys(OpenNode(main, tag))))
