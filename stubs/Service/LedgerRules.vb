@@ -66,12 +66,13 @@ Partial Public Class Operations
     End Function
 
     ''' <summary>
-    ''' Posts the document once, and its lines (LinesOf) are then in the books; refused when it is
-    ''' posted already or a line names an account that is not present.
+    ''' Posts the document once, and its lines (LinesOf) are then in the books; refused when a line
+    ''' names an account that is not present. A document posted already (from another window of it)
+    ''' is left as it is, and Nothing is returned.
     ''' </summary>
-    Private Function Post(Of T)(ByVal id As String, ByVal what As String) As T
+    Private Function Post(Of T)(ByVal id As String) As T
         Dim document As Object = Store.Stored(Of T)(id)
-        If document.Posted Then Throw New InvalidOperationException("The " & what & " '" & id & "' is already posted.")
+        If document.Posted Then Return Nothing
         Dim missing As Line = LinesOf(document).FirstOrDefault(Function(l) AccountOf(l.Account) Is Nothing)
         If missing IsNot Nothing Then Throw New ArgumentException("The account '" & missing.Account & "' is not present.")
         document.Posted = True
@@ -79,17 +80,18 @@ Partial Public Class Operations
     End Function
 
     Public Sub PostJournalEntry(ByVal id As String)
-        Post(Of JournalEntryItem)(id, "journal entry")
+        Post(Of JournalEntryItem)(id)
     End Sub
 
     ''' <summary>The transfer moves its amount from one account to the other, as it was saved with them.</summary>
     Public Sub PostTransfer(ByVal id As String, ByVal amount As Double, ByVal fromaccount As String, ByVal toaccount As String)
-        Post(Of TransferItem)(id, "transfer")
+        Post(Of TransferItem)(id)
     End Sub
 
     ''' <summary>Debits the adjustment account with its value; each line's item takes its new quantity and value.</summary>
     Public Sub PostAdjustment(ByVal id As String, ByVal value As Double, ByVal accountID As String)
-        Dim adjustment As AdjustmentItem = Post(Of AdjustmentItem)(id, "adjustment")
+        Dim adjustment As AdjustmentItem = Post(Of AdjustmentItem)(id)
+        If adjustment Is Nothing Then Return
         For Each line As AdjustmentDetailItem In If(adjustment.AdjustmentDetailList, {})
             Dim item As ItemItem = Store.Find(Of ItemItem)(line.Item)
             If item Is Nothing Then Continue For

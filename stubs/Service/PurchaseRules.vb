@@ -30,7 +30,8 @@ Partial Public Class Operations
 
     ''' <summary>Posts the voucher: its vendor's balance takes its amount, and it is an open bill until paid.</summary>
     Public Sub PostVoucher(ByVal id As String)
-        Dim voucher As VoucherItem = Post(Of VoucherItem)(id, "voucher")
+        Dim voucher As VoucherItem = Post(Of VoucherItem)(id)
+        If voucher Is Nothing Then Return
         voucher.DueAmount = voucher.Amount - voucher.PayAmount
         AddToVendor(voucher.Vendor, voucher.Amount)
     End Sub

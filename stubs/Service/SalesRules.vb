@@ -103,7 +103,8 @@ Partial Public Class Operations
 
     ''' <summary>Posts the invoice: the customer then owes its total, and the items sold leave the stock.</summary>
     Public Sub PostInvoice(ByVal id As String)
-        Dim invoice As InvoiceItem = Post(Of InvoiceItem)(id, "invoice")
+        Dim invoice As InvoiceItem = Post(Of InvoiceItem)(id)
+        If invoice Is Nothing Then Return
         AddToCustomer(invoice.Customer, invoice.Total)
         For Each line As InvoiceDetailItem In Lines(invoice.InvoiceDetailList)
             Dim item As ItemItem = Store.Find(Of ItemItem)(line.Item)
@@ -113,7 +114,8 @@ Partial Public Class Operations
 
     ''' <summary>Posts the credit: the customer then owes its total less.</summary>
     Public Sub PostCredit(ByVal id As String)
-        Dim credit As CreditItem = Post(Of CreditItem)(id, "credit")
+        Dim credit As CreditItem = Post(Of CreditItem)(id)
+        If credit Is Nothing Then Return
         AddToCustomer(credit.Customer, -credit.Total)
     End Sub
 #End Region
