@@ -27,7 +27,11 @@ Public Class APBillPaymentForm
         checkItem.CheckDetailList = New List(Of MelvatoOnlineWebService.CheckDetailItem)().ToArray
 
         Me.CheckItemBindingSource.DataSource = checkItem
+        ' Under Mono a grid whose current row lies past the end of a shorter list throws, so it lets
+        ' go of the old list first and is bound again after.
+        Me.BillDetailsGridView.DataSource = Nothing
         Me.BillPaymentDetailItemBindingSource.DataSource = Me.service.GetBillPaymentDetailsList(VendorComboBox.SelectedValue.ToString)
+        Me.BillDetailsGridView.DataSource = Me.BillPaymentDetailItemBindingSource
         Me.ReferenceTextBox.Text = Me.service.GetNewDocumentNumber("BP")
 
         Common.ToolBar(CType(Me.ParentForm, MainForm), False, True, True, False, False, False, False, False, False)
@@ -39,7 +43,10 @@ Public Class APBillPaymentForm
         If (Not Me.VendorComboBox.SelectedItem Is Nothing) And (Not Me.CheckItemBindingSource.Current Is Nothing) Then
             Me.AddressTextBox.Text = Me.VendorComboBox.SelectedItem.Address1
             Me.CheckItemBindingSource.DataSource.Address = Me.VendorComboBox.SelectedItem.Address1
+            ' Under Mono the grid lets go of the old list first, as in Load.
+            Me.BillDetailsGridView.DataSource = Nothing
             Me.BillPaymentDetailItemBindingSource.DataSource = Me.service.GetBillPaymentDetailsList(VendorComboBox.SelectedValue.ToString)
+            Me.BillDetailsGridView.DataSource = Me.BillPaymentDetailItemBindingSource
             Me.BillDetailsGridView.Refresh()
         End If
     End Sub

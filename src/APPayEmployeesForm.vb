@@ -16,8 +16,12 @@ Public Class APPayEmployeesForm
 
         CheckNumberTextBox.Text = service.GetNewDocumentNumber("CHECK")
 
+        ' Under Mono a grid whose current row lies past the end of a shorter list throws, so it lets
+        ' go of the old list first and is bound again after.
+        PayEmployeesGridView.DataSource = Nothing
         ' An empty employee list leaves SelectedValue Nothing, so ToString throws here.
         PayEmployeeDetailItemBindingSource.DataSource = service.GetPayEmployeeDetailsList(EmployeeComboBox.SelectedValue.ToString)
+        PayEmployeesGridView.DataSource = PayEmployeeDetailItemBindingSource
         AmountTextBox.Text = "0.00"
 
         Common.ToolBar(ParentForm, False, True, True, False, False, False, False, False, False)
@@ -68,7 +72,10 @@ Public Class APPayEmployeesForm
 
     Private Sub EmployeeComboBox_SelectedValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles EmployeeComboBox.SelectedValueChanged
         If EmployeeComboBox.SelectedItem IsNot Nothing Then
+            ' Under Mono the grid lets go of the old list first, as in Load.
+            PayEmployeesGridView.DataSource = Nothing
             PayEmployeeDetailItemBindingSource.DataSource = service.GetPayEmployeeDetailsList(EmployeeComboBox.SelectedValue.ToString)
+            PayEmployeesGridView.DataSource = PayEmployeeDetailItemBindingSource
             PayEmployeesGridView.Refresh()
         End If
     End Sub

@@ -14,7 +14,11 @@ Public Class APPayMultipleVendorsForm
         Else
             Me.AccountComboBox.ValueMember = "AccountName"
         End If
+        ' Under Mono a grid whose current row lies past the end of a shorter list throws, so it lets
+        ' go of the old list first and is bound again after.
+        Me.PayMultipleVendorsGridView.DataSource = Nothing
         Me.PayMultipleVendorDetailItemBindingSource.DataSource = Me.service.GetPayMultipleVendorDetailsList
+        Me.PayMultipleVendorsGridView.DataSource = Me.PayMultipleVendorDetailItemBindingSource
         Me.AmountTextBox.Text = "0.00"
         Common.ToolBar(Me.ParentForm, False, True, True, False, False, False, False, False, False)
     End Sub

@@ -63,9 +63,10 @@ Public Class APPurchaseOrderForm
             End If
         End If
         ' Under Mono the designer's binding of the lines to the order does not hold, so the lines
-        ' are bound here and the grid bound again to map its columns to their fields.
-        PurchaseOrderDetailListBindingSource.DataSource = PurchaseOrderItemBindingSource.DataSource.PurchaseOrderDetailList
+        ' are bound here and the grid bound again to map its columns to their fields; it lets go
+        ' of the old lines first, as a shorter list past its current row throws.
         PurchaseOrderDetailsGridView.DataSource = Nothing
+        PurchaseOrderDetailListBindingSource.DataSource = PurchaseOrderItemBindingSource.DataSource.PurchaseOrderDetailList
         PurchaseOrderDetailsGridView.DataSource = PurchaseOrderDetailListBindingSource
 
         Calculate()
@@ -220,7 +221,10 @@ Public Class APPurchaseOrderForm
             items.RemoveAt(PurchaseOrderDetailsGridView.SelectedRows.Item(0).Index)
         End If
         purchaseOrderItem.PurchaseOrderDetailList = items.ToArray
+        ' Under Mono the grid lets go of the old list first, as in Load.
+        PurchaseOrderDetailsGridView.DataSource = Nothing
         PurchaseOrderDetailListBindingSource.DataSource = purchaseOrderItem.PurchaseOrderDetailList
+        PurchaseOrderDetailsGridView.DataSource = PurchaseOrderDetailListBindingSource
         Calculate()
         ClearDetailFields()
 

@@ -66,9 +66,10 @@ Public Class APVoucherForm
             End If
         End If
         ' Under Mono the designer's binding of the lines to the voucher does not hold, so the lines
-        ' are bound here and the grid bound again to map its columns to their fields.
-        VoucherDetailListBindingSource.DataSource = VoucherItemBindingSource.DataSource.VoucherDetailList
+        ' are bound here and the grid bound again to map its columns to their fields; it lets go
+        ' of the old lines first, as a shorter list past its current row throws.
         VoucherDetailsGridView.DataSource = Nothing
+        VoucherDetailListBindingSource.DataSource = VoucherItemBindingSource.DataSource.VoucherDetailList
         VoucherDetailsGridView.DataSource = VoucherDetailListBindingSource
         'Calculating.
         Calculate()
@@ -233,8 +234,11 @@ Public Class APVoucherForm
             newVouchDetails.RemoveAt(VoucherDetailsGridView.SelectedRows(0).Index)
             'Setting the new detail item list on the voucher object.
             .VoucherDetailList = newVouchDetails.ToArray
+            ' Under Mono the grid lets go of the old list first, as in Load.
+            VoucherDetailsGridView.DataSource = Nothing
             'Setting the new detail item list as the BindingSource datasource.
             VoucherDetailListBindingSource.DataSource = .VoucherDetailList
+            VoucherDetailsGridView.DataSource = VoucherDetailListBindingSource
             'Calculate code
             Calculate()
             'Clear Detail Form Fields

@@ -14,6 +14,10 @@ Public Class ARInvoiceForm
     Public invoice As String = String.Empty
 
     Private Sub ARInvoiceForm_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
+        ' A customer may have no ship-to address. Mono writes the empty Ship To box back as DBNull,
+        ' which a string refuses, and then the box can't be left nor the form closed; so it is
+        ' written back as Nothing.
+        ShipToComboBox.DataBindings("SelectedValue").DataSourceNullValue = Nothing
         ' Setting DataSource selects the first customer and raises SelectedValueChanged, which
         ' fills ShipToComboBox before the new-invoice branch reads it.
         CustomerComboBox.DisplayMember = "Customer"

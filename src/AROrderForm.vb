@@ -21,6 +21,10 @@ Public Class AROrderForm
     Private Sub AROrderForm_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
 
         Dim mf As MainForm
+        ' A customer may have no ship-to address. Mono writes the empty Ship To box back as DBNull,
+        ' which a string refuses, and then the box can't be left nor the form closed; so it is
+        ' written back as Nothing.
+        ShipToComboBox.DataBindings("SelectedValue").DataSourceNullValue = Nothing
 
         CustomerComboBox.DisplayMember = "Customer"
         CustomerComboBox.ValueMember = "Customer"

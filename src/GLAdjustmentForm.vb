@@ -12,6 +12,10 @@ Public Class GLAdjustmentForm
         ' name.
         Me.AdjustmentAccountComboBox.ValueMember = "AccountName"
 
+        ' Under Mono the detail boxes of a second adjustment window in a session are never given the
+        ' binding context, so Current Value stays empty and parsing it fails; a context of their own
+        ' binds them.
+        AdjustmentDetailsGroupBox.BindingContext = New BindingContext()
         ' Setting data source for ItemComboBox
         Me.ItemComboBox.DataSource = service.GetItemsList()
         Me.ItemComboBox.DisplayMember = "ItemName"
@@ -54,9 +58,10 @@ Public Class GLAdjustmentForm
             End If
         End If
         ' Under Mono the designer's binding of the lines to the document does not hold, so the lines
-        ' are bound here and the grid bound again to map its columns to their fields.
-        AdjustmentDetailListBindingSource.DataSource = AdjustmentItemBindingSource.DataSource.AdjustmentDetailList
+        ' are bound here and the grid bound again to map its columns to their fields; it lets go
+        ' of the old lines first, as a shorter list past its current row throws.
         AdjustmentDetailsGridView.DataSource = Nothing
+        AdjustmentDetailListBindingSource.DataSource = AdjustmentItemBindingSource.DataSource.AdjustmentDetailList
         AdjustmentDetailsGridView.DataSource = AdjustmentDetailListBindingSource
 
         Calculate()
@@ -218,7 +223,10 @@ Public Class GLAdjustmentForm
 
         adjustmentItem.AdjustmentDetailList = newAdjustmentDetailList.ToArray
 
+        ' Under Mono the grid lets go of the old list first, as in Load.
+        AdjustmentDetailsGridView.DataSource = Nothing
         AdjustmentDetailListBindingSource.DataSource = adjustmentItem.AdjustmentDetailList
+        AdjustmentDetailsGridView.DataSource = AdjustmentDetailListBindingSource
 
         Calculate()
         ClearDetailFields()

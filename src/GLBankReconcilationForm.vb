@@ -34,6 +34,10 @@ Public Class GLBankReconcilationForm
     End Sub
 
     Public Sub RefreshForm()
+        ' Under Mono a grid whose current row lies past the end of a shorter list throws, so
+        ' each lets go of the old list first and is bound again after.
+        CreditsDataGridView.DataSource = Nothing
+        DebitsDataGridView.DataSource = Nothing
         ' An account must be selected. Items are fetched by AccountName, while the combo shows
         ' AccountNumber.
         BankReconcilationCreditItemBindingSource.DataSource = service.GetBankRecCredits(AccountComboBox.SelectedItem.AccountName.ToString)
@@ -48,6 +52,8 @@ Public Class GLBankReconcilationForm
         For Each Item As MelvatoOnlineWebService.BankReconcilationItem In BankReconcilationDebitItemBindingSource.DataSource
             NegTotalDebitsTextBox.Text = (Double.Parse(NegTotalDebitsTextBox.Text) + Item.Amount).ToString
         Next
+        CreditsDataGridView.DataSource = BankReconcilationCreditItemBindingSource
+        DebitsDataGridView.DataSource = BankReconcilationDebitItemBindingSource
 
         Calculate()
     End Sub

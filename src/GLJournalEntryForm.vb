@@ -39,9 +39,10 @@ Public Class GLJournalEntryForm
             End If
         End If
         ' Under Mono the designer's binding of the lines to the document does not hold, so the lines
-        ' are bound here and the grid bound again to map its columns to their fields.
-        JournalEntryDetailListBindingSource.DataSource = JournalEntryItemBindingSource.DataSource.JournalEntryDetailList
+        ' are bound here and the grid bound again to map its columns to their fields; it lets go
+        ' of the old lines first, as a shorter list past its current row throws.
         JournalEntryDetailsGridView.DataSource = Nothing
+        JournalEntryDetailListBindingSource.DataSource = JournalEntryItemBindingSource.DataSource.JournalEntryDetailList
         JournalEntryDetailsGridView.DataSource = JournalEntryDetailListBindingSource
 
         Calculate()
@@ -193,7 +194,10 @@ Public Class GLJournalEntryForm
         End If
 
         journalEntryItem.JournalEntryDetailList = journalEntryDetailList.ToArray
+        ' Under Mono the grid lets go of the old list first, as in Load.
+        JournalEntryDetailsGridView.DataSource = Nothing
         JournalEntryDetailListBindingSource.DataSource = journalEntryItem.JournalEntryDetailList
+        JournalEntryDetailsGridView.DataSource = JournalEntryDetailListBindingSource
 
         Calculate()
         ClearDetailFields()

@@ -57,9 +57,13 @@ Public Class SetupCustomerForm
             Common.ToolBar(DirectCast(ParentForm, MainForm), False, True, True, True, False, False, False, False, False)
         End If
 
+        ' Under Mono a grid whose current row lies past the end of a shorter list throws, so it lets
+        ' go of the old list first and is bound again after.
+        ShipToDataGridView.DataSource = Nothing
         ' The list is read late-bound from the bound item, so it must be reassigned after either
         ' branch to point the grid at the current customer's ship-to array.
         CustomerShipToListBindingSource.DataSource = CustomerItemBindingSource.DataSource.CustomerShipToList
+        ShipToDataGridView.DataSource = CustomerShipToListBindingSource
     End Sub
 
     Public Sub Save()
@@ -333,7 +337,10 @@ Public Class SetupCustomerForm
 
         csList.RemoveAt(ShipToDataGridView.SelectedRows(0).Index)
         customerItem.CustomerShipToList = csList.ToArray
+        ' Under Mono the grid lets go of the old list first, as in Load.
+        ShipToDataGridView.DataSource = Nothing
         CustomerShipToListBindingSource.DataSource = customerItem.CustomerShipToList
+        ShipToDataGridView.DataSource = CustomerShipToListBindingSource
         FieldClear()
     End Sub
 End Class

@@ -30,9 +30,10 @@ Public Class SetupTaxGroupForm
         ' The grid's binding source is pointed straight at the current GroupDetails array, because
         ' Add, Remove and Clear replace that array rather than changing it in place. Mono's grid
         ' maps its columns to the lines' fields only when its own DataSource is set, so it is set
-        ' again here; otherwise every line's cells stay blank.
-        GroupDetailsBindingSource.DataSource = TaxGroupItemBindingSource.DataSource.GroupDetails
+        ' again here; otherwise every line's cells stay blank. It lets go of the old lines first, as
+        ' a shorter list past its current row throws.
         GroupDetailsGridView.DataSource = Nothing
+        GroupDetailsBindingSource.DataSource = TaxGroupItemBindingSource.DataSource.GroupDetails
         GroupDetailsGridView.DataSource = GroupDetailsBindingSource
     End Sub
 
@@ -194,7 +195,10 @@ Public Class SetupTaxGroupForm
         lista.RemoveAt(GroupDetailsGridView.SelectedRows(0).Index)
         taxGroup.GroupDetails = lista.ToArray
 
+        ' Under Mono the grid lets go of the old list first, as in Load.
+        GroupDetailsGridView.DataSource = Nothing
         GroupDetailsBindingSource.DataSource = taxGroup.GroupDetails
+        GroupDetailsGridView.DataSource = GroupDetailsBindingSource
 
         Dim totalPercent As Double = 0.0
 
