@@ -153,7 +153,7 @@ Partial Class GLAccountForm
         '
         'SubaccountOfComboBox
         '
-        Me.SubaccountOfComboBox.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.AccountBindingSource, "SubaccountOf", True))
+        Me.SubaccountOfComboBox.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.AccountBindingSource, "SubaccountOf", True) With {.DataSourceNullValue = Nothing})
         Me.SubaccountOfComboBox.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
         Me.SubaccountOfComboBox.FormattingEnabled = True
         Me.SubaccountOfComboBox.Items.AddRange(New Object() {"January", "February", "March", "April", "May", "June", "July", "August", "September", "October", "November", "December"})

@@ -19,8 +19,9 @@ Public Class LedgerAccountTests
         main.Close()
     End Sub
 
+    ''' <summary>A seeded account, under no other account, opens from the list as the program opens it, and its editor closes.</summary>
     <Fact>
-    Public Sub ASeededAccountOpensInItsEditorWithItsOpeningBalanceDate()
+    Public Sub ASeededAccountOpensInItsEditorWithItsOpeningBalanceDateAndCloses()
         FreshService()
         Dim main As MainForm = LoggedInMain()
         Dim grid As DataGridView = Control(OpenNode(main, "Accounts"), "AccountsDataGridView")
@@ -28,6 +29,8 @@ Public Class LedgerAccountTests
         Dim editor As GLAccountForm = main.ActiveMdiChild
         Assert.Equal("Checking", Control(editor, "NameTextBox").Text)
         Assert.Equal(#1/1/2024#, CType(Control(editor, "DateDateTimePicker"), DateTimePicker).Value)
+        editor.Close()
+        Assert.True(editor.IsDisposed)
         main.Close()
     End Sub
 
