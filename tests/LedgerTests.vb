@@ -55,9 +55,9 @@ Public Class LedgerTests
     End Sub
 
     <Fact>
-    Public Sub AdjustmentPostedFromTheToolbarBooksItsValueAndTheItemsNewQuantity()
+    Public Sub AdjustmentPostedFromTheToolbarBooksItsValueDifferenceAndTheItemsNewQuantity()
         Dim service As Service = FreshService()
-        service.NewItem(New ItemItem With {.ItemName = "Widget", .QuantityOnHand = 4, .TotalValue = 120, .PurchaseDescription = "A widget"})
+        service.NewItem(New ItemItem With {.ItemName = "Widget", .QuantityOnHand = 4, .TotalValue = 120, .PurchaseDescription = "A widget", .AssetAccount = "Inventory Asset"})
         Dim main As MainForm = LoggedInMain()
         OpenNode(main, "Adjustments")
         ClickTool(main, "NewToolStripButton")
@@ -69,10 +69,11 @@ Public Class LedgerTests
         ClickTool(main, "SaveToolStripButton")
         ClickTool(main, "PostToolStripButton")
         Assert.True(service.GetAdjustment("A1").Posted)
-        Assert.Equal(90.0, service.GetAccount("Office Expense").Balance)
+        Assert.Equal({30.0, -30.0}, {service.GetAccount("Office Expense").Balance, service.GetAccount("Inventory Asset").Balance})
         Assert.Equal({3.0, 90.0}, {service.GetItem("Widget").QuantityOnHand, service.GetItem("Widget").TotalValue})
         Assert.False(Control(editor, "AdjustmentDetailsGroupBox").Enabled)
-        Assert.Equal({"A1", "Inv Adjust", "90"}, RowText(OpenRegister(main, "Office Expense").Rows(0), 0, 1, 6))
+        Assert.Equal({"A1", "Inv Adjust", "30"}, RowText(OpenRegister(main, "Office Expense").Rows(0), 0, 1, 6))
+        Assert.Contains("<th>Total</th><th></th><th></th><th></th><th></th><th>30.00</th><th>30.00</th>", ReportHtml(main, service, "GLByDate", "RepGeneralLedgerDate"))
         main.Close()
     End Sub
 
@@ -80,12 +81,15 @@ Public Class LedgerTests
     Public Sub AccountsSummaryShowsTheBalancesPostingLeft()
         Dim service As Service = FreshService()
         service.NewJournalEntry(New JournalEntryItem With {.EntryNo = "JE1", .EntryDate = Date.Today, .JournalEntryDetailList = {
-            New JournalEntryDetailItem With {.Account = "Checking", .Debit = 75}, New JournalEntryDetailItem With {.Account = "Accounts Payable", .Credit = 75}}})
+            New JournalEntryDetailItem With {.Account = "Checking", .Debit = 75}, New JournalEntryDetailItem With {.Account = "Accounts Payable", .Credit = 75},
+            New JournalEntryDetailItem With {.Account = "Accounts Receivable", .Debit = 10.1}, New JournalEntryDetailItem With {.Account = "Accounts Receivable", .Debit = 20.2},
+            New JournalEntryDetailItem With {.Account = "Sales", .Credit = 30.3}}})
         service.PostJournalEntry("JE1")
         Dim main As MainForm = LoggedInMain()
         Dim summary As Form = OpenNode(main, "Summary")
         Assert.Equal({"Checking", "75"}, RowText(CType(Control(summary, "BankAccountsDataGridView"), DataGridView).Rows(0), 1, 2))
         Assert.Equal({"Accounts Payable", "75"}, RowText(CType(Control(summary, "AccountsPayableDataGridView"), DataGridView).Rows(0), 1, 2))
+        Assert.Equal("30.3", CType(Control(summary, "AccountsReceivableDataGridView"), DataGridView).Rows(0).Cells(2).FormattedValue)
         main.Close()
     End Sub
 

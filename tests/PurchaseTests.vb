@@ -231,7 +231,7 @@ Public Class PurchaseTests
     <Fact>
     Public Sub PayingAnEmployeeWritesTheCheckForTheTickedCommissions()
         Dim service As Service = Seeded()
-        service.NewEmployee(New EmployeeItem With {.Name = "Ann", .Commission = True, .CommissionRate = 10})
+        service.NewEmployee(New EmployeeItem With {.Name = "Ann", .Commission = True, .CommissionRate = 10, .Account = "Office Expense"})
         service.NewEmployee(New EmployeeItem With {.Name = "Tom", .CommissionRate = 10})
         service.NewCustomer(New CustomerItem With {.Customer = "Bob", .Rep = "Ann"})
         service.NewCustomer(New CustomerItem With {.Customer = "Cy", .Rep = "Tom"})
@@ -247,6 +247,8 @@ Public Class PurchaseTests
         Dim check As CheckItem = service.GetChecksList().Single()
         Assert.Equal({"Ann", "Checking"}, {check.Payee, check.Account})
         Assert.Equal({18.0, -18.0}, {check.Amount, service.GetAccount("Checking").Balance})
+        Assert.Equal("Check", service.GetAccountRegisterList("Checking").Single().TransferType)
+        Assert.Contains("<th>Balance</th><th></th><th></th><th></th><th></th><th>0.00</th>", service.RepApRegister(WebServiceRoot))
         Assert.Equal(0, grid.Rows.Count)
         CType(Control(pay, "EmployeeComboBox"), ComboBox).SelectedValue = "Tom"
         Assert.Equal(0, grid.Rows.Count)

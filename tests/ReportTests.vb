@@ -44,7 +44,7 @@ Public Class ReportTests
             New PurchaseOrderDetailItem With {.Item = "Widget", .Quantity = 5, .Rate = 4, .Amount = 20}, New PurchaseOrderDetailItem With {.Item = "Manual", .Quantity = 1, .Rate = 15, .Amount = 15}}})
         s.NewVoucher(New VoucherItem With {.Reference = "V1", .Vendor = "Ace Supply", .VoucherDate = today.AddDays(-75), .DueDate = today.AddDays(-45), .Posted = True, .Amount = 120})
         s.NewVoucher(New VoucherItem With {.Reference = "V2", .Vendor = "Bolt Co", .VoucherDate = today, .DueDate = today, .Posted = True, .Amount = 35, .PayAmount = 35})
-        s.NewCheck(New CheckItem With {.CheckNo = "1007", .Account = "Checking", .Payee = "Bolt Co", .CheckDate = today, .Amount = 35,
+        s.NewCheck(New CheckItem With {.CheckNo = "1007", .Account = "Checking", .DebitAccount = "Accounts Payable", .Payee = "Bolt Co", .CheckDate = today, .Amount = 35,
             .CheckDetailList = {New CheckDetailItem With {.InvRef = "V2", .InvOrigAmount = 35, .Amount = 35}}})
         s.NewCheck(New CheckItem With {.CheckNo = "1008", .Account = "Checking", .Payee = "Ace Supply", .CheckDate = today, .Amount = 60, .Voided = True})
         s.NewTimeTrack(New TimeTrackItem With {.Reference = "T1", .Employee = "Jane", .Project = "Roof", .StartDate = today, .Duration = 2.5})

@@ -49,11 +49,16 @@ Partial Public Class Operations
         Return AccountsOfType(type).Select(Function(a) a.AccountName).FirstOrDefault()
     End Function
 
-    ''' <summary>Each account's balance: its opening balance and what the lines of the booked documents do to it.</summary>
+    ''' <summary>A bill payment is a check on Accounts Payable; any other (a commission, an expense) is a plain check.</summary>
+    Private Function IsBillPayment(ByVal check As CheckItem) As Boolean
+        Return AccountOf(check.DebitAccount) IsNot Nothing AndAlso SameAccount(check.DebitAccount, AccountOfType("Accounts Payable"))
+    End Function
+
+    ''' <summary>Each account's balance, in cents: its opening balance and what the lines of the booked documents do to it.</summary>
     Friend Sub SettleBalances()
         Dim booked As List(Of Line) = Lines()
         For Each account As AccountItem In Store.All(Of AccountItem)()
-            account.Balance = account.OpeningBalance + booked.Where(Function(l) l.Account = account.AccountName).Sum(Function(l) Movement(l.Account, l.Debit, l.Credit))
+            account.Balance = Math.Round(account.OpeningBalance + booked.Where(Function(l) l.Account = account.AccountName).Sum(Function(l) Movement(l.Account, l.Debit, l.Credit)), 2)
         Next
     End Sub
 #End Region
@@ -88,7 +93,7 @@ Partial Public Class Operations
         Post(Of TransferItem)(id)
     End Sub
 
-    ''' <summary>Debits the adjustment account with its value; each line's item takes its new quantity and value.</summary>
+    ''' <summary>Books each line's value difference (LinesOf); each line's item takes its new quantity and value.</summary>
     Public Sub PostAdjustment(ByVal id As String, ByVal value As Double, ByVal accountID As String)
         Dim adjustment As AdjustmentItem = Post(Of AdjustmentItem)(id)
         If adjustment Is Nothing Then Return
@@ -145,8 +150,9 @@ Partial Public Class Operations
     ''' (Movement). A sale's total is on Accounts Receivable against its lines' income accounts and
     ''' its tax group's accounts, a credit the reverse; a customer payment is on its deposit account
     ''' against Accounts Receivable; a voucher's lines are on their accounts against Accounts
-    ''' Payable; a check is on its debit account (Accounts Payable for a bill payment) against its
-    ''' bank or card account, and a voided one is at nothing.
+    ''' Payable; an inventory adjustment's lines' value differences are on their items' asset
+    ''' accounts against the adjustment account; a check is on its debit account (Accounts Payable
+    ''' for a bill payment) against its bank or card account, and a voided one is at nothing.
     ''' </summary>
     Private Function LinesOf(ByVal document As Object) As List(Of Line)
         Dim list As New List(Of Line)
@@ -182,10 +188,11 @@ Partial Public Class Operations
         ElseIf TypeOf document Is AdjustmentItem Then
             Dim a As AdjustmentItem = document
             type = "Inv Adjust" : id = a.Reference : day = a.AdjDate : memo = a.Memo
-            add(a.AdjustmentAccount, a.TotalValue, Nothing)
+            against(a.AdjustmentAccount, -Lines(a.AdjustmentDetailList).Sum(Function(l) l.ValueDifference),
+                Lines(a.AdjustmentDetailList).Select(Function(l) (Store.Find(Of ItemItem)(l.Item)?.AssetAccount, -l.ValueDifference, CStr(Nothing))))
         ElseIf TypeOf document Is CheckItem Then
             Dim c As CheckItem = document
-            type = If(c.Voided, "Void Check", If(Lines(c.CheckDetailList).Length > 0, "Bill Pmt", "Check"))
+            type = If(c.Voided, "Void Check", If(IsBillPayment(c), "Bill Pmt", "Check"))
             id = c.CheckID.ToString() : number = c.CheckNo : day = c.CheckDate : memo = c.Memo
             add(c.DebitAccount, If(c.Voided, 0, c.Amount), Nothing)
             add(c.Account, -If(c.Voided, 0, c.Amount), Nothing)

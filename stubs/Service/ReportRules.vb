@@ -208,7 +208,7 @@ Partial Public Class Operations
 
     Public Function RepApRegister(ByVal root As String) As String
         Dim rows = Store.All(Of VoucherItem)().Where(Function(v) v.Posted).Select(Function(v) Row(v.VoucherDate, "Voucher", v.Reference, v.Vendor, v.Memo, v.Amount)).
-            Concat(Store.All(Of CheckItem)().Where(Function(c) Not c.Voided AndAlso Lines(c.CheckDetailList).Any()).
+            Concat(Store.All(Of CheckItem)().Where(Function(c) Not c.Voided AndAlso IsBillPayment(c)).
                 Select(Function(c) Row(c.CheckDate, "Bill Payment", c.CheckNo, c.Payee, c.Memo, -c.Amount)))
         Return Page(root, "A/P Register", Table({"Date", "Type", "Number", "Vendor", "Memo", "Amount"}, rows.OrderBy(Function(r) CDate(r(0))), {5}, -1, "Balance"))
     End Function
