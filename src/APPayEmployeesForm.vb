@@ -15,6 +15,7 @@ Public Class APPayEmployeesForm
         EmployeeComboBox.ValueMember = "Name"
 
         CheckNumberTextBox.Text = service.GetNewDocumentNumber("CHECK")
+        DateDateTimePicker.Value = Date.Now
 
         ' Under Mono a grid whose current row lies past the end of a shorter list throws, so it lets
         ' go of the old list first and is bound again after.

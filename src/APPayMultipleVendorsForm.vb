@@ -20,6 +20,7 @@ Public Class APPayMultipleVendorsForm
         Me.PayMultipleVendorDetailItemBindingSource.DataSource = Me.service.GetPayMultipleVendorDetailsList
         Me.PayMultipleVendorsGridView.DataSource = Me.PayMultipleVendorDetailItemBindingSource
         Me.AmountTextBox.Text = "0.00"
+        Me.DateDateTimePicker.Value = Date.Now
         Common.ToolBar(Me.ParentForm, False, True, True, False, False, False, False, False, False)
     End Sub
 

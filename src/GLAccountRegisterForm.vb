@@ -50,9 +50,10 @@ Public Class GLAccountRegisterForm
                 frm.Show()
                 Exit Select
             Case "Bill Pmt"
-                Dim frm As New APBillPaymentForm
+                Dim frm As New APCheckForm
                 frm.MdiParent = Me.MdiParent
-                frm.billPayment = TransfersDataGridView.SelectedRows(0).Cells(0).Value
+                frm.check = TransfersDataGridView.SelectedRows(0).Cells(0).Value
+                frm.isID = True
                 frm.Show()
                 Exit Select
             Case "Transfer"

@@ -410,16 +410,6 @@ Public Class LedgerTests
         Press(Control(editor, "AddButton"))
     End Sub
 
-    ''' <summary>Opens an account's register as a click on its name in the chart of accounts does.</summary>
-    Private Function OpenRegister(ByVal main As MainForm, ByVal account As String) As DataGridView
-        Dim grid As DataGridView = Control(OpenNode(main, "Accounts"), "AccountsDataGridView")
-        Dim row As DataGridViewRow = grid.Rows.Cast(Of DataGridViewRow)().First(Function(r) CStr(r.Cells(1).Value) = account)
-        row.Selected = True
-        GetType(DataGridView).GetMethod("OnCellContentClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(grid, {New DataGridViewCellEventArgs(1, row.Index)})
-        Pump(Function() True)
-        Return Control(main.ActiveMdiChild, "TransfersDataGridView")
-    End Function
-
     Private Function RowText(ByVal row As DataGridViewRow, ByVal ParamArray columns As Integer()) As String()
         Return columns.Select(Function(c) Convert.ToString(row.Cells(c).Value, Globalization.CultureInfo.InvariantCulture)).ToArray()
     End Function

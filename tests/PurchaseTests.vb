@@ -177,6 +177,8 @@ Public Class PurchaseTests
         Assert.Equal({"Acme", "B1"}, {check.Payee, check.CheckDetailList.Single().BillID})
         Assert.Equal({30.0, -30.0, 50.0}, {check.Amount, service.GetAccount("Checking").Balance, service.GetVendor("Acme").Balance})
         Assert.Equal({"B1 50"}, Cells(bills, 3, 4))
+        DoubleClick(OpenRegister(main, "Checking"), 0)
+        Assert.Equal(check.CheckNo, Control(main.ActiveMdiChild, "CheckNumberTextBox").Text)
         list.Activate()
         ClickTool(main, "RefreshToolStripButton")
         Dim view As APCheckForm = DoubleClickFirst(main, list, "BillPaymentsDataGridView")
@@ -219,6 +221,7 @@ Public Class PurchaseTests
         Assert.Equal({"Acme Checking B1:50 B2:10", "Beta Checking B3:40"}, service.GetChecksList().Select(Function(c) c.Payee & " " & c.Account & " " &
             String.Join(" ", c.CheckDetailList.Select(Function(l) l.BillID & ":" & l.Amount))))
         Assert.Equal(-100.0, service.GetAccount("Checking").Balance)
+        Assert.All(service.GetChecksList(), Sub(c) Assert.Equal(Date.Today, c.CheckDate.Date))
         Assert.Equal({"Acme 20"}, Cells(grid, 1, 2))
         main.Close()
     End Sub
@@ -246,6 +249,7 @@ Public Class PurchaseTests
         ClickTool(main, "SaveToolStripButton")
         Dim check As CheckItem = service.GetChecksList().Single()
         Assert.Equal({"Ann", "Checking"}, {check.Payee, check.Account})
+        Assert.Equal(Date.Today, check.CheckDate.Date)
         Assert.Equal({18.0, -18.0}, {check.Amount, service.GetAccount("Checking").Balance})
         Assert.Equal("Check", service.GetAccountRegisterList("Checking").Single().TransferType)
         Assert.Contains("<th>Balance</th><th></th><th></th><th></th><th></th><th>0.00</th>", service.RepApRegister(WebServiceRoot))

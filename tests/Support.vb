@@ -162,6 +162,16 @@ Public Module Support
         Return main.ActiveMdiChild
     End Function
 
+    ''' <summary>Opens an account's register as a click on its name in the chart of accounts does.</summary>
+    Public Function OpenRegister(ByVal main As MainForm, ByVal account As String) As DataGridView
+        Dim grid As DataGridView = Control(OpenNode(main, "Accounts"), "AccountsDataGridView")
+        Dim row As DataGridViewRow = grid.Rows.Cast(Of DataGridViewRow)().First(Function(r) CStr(r.Cells(1).Value) = account)
+        row.Selected = True
+        GetType(DataGridView).GetMethod("OnCellContentClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(grid, {New DataGridViewCellEventArgs(1, row.Index)})
+        Pump(Function() True)
+        Return Control(main.ActiveMdiChild, "TransfersDataGridView")
+    End Function
+
     Private Function Nodes(ByVal list As TreeNodeCollection) As IEnumerable(Of TreeNode)
         Return list.Cast(Of TreeNode)().SelectMany(Function(n) {n}.Concat(Nodes(n.Nodes)))
     End Function
