@@ -41,7 +41,6 @@ Public Class APPayEmployeesForm
         RefreshForm()
         AccountComboBox.SelectedValue = account
         EmployeeComboBox.SelectedValue = employee
-        DateDateTimePicker.Value = Date.Now
     End Sub
 
     Sub RefreshForm()

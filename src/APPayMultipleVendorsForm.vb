@@ -34,7 +34,6 @@ Public Class APPayMultipleVendorsForm
         Dim accName As String = AccountComboBox.SelectedValue.ToString
         RefreshForm()
         AccountComboBox.SelectedValue = accName
-        Me.DateDateTimePicker.Value = Date.Now
     End Sub
 
     Sub RefreshForm()
