@@ -19,7 +19,11 @@ Public Class APCheckCreateForm
 
         DebitAccountComboBox.DataSource = service.GetAccountsList
         DebitAccountComboBox.DisplayMember = "AccountNumber"
-        DebitAccountComboBox.ValueMember = "AccountName"
+        If service.GetSetupCompany.UseAccountNumbers Then
+            DebitAccountComboBox.ValueMember = "AccountNumber"
+        Else
+            DebitAccountComboBox.ValueMember = "AccountName"
+        End If
 
         Dim newCheck As New MelvatoOnlineWebService.CheckItem
 
