@@ -48,13 +48,13 @@ Public Class APPayMultipleVendorsForm
     Private Sub BillDetailsGridView_RowValidating(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellCancelEventArgs) Handles PayMultipleVendorsGridView.RowValidating
 
         ' Column 3 is Amount To Pay, the fourth column in the grid.
-        Dim requiredAns As Boolean = Common.RequiredFieldValidator((CType(sender, DataGridView).Item(3, e.RowIndex).Value.ToString))
+        Dim requiredAns As Boolean = Common.RequiredFieldValidator(Convert.ToString(CType(sender, DataGridView).Item(3, e.RowIndex).Value))
         If requiredAns Then
             MessageBox.Show(String.Format("Amount To Pay Value is required in row #{0}.", e.RowIndex + 1), "Bill Payments", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End If
         ' Allows an optional minus sign and either no decimals or exactly two: "12" and "-3.50"
         ' pass, "3.5" fails.
-        requiredAns = Common.RegularExpressionValidator(CType(sender, DataGridView).Item(3, e.RowIndex).Value.ToString, "^(-)?\d+(\.\d\d)?$")
+        requiredAns = Common.RegularExpressionValidator(Convert.ToString(CType(sender, DataGridView).Item(3, e.RowIndex).Value), "^(-)?\d+(\.\d\d)?$")
         If requiredAns Then
             MessageBox.Show(String.Format("Incorrect Amount To Pay Value in row  #{0}.", e.RowIndex + 1), "Bill Payments", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End If
