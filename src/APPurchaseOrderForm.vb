@@ -76,7 +76,7 @@ Public Class APPurchaseOrderForm
 
     Private Sub ItemComboBox_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ItemComboBox.SelectedIndexChanged
         ItemItemBindingSource.DataSource = service.GetItem(ItemComboBox.SelectedValue.ToString())
-        CalculateDetailForm()
+        QuantityTextBox_Validating(QuantityTextBox, Nothing)
     End Sub
 
     Public Sub Save()
@@ -267,7 +267,7 @@ Public Class APPurchaseOrderForm
     Private Sub ClearDetailFields()
 
         QuantityTextBox.Text = "1"
-        CalculateDetailForm()
+        QuantityTextBox_Validating(QuantityTextBox, Nothing)
 
     End Sub
 
@@ -296,15 +296,15 @@ Public Class APPurchaseOrderForm
     End Sub
 
     Private Sub DiscountTextBox_Validated(ByVal sender As Object, ByVal e As System.EventArgs) Handles DiscountTextBox.Validated
-        Calculate()
+        If ValidateForm() Then Calculate()
     End Sub
 
     Private Sub HandlingTextBox_Validated(ByVal sender As Object, ByVal e As System.EventArgs) Handles MiscChargesTextBox.Validated
-        Calculate()
+        If ValidateForm() Then Calculate()
     End Sub
 
     Private Sub FreightTextBox_Validated(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FreightTextBox.Validated
-        Calculate()
+        If ValidateForm() Then Calculate()
     End Sub
 
     Private Sub TotalTextBox_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles TotalTextBox.TextChanged
