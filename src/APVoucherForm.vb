@@ -294,15 +294,15 @@ Public Class APVoucherForm
     'Validating  textboxes.
 
     Private Sub DiscountTextBox_Validated(ByVal sender As Object, ByVal e As System.EventArgs) Handles DiscountTextBox.Validated
-        Calculate()
+        If ValidateForm() Then Calculate()
     End Sub
 
     Private Sub MiscChargesTextBox_Validated(ByVal sender As Object, ByVal e As System.EventArgs) Handles MiscChargesTextBox.Validated
-        Calculate()
+        If ValidateForm() Then Calculate()
     End Sub
 
     Private Sub FreightTextBox_Validated(ByVal sender As Object, ByVal e As System.EventArgs) Handles FreightTextBox.Validated
-        Calculate()
+        If ValidateForm() Then Calculate()
     End Sub
 
     Private Sub TotalTextBox_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles TotalTextBox.TextChanged
