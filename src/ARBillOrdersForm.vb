@@ -22,6 +22,7 @@ Public Class ARBillOrdersForm
     End Sub
 
     Public Sub Save()
+        BillOrdersDataGridView.EndEdit()
         BillOrderItemBindingSource.EndEdit()
         For Each item As MelvatoOnlineWebService.BillOrderItem In BillOrdersDataGridView.DataSource
             ' Every ticked order is checked before any is sent, so one ticked order with an empty
