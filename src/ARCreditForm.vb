@@ -54,7 +54,7 @@ Public Class ARCreditForm
             ' would otherwise push empty fields into the new credit.
             currentnewcreditCredit.Customer = CustomerComboBox.SelectedValue.ToString
             currentnewcreditCredit.CreditClass = ClassComboBox.SelectedValue.ToString
-            currentnewcreditCredit.BillTo = BillToTextBox.Text.Trim()
+            currentnewcreditCredit.BillTo = CustomerComboBox.SelectedItem.Address1
             currentnewcreditCredit.CustomerMessage = CustomerMessageComboBox.SelectedValue.ToString
             currentnewcreditCredit.SalesTax = SalesTaxComboBox.SelectedValue.ToString
             currentnewcreditCredit.creditDetailList = New List(Of MelvatoOnlineWebService.CreditDetailItem)().ToArray()
@@ -272,13 +272,13 @@ Public Class ARCreditForm
         End If
     End Sub
     Private Sub DiscountTextBox_Validated(ByVal sender As Object, ByVal e As System.EventArgs) Handles DiscountTextBox.Validated
-        Calculate()
+        If ValidateForm() Then Calculate()
     End Sub
     Private Sub HandlingTextBox_Validated(ByVal sender As Object, ByVal e As System.EventArgs) Handles HandlingTextBox.Validated
-        Calculate()
+        If ValidateForm() Then Calculate()
     End Sub
     Private Sub FreightTextBox_Validated(ByVal sender As Object, ByVal e As System.EventArgs) Handles FreightTextBox.Validated
-        Calculate()
+        If ValidateForm() Then Calculate()
     End Sub
     Private Sub SalesTaxComboBox_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles SalesTaxComboBox.SelectedIndexChanged
         ' The Current check skips the selection changes made while Load fills the combo, before a
