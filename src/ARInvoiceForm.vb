@@ -223,7 +223,7 @@ Public Class ARInvoiceForm
 
         ' MultiSelect is off and selection is by full row, so the single selected row's index
         ' matches its position in the array.
-        n.RemoveAt(Me.InvoiceDetailsGridView.SelectedRows.Item(0).Index)
+        If Me.InvoiceDetailsGridView.SelectedRows.Count > 0 Then n.RemoveAt(Me.InvoiceDetailsGridView.SelectedRows.Item(0).Index)
 
         p.InvoiceDetailList = n.ToArray
         Me.InvoiceDetailListBindingSource.DataSource = p.InvoiceDetailList
@@ -252,7 +252,7 @@ Public Class ARInvoiceForm
         Dim Total As Double = 0
         Total = sum - DiscountSum
         If service.GetCompanyFreight Then
-            Total = Double.Parse(Me.FreightTextBox.Text) + Double.Parse(Me.HandlingTextBox.Text)
+            Total = Total + Double.Parse(Me.FreightTextBox.Text) + Double.Parse(Me.HandlingTextBox.Text)
         End If
 
         If Not SalesTaxComboBox.SelectedValue Is Nothing Then
@@ -312,15 +312,15 @@ Public Class ARInvoiceForm
     End Sub
 
     Private Sub DiscountTextBox_Validated(ByVal sender As Object, ByVal e As System.EventArgs) Handles DiscountTextBox.Validated
-        Calculate()
+        If ValidateForm() Then Calculate()
     End Sub
 
     Private Sub HandlingTextBox_Validated(ByVal sender As Object, ByVal e As System.EventArgs) Handles HandlingTextBox.Validated
-        Calculate()
+        If ValidateForm() Then Calculate()
     End Sub
 
     Private Sub FreightTextBox_Validated(ByVal sender As Object, ByVal e As System.EventArgs) Handles FreightTextBox.Validated
-        Calculate()
+        If ValidateForm() Then Calculate()
     End Sub
 
     Private Sub SalesTaxComboBox_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SalesTaxComboBox.SelectedIndexChanged
