@@ -260,7 +260,7 @@ Public Class AROrderForm
 
         ' The grid is bound to this same array with single full-row selection, so the selected row
         ' index is the array index.
-        list.RemoveAt(OrderDetailsGridView.SelectedRows(0).Index)
+        If OrderDetailsGridView.SelectedRows.Count > 0 Then list.RemoveAt(OrderDetailsGridView.SelectedRows(0).Index)
         ord.OrderDetailList = list.ToArray
         OrderDetailListBindingSource.DataSource = ord.OrderDetailList
 
@@ -285,7 +285,7 @@ Public Class AROrderForm
         ' 10 give 20.00 off and 180.00 before tax.
         Dim discount As Double = amount * Double.Parse(DiscountTextBox.Text) / 100
         total = amount - discount
-        If service.GetCompanyFreight Then total = Double.Parse(FreightTextBox.Text) + Double.Parse(HandlingTextBox.Text)
+        If service.GetCompanyFreight Then total = total + Double.Parse(FreightTextBox.Text) + Double.Parse(HandlingTextBox.Text)
 
         If Not SalesTaxComboBox.SelectedValue Is Nothing Then
             Dim taxValue As Double = SalesTaxComboBox.SelectedItem.TotalPercent
@@ -354,15 +354,15 @@ Public Class AROrderForm
     End Sub
 
     Private Sub DiscountTextBox_Validated(ByVal sender As Object, ByVal e As System.EventArgs) Handles DiscountTextBox.Validated
-        Calculate()
+        If ValidateForm() Then Calculate()
     End Sub
 
     Private Sub HandlingTextBox_Validated(ByVal sender As Object, ByVal e As System.EventArgs) Handles HandlingTextBox.Validated
-        Calculate()
+        If ValidateForm() Then Calculate()
     End Sub
 
     Private Sub FreightTextBox_Validated(ByVal sender As Object, ByVal e As System.EventArgs) Handles FreightTextBox.Validated
-        Calculate()
+        If ValidateForm() Then Calculate()
     End Sub
 
     Private Sub SalesTaxComboBox_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SalesTaxComboBox.SelectedIndexChanged
