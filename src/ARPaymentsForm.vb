@@ -8,6 +8,7 @@ Public Class ARPaymentsForm
     End Sub
 
     Private Sub OrdersDataGridView_MouseDoubleClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles PaymentsDataGridView.MouseDoubleClick
+        If PaymentsDataGridView.SelectedRows.Count = 0 Then Exit Sub
         Dim payment As New ARPaymentForm
         payment.MdiParent = Me.MdiParent
         ' Cells(0) is the Reference column, first in the designer's column order, so reordering
