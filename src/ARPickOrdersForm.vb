@@ -8,6 +8,7 @@ Public Class ARPickOrdersForm
     End Sub
 
     Private Sub OrdersDataGridView_MouseDoubleClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles PickOrdersDataGridView.MouseDoubleClick
+        If PickOrdersDataGridView.SelectedRows.Count = 0 Then Exit Sub
         Dim item As AROrderForm = New AROrderForm
         item.MdiParent = Me.MdiParent
         ' Cells(0) is the OrdeNo column, so the order number is what gets passed.
@@ -20,6 +21,7 @@ Public Class ARPickOrdersForm
     End Sub
 
     Public Sub Save()
+        PickOrdersDataGridView.EndEdit()
         PickOrderItemBindingSource.EndEdit()
         ' Walks the list assigned in Load, not the binding source; only ticked orders are sent,
         ' one call each, by OrdeNo.
