@@ -16,6 +16,7 @@ Public Class ARShipOrdersForm
         ARShipOrdersForm_Load(Me, Nothing)
     End Sub
     Public Sub Save()
+        Me.ShipOrdersDataGridView.EndEdit()
         Me.ShipOrderItemBindingSource.EndEdit()
 
         ' Every checked order is validated before any is sent, so one missing tracking number
