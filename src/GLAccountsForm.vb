@@ -12,6 +12,7 @@ Public Class GLAccountsForm
 
     End Sub
     Private Sub AccountsDataGridView_MouseDoubleClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles AccountsDataGridView.MouseDoubleClick
+        If AccountsDataGridView.SelectedRows.Count = 0 Then Return
         Dim form As New GLAccountForm
         form.MdiParent = Me.MdiParent
         ' Cells(1) is the Account Name column, so the account is identified by name, not number.
@@ -25,6 +26,7 @@ Public Class GLAccountsForm
     End Sub
 
     Public Sub RemoveAccount()
+        If AccountsDataGridView.SelectedRows.Count = 0 Then Return
         If Not service.RemoveAccount(CStr(AccountsDataGridView.SelectedRows.Item(0).Cells(1).Value)) Then
             MessageBox.Show(String.Format("You can't remove the account '{0}', becouse there are related data.", AccountsDataGridView.SelectedRows.Item(0).Cells(1).Value), "Removing Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
         Else
