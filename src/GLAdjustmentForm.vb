@@ -238,11 +238,11 @@ Public Class GLAdjustmentForm
         ' DataSource is typed as Object, so these members are reached late-bound; the list must be
         ' an array, never Nothing, or this loop fails.
         For Each adjustmentDetailItem As MelvatoOnlineWebService.AdjustmentDetailItem In AdjustmentItemBindingSource.DataSource.AdjustmentDetailList
-            total = total + adjustmentDetailItem.NewValue
+            total = total + adjustmentDetailItem.ValueDifference
         Next
 
         Me.TotalValueTextBox.Text = total.ToString("f")
-        ' The total sums each line's NewValue, not its ValueDifference, and is stored on the
+        ' The total sums each line's ValueDifference, not its NewValue, and is stored on the
         ' adjustment because Post sends this stored figure.
         AdjustmentItemBindingSource.DataSource.TotalValue = total
     End Sub
