@@ -26,7 +26,8 @@ Public Class GLAdjustmentsForm
     End Sub
 
     Public Sub RemoveAdjustment()
-        ' Requires a selected row; SelectedRows(0) is read without a count check.
+        ' Does nothing when no row is selected.
+        If AdjustmentsDataGridView.SelectedRows.Count = 0 Then Exit Sub
         If Not service.RemoveAdjustment(AdjustmentsDataGridView.SelectedRows(0).Cells(0).Value) Then
             MessageBox.Show(String.Format("You can't remove the adjustment '{0}', becouse there are related data.", AdjustmentsDataGridView.SelectedRows(0).Cells(0).Value), "Removing Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
         Else
