@@ -38,10 +38,8 @@ Public Class GLOpeningBalancesForm
     Sub Save()
         Dim cnt As Integer
         For cnt = 0 To Me.OpeningBalancessDataGridView.RowCount - 1 Step 1
-            ' Only positive balances are sent; zero and negative rows are never saved.
-            If Me.OpeningBalancessDataGridView.DataSource(cnt).OpeningBalance > 0 Then
-                service.SetOpBalances(Me.OpeningBalancessDataGridView.DataSource(cnt).AccountName, Me.OpeningBalancessDataGridView.DataSource(cnt).OpeningBalance)
-            End If
+            ' Every row's balance is sent, including zero and negative values.
+            service.SetOpBalances(Me.OpeningBalancessDataGridView.DataSource(cnt).AccountName, Me.OpeningBalancessDataGridView.DataSource(cnt).OpeningBalance)
         Next
         ' Reloads from the service so the grid shows the stored values.
         RefreshForm()
