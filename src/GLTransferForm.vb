@@ -16,13 +16,13 @@ Public Class GLTransferForm
 
         ' Each combo gets its own list. Sharing one list object would share its position, so
         ' picking one account would also change the other.
-        ToAccountComboBox.DataSource = service.GetAccountsList_Bank()
         ToAccountComboBox.DisplayMember = "AccountNumber"
         ToAccountComboBox.ValueMember = "AccountName"
+        ToAccountComboBox.DataSource = service.GetAccountsList_Bank()
 
-        FromAccountComboBox.DataSource = service.GetAccountsList_Bank()
         FromAccountComboBox.DisplayMember = "AccountNumber"
         FromAccountComboBox.ValueMember = "AccountName"
+        FromAccountComboBox.DataSource = service.GetAccountsList_Bank()
 
         If String.IsNullOrEmpty(transfer) Then
 
