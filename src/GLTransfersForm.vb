@@ -10,6 +10,7 @@ Public Class GLTransfersForm
     End Sub
 
     Private Sub JournalEntriesDataGridView_MouseDoubleClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles TransfersDataGridView.MouseDoubleClick
+        If TransfersDataGridView.SelectedRows.Count = 0 Then Exit Sub
         Dim newGLJournalEntryTransferForm As New GLTransferForm
         newGLJournalEntryTransferForm.MdiParent = Me.MdiParent
         ' Cells(0) is the Reference column, so the transfer is identified by its reference. A row
