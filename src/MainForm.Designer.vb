@@ -24,7 +24,7 @@ Partial Class MainForm
         Dim TreeNode213 As System.Windows.Forms.TreeNode = New System.Windows.Forms.TreeNode("Accounts Receiveble", 1, 1, New System.Windows.Forms.TreeNode() {TreeNode1, TreeNode58, TreeNode87, TreeNode102, TreeNode117, TreeNode132, TreeNode154, TreeNode169, TreeNode184, TreeNode190, TreeNode209, TreeNode211})
         Dim TreeNode253 As System.Windows.Forms.TreeNode = New System.Windows.Forms.TreeNode("Purchases", 33, 33)
         Dim TreeNode263 As System.Windows.Forms.TreeNode = New System.Windows.Forms.TreeNode("Receive Purchases", 34, 34)
-        Dim TreeNode266 As System.Windows.Forms.TreeNode = New System.Windows.Forms.TreeNode("Vouchers", 13, 131)
+        Dim TreeNode266 As System.Windows.Forms.TreeNode = New System.Windows.Forms.TreeNode("Vouchers", 13, 13)
         Dim TreeNode270 As System.Windows.Forms.TreeNode = New System.Windows.Forms.TreeNode("Payments", 35, 35)
         Dim TreeNode272 As System.Windows.Forms.TreeNode = New System.Windows.Forms.TreeNode("Pay Multiple Vendors", 35, 35)
         Dim TreeNode275 As System.Windows.Forms.TreeNode = New System.Windows.Forms.TreeNode("Checks", 13, 13)
@@ -637,7 +637,7 @@ Partial Class MainForm
         TreeNode263.ToolTipText = "Receive Purchases"
         TreeNode266.ImageIndex = 13
         TreeNode266.Name = "Vouchers"
-        TreeNode266.SelectedImageIndex = 131
+        TreeNode266.SelectedImageIndex = 13
         TreeNode266.Tag = "Vouchers"
         TreeNode266.Text = "Vouchers"
         TreeNode266.ToolTipText = "Vouchers"
