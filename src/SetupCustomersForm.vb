@@ -36,6 +36,8 @@ Public Class SetupCustomersForm
 
     Private Sub CustomersDataGridView_MouseDoubleClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles CustomersDataGridView.MouseDoubleClick
 
+        If Me.CustomersDataGridView.SelectedRows.Count = 0 Then Exit Sub
+
         Dim customerForm As New SetupCustomerForm
         customerForm.MdiParent = Me.MdiParent
         ' Opens the editor in the same MDI parent, keyed by the selected row's first cell.
