@@ -19,7 +19,7 @@ Public Class SetupEmployeeForm
 
         If (String.IsNullOrEmpty(employee)) Then
             Dim temp As New MelvatoOnlineWebService.EmployeeItem()
-            temp.Account = AccountComboBox.SelectedValue.ToString()
+            If AccountComboBox.SelectedValue IsNot Nothing Then temp.Account = AccountComboBox.SelectedValue.ToString()
             EmployeeItemBindingSource.DataSource = temp
             Common.ToolBar(Me.ParentForm, False, True, False, False, False, False, False, False, False)
         Else
