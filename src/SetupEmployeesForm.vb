@@ -9,6 +9,7 @@ Public Class SetupEmployeesForm
     End Sub
 
     Private Sub EmployeesDataGridView_MouseDoubleClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles EmployeesDataGridView.MouseDoubleClick
+        If EmployeesDataGridView.SelectedRows.Count = 0 Then Exit Sub
         Dim employeeForm As New SetupEmployeeForm
 
         employeeForm.MdiParent = Me.MdiParent
