@@ -8,6 +8,7 @@ Public Class SetupFamiliesForm
     End Sub
 
     Private Sub FamiliesDataGridView_MouseDoubleClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles FamiliesDataGridView.MouseDoubleClick
+        If FamiliesDataGridView.SelectedRows.Count = 0 Then Exit Sub
         Dim familyForm As New SetupFamilyForm
 
         familyForm.MdiParent = Me.MdiParent
@@ -21,6 +22,7 @@ Public Class SetupFamiliesForm
     End Sub
 
     Public Sub RemoveFamily()
+        If FamiliesDataGridView.SelectedRows.Count = 0 Then Exit Sub
         ' False means related data blocks removal; only a successful removal reloads the list.
         If Not service.RemoveFamily(FamiliesDataGridView.SelectedRows(0).Cells(0).Value) Then
             MessageBox.Show(String.Format("You can't remove the family '{0}', becouse there are related data.", FamiliesDataGridView.SelectedRows(0).Cells(0).Value), "Removing Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
