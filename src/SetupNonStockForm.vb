@@ -30,11 +30,11 @@ Public Class SetupNonStockForm
             ' Adding New Non Stock Item
             Dim si As New MelvatoOnlineWebService.NonStockItem
             si.ItemType = 5
-            ' Defaults the new item to the current first entry of each list, so each list must be
-            ' non-empty.
-            si.Category = CategoryComboBox.SelectedValue.ToString
-            si.SubitemOf = SubitemOfComboBox.SelectedValue.ToString
-            si.Account = AccountComboBox.SelectedValue.ToString
+            ' Defaults the new item to the current first entry of each list, or Nothing when a list
+            ' is empty.
+            si.Category = CStr(CategoryComboBox.SelectedValue)
+            si.SubitemOf = CStr(SubitemOfComboBox.SelectedValue)
+            si.Account = CStr(AccountComboBox.SelectedValue)
 
             NonStockItemBindingSource.DataSource = si
 
