@@ -8,6 +8,7 @@ Public Class SetupPaymentMethodsForm
     End Sub
 
     Private Sub CustomerMessagesDataGridView_MouseDoubleClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles PaymentMethodsDataGridView.MouseDoubleClick
+        If PaymentMethodsDataGridView.SelectedRows.Count = 0 Then Exit Sub
         Dim f As New SetupPaymentMethodForm()
         f.MdiParent = Me.MdiParent
         ' Needs one selected row; cell 0 holds the method name.
