@@ -21,8 +21,8 @@ Public Class SetupProjectForm
             Dim currentProject As New MelvatoOnlineWebService.ProjectItem
 
             ' New project is active by default
-            currentProject.Customer = CustomerComboBox.SelectedValue.ToString
-            currentProject.ProjectManager = ProjectManagerComboBox.SelectedValue.ToString
+            currentProject.Customer = Convert.ToString(CustomerComboBox.SelectedValue)
+            currentProject.ProjectManager = Convert.ToString(ProjectManagerComboBox.SelectedValue)
             currentProject.EndDate = Date.Now
             currentProject.StartDate = Date.Now
 
