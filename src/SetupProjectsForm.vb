@@ -10,6 +10,7 @@ Public Class SetupProjectsForm
     End Sub
 
     Private Sub ProjectsDataGridView_MouseDoubleClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles ProjectsDataGridView.MouseDoubleClick
+        If ProjectsDataGridView.SelectedRows.Count = 0 Then Exit Sub
         Dim form As New SetupProjectForm()
         form.MdiParent = MdiParent
         ' Cells(0) is the Project column, the first in the designer's order. Expects a selected
