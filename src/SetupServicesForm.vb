@@ -5,6 +5,7 @@ Public Class SetupServicesForm
     End Sub
 
     Private Sub ServicesDataGridView_MouseDoubleClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles ServicesDataGridView.MouseDoubleClick
+        If Me.ServicesDataGridView.SelectedRows.Count = 0 Then Exit Sub
         Dim SetupServiceIDForm As New SetupServiceForm
         SetupServiceIDForm.MdiParent = Me.MdiParent
         ' Cells(0) is the Item Name column, so the item name is the key handed to the edit form. A
