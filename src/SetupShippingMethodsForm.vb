@@ -19,6 +19,8 @@ Public Class SetupShippingMethodsForm
     '
     Private Sub ShippingMethodsDataGridView_MouseDoubleClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles ShippingMethodsDataGridView.MouseDoubleClick
 
+        If ShippingMethodsDataGridView.SelectedRows.Count = 0 Then Exit Sub
+
         ' Setup create&edit shipping methods form
         Dim form As New SetupShippingMethodForm
         form.MdiParent = Me.MdiParent
