@@ -10,9 +10,11 @@ Public Class SetupTaxGroupForm
         TaxIDComboBox.DisplayMember = "TaxID"
         TaxIDComboBox.ValueMember = "TaxID"
 
-        ' This needs the taxes list to hold at least one tax, because SelectedValue is read with
-        ' ToString right after binding.
-        TaxItemBindingSource.DataSource = service.GetTax(TaxIDComboBox.SelectedValue.ToString)
+        ' SelectedValue is read with ToString right after binding, so it is only read when the
+        ' taxes list holds at least one tax.
+        If TaxIDComboBox.SelectedValue IsNot Nothing Then
+            TaxItemBindingSource.DataSource = service.GetTax(TaxIDComboBox.SelectedValue.ToString)
+        End If
 
         If String.IsNullOrEmpty(taxGroup) Then
             Dim taxGroupItem As New MelvatoOnlineWebService.TaxGroupItem
