@@ -19,6 +19,8 @@ Public Class SetupTaxesForm
     '
     Private Sub TermsDataGridView_MouseDoubleClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles TaxesDataGridView.MouseDoubleClick
 
+        If TaxesDataGridView.SelectedRows.Count = 0 Then Exit Sub
+
         ' Setup create&edit tax form
         Dim form As New SetupTaxForm
         form.MdiParent = Me.MdiParent
