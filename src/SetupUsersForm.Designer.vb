@@ -66,6 +66,7 @@ Partial Class SetupUsersForm
         Me.PasswordDataGridViewTextBoxColumn.HeaderText = "Password"
         Me.PasswordDataGridViewTextBoxColumn.Name = "PasswordDataGridViewTextBoxColumn"
         Me.PasswordDataGridViewTextBoxColumn.ReadOnly = True
+        Me.PasswordDataGridViewTextBoxColumn.Visible = False
         '
         'UserItemBindingSource
         '
