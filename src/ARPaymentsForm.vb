@@ -24,6 +24,7 @@ Public Class ARPaymentsForm
     End Sub
 
     Public Sub RemovePayment()
+        If PaymentsDataGridView.SelectedRows.Count = 0 Then Exit Sub
         Dim id As String = PaymentsDataGridView.SelectedRows(0).Cells(0).Value
         ' When the service refuses, the list is left as shown; it is reloaded only after a removal
         ' succeeds.

@@ -24,6 +24,7 @@ Public Class GLTransfersForm
     End Sub
 
     Sub RemoveTransfer()
+        If TransfersDataGridView.SelectedRows.Count = 0 Then Exit Sub
         ' False means related data blocks removal. The list reloads only on success.
         If Not service.RemoveTransfer(TransfersDataGridView.SelectedRows(0).Cells(0).Value) Then
             MessageBox.Show(String.Format("You can't remove the transfer '{0}', becouse there are related data.", TransfersDataGridView.SelectedRows(0).Cells(0).Value), "Removing Error", MessageBoxButtons.OK, MessageBoxIcon.Error)

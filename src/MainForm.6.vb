@@ -250,16 +250,16 @@ Partial Public Class MainForm
                     Dim listForm As New APReceivePurchaseOrdersForm
                     ' Takes the active child as the list whose selection drives the detail screen.
                     listForm = CType(Me.ActiveMdiChild, APReceivePurchaseOrdersForm)
+                    ' With no selected row there is no order to receive.
+                    If listForm.PurchaseOrdersDataGridView.SelectedRows.Count = 0 Then Exit Sub
                     ' A new detail screen is created on every click, so clicking twice opens two
                     ' windows for the same order.
                     Dim detailForm As New APReceivePurchaseOrderForm
                     ' Making it an MDI child means it becomes ActiveMdiChild once shown. Remove
                     ' then routes to the "APReceivePurchaseOrderForm" case.
                     detailForm.MdiParent = Me
-                    ' This requires at least one selected row; with none, SelectedRows(0) throws
-                    ' ArgumentOutOfRangeException. The order key is read from the first cell of
-                    ' that row. It is assigned before Show so it is already set when the form's
-                    ' Load event runs.
+                    ' The order key is read from the first cell of the selected row. It is assigned
+                    ' before Show so it is already set when the form's Load event runs.
                     detailForm.purchaseOrder = CStr(listForm.PurchaseOrdersDataGridView.SelectedRows(0).Cells(0).Value)
                     detailForm.Show()
             End Select

@@ -23,6 +23,7 @@ Public Class SetupCustomerTypesForm
     End Sub
 
     Public Sub RemoveCustomerType()
+        If CustomerTypesDataGridView.SelectedRows.Count = 0 Then Exit Sub
         ' False means related data blocks removal, so the list is not reloaded.
         If Not service.RemoveCustomerType(CStr(CustomerTypesDataGridView.SelectedRows(0).Cells(0).Value)) Then
             MessageBox.Show(String.Format("You can't remove the customer type '{0}', becouse there are related data.", CustomerTypesDataGridView.SelectedRows(0).Cells(0).Value), "Removing Error", MessageBoxButtons.OK, MessageBoxIcon.Hand)

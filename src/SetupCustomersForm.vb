@@ -21,6 +21,7 @@ Public Class SetupCustomersForm
     End Sub
 
     Public Sub RemoveCustomer()
+        If Me.CustomersDataGridView.SelectedRows.Count = 0 Then Exit Sub
 
         ' Expects one selected row. The first cell holds the Customer value used as the key.
         If Not service.RemoveCustomer(Me.CustomersDataGridView.SelectedRows(0).Cells(0).Value) Then

@@ -23,6 +23,7 @@ Public Class SetupEmployeesForm
     End Sub
 
     Public Sub RemoveEmployee()
+        If EmployeesDataGridView.SelectedRows.Count = 0 Then Exit Sub
         ' False means related data blocks removal; only a successful removal reloads the list.
         If Not service.RemoveEmployee(EmployeesDataGridView.SelectedRows(0).Cells(0).Value) Then
             MessageBox.Show(String.Format("You can't remove the employee '{0}', becouse there are related data.", EmployeesDataGridView.SelectedRows(0).Cells(0).Value), "Removing Error", MessageBoxButtons.OK, MessageBoxIcon.Error)

@@ -22,6 +22,7 @@ Public Class SetupPaymentMethodsForm
     End Sub
 
     Public Sub RemovePaymentMethod()
+        If PaymentMethodsDataGridView.SelectedRows.Count = 0 Then Exit Sub
         ' False means other records still use this method; the list is reloaded only after a
         ' successful removal.
         If Not (service.RemovePaymentMethod(PaymentMethodsDataGridView.SelectedRows(0).Cells(0).Value)) Then

@@ -24,6 +24,7 @@ Public Class SetupProjectsForm
     End Sub
 
     Public Sub RemoveProject()
+        If ProjectsDataGridView.SelectedRows.Count = 0 Then Exit Sub
         If Not service.RemoveProject(CStr(ProjectsDataGridView.SelectedRows(0).Cells(0).Value)) Then
             MessageBox.Show(String.Format("You can't remove the project '{0}'" + _
               ", becouse there are related data.", ProjectsDataGridView.SelectedRows(0).Cells(0).Value), "Removing Error", MessageBoxButtons.OK, MessageBoxIcon.Error)

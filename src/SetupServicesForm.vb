@@ -19,6 +19,7 @@ Public Class SetupServicesForm
     End Sub
 
     Public Sub RemoveService()
+        If Me.ServicesDataGridView.SelectedRows.Count = 0 Then Exit Sub
         ' A False result means related data blocks removal; the list reloads only after success.
         If (Not service.RemoveService(Me.ServicesDataGridView.SelectedRows(0).Cells(0).Value)) Then
             MessageBox.Show(String.Format("You can't remove the service '{0}', becouse there are related data.", Me.ServicesDataGridView.SelectedRows(0).Cells(0).Value), "Removing Error", MessageBoxButtons.OK, MessageBoxIcon.Error)

@@ -44,6 +44,7 @@ Public Class SetupShippingMethodsForm
     ' RemoveShippingMethod
     '
     Public Sub RemoveShippingMethod()
+        If ShippingMethodsDataGridView.SelectedRows.Count = 0 Then Exit Sub
 
         ' False means related data blocks removal; the list reloads only on success.
         If Not service.RemoveShippingMethod(CStr(ShippingMethodsDataGridView.SelectedRows.Item(0).Cells(0).Value)) Then

@@ -44,6 +44,7 @@ Public Class SetupTaxesForm
     ' RemoveTax
     '
     Public Sub RemoveTax()
+        If TaxesDataGridView.SelectedRows.Count = 0 Then Exit Sub
 
         ' False means related data blocks removal; the list reloads only on success.
         If Not service.RemoveTax(CStr(TaxesDataGridView.SelectedRows.Item(0).Cells(0).Value)) Then

@@ -11,6 +11,7 @@ Public Class SetupTimeTracksForm
     End Sub
 
     Private Sub TimeTracksDataGridView_MouseDoubleClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles TimeTracksDataGridView.MouseDoubleClick
+        If Me.TimeTracksDataGridView.SelectedRows.Count = 0 Then Exit Sub
         Dim timeTrackForm As New SetupTimeTrackForm
 
         timeTrackForm.MdiParent = Me.MdiParent
@@ -26,6 +27,7 @@ Public Class SetupTimeTracksForm
     End Sub
 
     Public Sub RemoveTimeTrack()
+        If Me.TimeTracksDataGridView.SelectedRows.Count = 0 Then Exit Sub
 
         ' On False the list is left as it is; it is reloaded only after a successful removal.
         If Not service.RemoveTimeTrack(Me.TimeTracksDataGridView.SelectedRows(0).Cells(0).Value) Then
