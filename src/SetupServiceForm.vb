@@ -22,10 +22,10 @@ Public Class SetupServiceForm
         If String.IsNullOrEmpty(serviceI) Then
             Dim item As New MelvatoOnlineWebService.ServiceItem
             item.ItemType = 9
-            ' Each list needs at least one entry, or SelectedValue is Nothing and ToString throws.
-            item.Category = CategoryComboBox.SelectedValue.ToString
-            item.SubitemOf = SubitemOfComboBox.SelectedValue.ToString
-            item.Account = AccountComboBox.SelectedValue.ToString
+            ' Each field takes its list's first entry, or Nothing when that list is empty.
+            item.Category = CStr(CategoryComboBox.SelectedValue)
+            item.SubitemOf = CStr(SubitemOfComboBox.SelectedValue)
+            item.Account = CStr(AccountComboBox.SelectedValue)
 
             ServiceItemBindingSource.DataSource = item
             Common.ToolBar(ParentForm, False, True, False, False, False, False, False, False, False)
