@@ -88,7 +88,7 @@ Public Class ARCreditForm
     'General
     Private Sub ItemComboBox_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ItemComboBox.SelectedIndexChanged
         ItemItemBindingSource.DataSource = service.GetItem(ItemComboBox.SelectedValue.ToString)
-        CalculateDetailForm()
+        QuantityTextBox_Validating(QuantityTextBox, Nothing)
     End Sub
     Public Sub Save()
         ' Pending edits in bound controls are pushed into the CreditItem before it is validated

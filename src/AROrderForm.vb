@@ -125,7 +125,7 @@ Public Class AROrderForm
 
     Private Sub ItemComboBox_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ItemComboBox.SelectedIndexChanged
         ItemItemBindingSource.DataSource = service.GetItem(ItemComboBox.SelectedValue.ToString)
-        CalculateDetailForm()
+        QuantityTextBox_Validating(QuantityTextBox, Nothing)
     End Sub
 
     Public Sub Save()
