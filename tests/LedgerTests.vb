@@ -66,6 +66,7 @@ Public Class LedgerTests
         Pick(editor, "AdjustmentAccountComboBox", "Office Expense")
         Enter(editor, "NewQtyTextBox", "3")
         Press(Control(editor, "AddButton"))
+        Assert.Equal("-30.00", Control(editor, "TotalValueTextBox").Text)
         ClickTool(main, "SaveToolStripButton")
         ClickTool(main, "PostToolStripButton")
         Assert.True(service.GetAdjustment("A1").Posted)
@@ -103,6 +104,9 @@ Public Class LedgerTests
         ClickTool(main, "SaveToolStripButton")
         Assert.Equal({500.0, 500.0}, {service.GetAccount("Checking").OpeningBalance, service.GetAccount("Checking").Balance})
         Assert.Equal("500", RowText(grid.Rows(0), 2)(0))
+        grid.Rows(0).Cells(2).Value = 0.0
+        ClickTool(main, "SaveToolStripButton")
+        Assert.Equal(0.0, service.GetAccount("Checking").OpeningBalance)
         main.Close()
     End Sub
 

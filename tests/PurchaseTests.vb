@@ -138,7 +138,7 @@ Public Class PurchaseTests
         Enter(editor, "AmountTextBox", "50.00")
         ClickTool(main, "SaveToolStripButton")
         Dim check As CheckItem = service.GetChecksList().Single()
-        Assert.Equal({"Acme", "1000"}, {check.Payee, check.Account})
+        Assert.Equal({"Acme", "1000", "6000"}, {check.Payee, check.Account, check.DebitAccount})
         Assert.Equal({-50.0, 50.0}, {service.GetAccount("Checking").Balance, service.GetAccount("Office Expense").Balance})
         list.Activate()
         ClickTool(main, "RefreshToolStripButton")

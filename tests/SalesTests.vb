@@ -94,6 +94,7 @@ Public Class SalesTests
         Dim editor As ARCreditForm = SaveNewDocument(main)
         ClickTool(main, "PostToolStripButton")
         Assert.True(service.GetCredit(editor.credit).Posted)
+        Assert.Equal("1 Main St", service.GetCredit(editor.credit).BillTo)
         Assert.Equal(-37.5, service.GetCustomer("Acme").Balance)
         Assert.Equal("Credit - Posted", editor.Text)
         main.Close()
@@ -118,6 +119,51 @@ Public Class SalesTests
         Assert.Equal({editor.payment}, Keys(list))
         ClickTool(main, "RemoveToolStripButton")
         Assert.Equal({0.0, 100.0, 0.0}, {service.GetInvoice("100").PaymentAmount, service.GetCustomer("Acme").Balance, service.GetAccount("Checking").Balance})
+        main.Close()
+    End Sub
+
+    ''' <summary>An emptied quantity shows its error when another item is picked, instead of ending the program.</summary>
+    <Theory>
+    <InlineData("Orders")>
+    <InlineData("Invoices")>
+    <InlineData("Credits")>
+    <InlineData("Purchases")>
+    Public Sub AnEmptiedQuantityShowsItsErrorWhenAnotherItemIsPicked(ByVal tag As String)
+        Dim service As Service = SeededService()
+        service.NewItem(New ItemItem With {.ItemName = "Zinc", .SalesPrice = 2})
+        service.NewVendor(New VendorItem With {.Vendor = "Acme", .Address1 = "1 Main St"})
+        service.NewProject(New ProjectItem With {.Project = "Main"})
+        Dim main As MainForm = LoggedInMain()
+        OpenNode(main, tag)
+        ClickTool(main, "NewToolStripButton")
+        Dim editor As Form = main.ActiveMdiChild
+        Control(editor, "QuantityTextBox").Text = ""
+        CType(Control(editor, "ItemComboBox"), ComboBox).SelectedIndex = 1
+        Assert.Equal("Quantity is required.", ErrorOf(editor, "QuantityTextBox"))
+        main.Close()
+    End Sub
+
+    ''' <summary>With freight taxed, the tax is on the lines after discount plus freight and handling.</summary>
+    <Theory>
+    <InlineData("Orders")>
+    <InlineData("Invoices")>
+    Public Sub TaxedFreightAddsToTheLinesInTheTaxBase(ByVal tag As String)
+        Dim service As Service = SeededService()
+        Dim company As CompanyItem = service.GetSetupCompany()
+        company.TaxFreight = True
+        service.SetSetupCompany(company)
+        service.NewTax(New TaxItem With {.TaxID = "State", .Percent = 10})
+        service.NewTaxGroup(New TaxGroupItem With {.TaxGroupId = "Metro", .TotalPercent = 10, .GroupDetails = {service.GetTax("State")}})
+        Dim main As MainForm = LoggedInMain()
+        OpenNode(main, tag)
+        ClickTool(main, "NewToolStripButton")
+        Dim editor As Form = main.ActiveMdiChild
+        CType(Control(editor, "SalesTaxComboBox"), ComboBox).SelectedValue = "Metro"
+        Enter(editor, "FreightTextBox", "5.00")
+        Enter(editor, "HandlingTextBox", "2.00")
+        Enter(editor, "QuantityTextBox", "3")
+        Press(Control(editor, "AddButton"))
+        Assert.Equal({"4.45", "48.95"}, {Control(editor, "TaxTotalTextBox").Text, Control(editor, "TotalTextBox").Text})
         main.Close()
     End Sub
 

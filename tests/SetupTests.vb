@@ -157,6 +157,26 @@ Public Class SetupTests
         main.Close()
     End Sub
 
+    ''' <summary>On a list with no rows, a double-click opens nothing and Remove and Receive do nothing.</summary>
+    <Theory>
+    <InlineData("Families")>
+    <InlineData("Customers")>
+    <InlineData("TimeTracking")>
+    <InlineData("Transfer")>
+    <InlineData("Adjustments")>
+    <InlineData("Payments")>
+    <InlineData("ReceivePurchases")>
+    Public Sub AnEmptyListOpensAndRemovesNothing(ByVal tag As String)
+        FreshService()
+        Dim main As MainForm = LoggedInMain()
+        Dim list As Form = OpenNode(main, tag)
+        GetType(Control).GetMethod("OnMouseDoubleClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(ListGrid(list), {New MouseEventArgs(MouseButtons.Left, 2, 5, 5, 0)})
+        ClickTool(main, "RemoveToolStripButton")
+        ClickTool(main, "ReceiveToolStripButton")
+        Assert.Equal({list}, main.MdiChildren)
+        main.Close()
+    End Sub
+
     ''' <summary>The editor's checks: a name the service already has, or a required field left empty, blocks the save.</summary>
     <Theory>
     <InlineData("Users", "UserNameTextBox=Admin;PasswordTextBox=pw", "UserNameTextBox", "User Name allready exist.")>
