@@ -6,7 +6,7 @@ Public Class APBillPaymentsForm
         BillPaymentsDataGridView.DataSource = service.GetBillPaymentsList()
     End Sub
 
-    Private Sub OrdersDataGridView_MouseDoubleClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles _
+    Private Sub BillPaymentsDataGridView_MouseDoubleClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles _
     BillPaymentsDataGridView.MouseDoubleClick
         If BillPaymentsDataGridView.SelectedRows.Count = 0 Then
             Exit Sub

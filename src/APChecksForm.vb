@@ -7,7 +7,7 @@ Public Class APChecksForm
         ChecksDataGridView.DataSource = service.GetChecksList
     End Sub
 
-    Private Sub OrdersDataGridView_MouseDoubleClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles ChecksDataGridView.MouseDoubleClick
+    Private Sub ChecksDataGridView_MouseDoubleClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles ChecksDataGridView.MouseDoubleClick
         If ChecksDataGridView.SelectedRows.Count = 0 Then Exit Sub
         Dim APCheckForm As APCheckForm = New APCheckForm
         APCheckForm.MdiParent = MdiParent

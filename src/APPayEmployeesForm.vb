@@ -60,7 +60,7 @@ Public Class APPayEmployeesForm
         End If
     End Sub
 
-    Private Sub BillDetailsGridView_CellEndEdit(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles PayEmployeesGridView.CellEndEdit
+    Private Sub PayEmployeesGridView_CellEndEdit(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles PayEmployeesGridView.CellEndEdit
         AmountTextBox.Text = "0.00"
         For Each employee As MelvatoOnlineWebService.PayEmployeeDetailItem In PayEmployeeDetailItemBindingSource.DataSource
             If employee.Checked Then

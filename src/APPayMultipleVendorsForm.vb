@@ -45,7 +45,7 @@ Public Class APPayMultipleVendorsForm
         Common.ToolBar(Me.ParentForm, False, True, True, False, False, False, False, False, False)
     End Sub
 
-    Private Sub BillDetailsGridView_RowValidating(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellCancelEventArgs) Handles PayMultipleVendorsGridView.RowValidating
+    Private Sub PayMultipleVendorsGridView_RowValidating(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellCancelEventArgs) Handles PayMultipleVendorsGridView.RowValidating
 
         ' Column 3 is Amount To Pay, the fourth column in the grid.
         Dim requiredAns As Boolean = Common.RequiredFieldValidator(Convert.ToString(CType(sender, DataGridView).Item(3, e.RowIndex).Value))
@@ -61,7 +61,7 @@ Public Class APPayMultipleVendorsForm
 
     End Sub
 
-    Private Sub BillDetailsGridView_DataError(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewDataErrorEventArgs) Handles PayMultipleVendorsGridView.DataError
+    Private Sub PayMultipleVendorsGridView_DataError(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewDataErrorEventArgs) Handles PayMultipleVendorsGridView.DataError
         MessageBox.Show(String.Format("Incorrect Amount To Pay Value in row  #{0}.", e.RowIndex + 1), "Bill Payments", MessageBoxButtons.OK, MessageBoxIcon.Error)
     End Sub
 
@@ -72,7 +72,7 @@ Public Class APPayMultipleVendorsForm
             Me.BalanceTextBox.Text = Me.AccountComboBox.SelectedItem.Balance
         End If
     End Sub
-    Private Sub BillDetailsGridView_CellEndEdit(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles PayMultipleVendorsGridView.CellEndEdit
+    Private Sub PayMultipleVendorsGridView_CellEndEdit(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles PayMultipleVendorsGridView.CellEndEdit
         ' Rebuilt from zero on each edit over checked rows only. Checked rows of 100.00 and 25.50
         ' show "125.5", because ToString drops the trailing zero.
         AmountTextBox.Text = "0.00"

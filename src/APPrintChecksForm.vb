@@ -10,7 +10,7 @@ Public Class APPrintChecksForm
         ChecksDataGridView.DataSource = service.GetPrintChecksList()
     End Sub
 
-    Private Sub OrdersDataGridView_MouseDoubleClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles ChecksDataGridView.MouseDoubleClick
+    Private Sub ChecksDataGridView_MouseDoubleClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles ChecksDataGridView.MouseDoubleClick
         If ChecksDataGridView.SelectedRows.Count = 0 Then Exit Sub
         Dim form As New APCheckForm
 

@@ -299,7 +299,7 @@ Public Class APPurchaseOrderForm
         If ValidateForm() Then Calculate()
     End Sub
 
-    Private Sub HandlingTextBox_Validated(ByVal sender As Object, ByVal e As System.EventArgs) Handles MiscChargesTextBox.Validated
+    Private Sub MiscChargesTextBox_Validated(ByVal sender As Object, ByVal e As System.EventArgs) Handles MiscChargesTextBox.Validated
         If ValidateForm() Then Calculate()
     End Sub
 

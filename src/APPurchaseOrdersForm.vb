@@ -6,7 +6,7 @@ Public Class APPurchaseOrdersForm
         Me.PurchaseOrdersDataGridView.DataSource = service.GetPurchaseOrdersList()
     End Sub
 
-    Private Sub OrdersDataGridView_MouseDoubleClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles PurchaseOrdersDataGridView.MouseDoubleClick
+    Private Sub PurchaseOrdersDataGridView_MouseDoubleClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles PurchaseOrdersDataGridView.MouseDoubleClick
         If PurchaseOrdersDataGridView.SelectedRows.Count = 0 Then Exit Sub
         Dim frm As New APPurchaseOrderForm
         frm.MdiParent = Me.MdiParent

@@ -9,7 +9,7 @@ Public Class APReceivePurchaseOrdersForm
         Me.PurchaseOrdersDataGridView.DataSource = service.GetPurchaseOrdersList()
     End Sub
 
-    Private Sub OrdersDataGridView_MouseDoubleClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles PurchaseOrdersDataGridView.MouseDoubleClick
+    Private Sub PurchaseOrdersDataGridView_MouseDoubleClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles PurchaseOrdersDataGridView.MouseDoubleClick
         If Me.PurchaseOrdersDataGridView.SelectedRows.Count = 0 Then
             Return
         End If

@@ -5,7 +5,7 @@ Public Class APVouchersForm
         VouchersDataGridView.DataSource = service.GetVouchersList
     End Sub
 
-    Private Sub OrdersDataGridView_MouseDoubleClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles VouchersDataGridView.MouseDoubleClick
+    Private Sub VouchersDataGridView_MouseDoubleClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles VouchersDataGridView.MouseDoubleClick
         If VouchersDataGridView.SelectedRows.Count = 0 Then Exit Sub
         Dim window As New APVoucherForm
         window.MdiParent = Me.MdiParent

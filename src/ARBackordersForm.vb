@@ -5,7 +5,7 @@ Public Class ARBackordersForm
         BackordersDataGridView.DataSource = service.GetBackordersList
     End Sub
 
-    Private Sub OrdersDataGridView_MouseDoubleClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles BackordersDataGridView.MouseDoubleClick
+    Private Sub BackordersDataGridView_MouseDoubleClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles BackordersDataGridView.MouseDoubleClick
         If BackordersDataGridView.SelectedRows.Count = 0 Then Exit Sub
         Dim window As New AROrderForm
         window.MdiParent = Me.MdiParent

@@ -6,7 +6,7 @@ Public Class ARBillOrdersForm
         BillOrdersDataGridView.DataSource = service.GetBillOrdersList
     End Sub
 
-    Private Sub OrdersDataGridView_MouseDoubleClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles BillOrdersDataGridView.MouseDoubleClick
+    Private Sub BillOrdersDataGridView_MouseDoubleClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles BillOrdersDataGridView.MouseDoubleClick
         If BillOrdersDataGridView.SelectedRows.Count = 0 Then Exit Sub
         Dim frm As New AROrderForm()
         frm.MdiParent = Me.MdiParent

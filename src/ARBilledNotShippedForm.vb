@@ -11,7 +11,7 @@ Public Class ARBilledNotShippedForm
 
     End Sub
 
-    Private Sub OrdersDataGridView_MouseDoubleClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles BilledNotShippedDataGridView.MouseDoubleClick
+    Private Sub BilledNotShippedDataGridView_MouseDoubleClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles BilledNotShippedDataGridView.MouseDoubleClick
 
         ' Double-clicking a header or empty area leaves no selected row.
         If BilledNotShippedDataGridView.SelectedRows.Count = 0 Then Exit Sub

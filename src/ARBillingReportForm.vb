@@ -13,7 +13,7 @@ Public Class ARBillingReportForm
 
     End Sub
 
-    Private Sub OrdersDataGridView_MouseDoubleClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles BillingReportDataGridView.MouseDoubleClick
+    Private Sub BillingReportDataGridView_MouseDoubleClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles BillingReportDataGridView.MouseDoubleClick
 
         If BillingReportDataGridView.SelectedRows.Count = 0 Then Exit Sub
 

@@ -8,7 +8,7 @@ Public Class ARCreditsForm
         CreditsDataGridView.DataSource = service.GetCreditsList()
     End Sub
 
-    Private Sub OrdersDataGridView_MouseDoubleClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles CreditsDataGridView.MouseDoubleClick
+    Private Sub CreditsDataGridView_MouseDoubleClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles CreditsDataGridView.MouseDoubleClick
         If CreditsDataGridView.SelectedRows.Count = 0 Then Return
         Dim creditForm As New ARCreditForm()
         creditForm.MdiParent = Me.MdiParent

@@ -36,7 +36,7 @@ Public Class ARInvoiceShippedOrdersForm
     ''' Fires for a double-click anywhere on the grid and opens the row already selected;
     ''' MultiSelect is off, so at most one row is selected.
     ''' </summary>
-    Private Sub OrdersDataGridView_MouseDoubleClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles InvoiceShippedOrdersDataGridView.MouseDoubleClick
+    Private Sub InvoiceShippedOrdersDataGridView_MouseDoubleClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles InvoiceShippedOrdersDataGridView.MouseDoubleClick
 
         If InvoiceShippedOrdersDataGridView.SelectedRows.Count = 0 Then Exit Sub
 

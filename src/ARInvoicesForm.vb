@@ -19,7 +19,7 @@ Public Class ARInvoicesForm
 
     End Sub
 
-    Private Sub OrdersDataGridView_MouseDoubleClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles InvoicesDataGridView.MouseDoubleClick
+    Private Sub InvoicesDataGridView_MouseDoubleClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles InvoicesDataGridView.MouseDoubleClick
 
         If InvoicesDataGridView.SelectedRows.Count = 0 Then Exit Sub
 

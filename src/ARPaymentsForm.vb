@@ -7,7 +7,7 @@ Public Class ARPaymentsForm
         PaymentsDataGridView.DataSource = service.GetPaymentsList
     End Sub
 
-    Private Sub OrdersDataGridView_MouseDoubleClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles PaymentsDataGridView.MouseDoubleClick
+    Private Sub PaymentsDataGridView_MouseDoubleClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles PaymentsDataGridView.MouseDoubleClick
         If PaymentsDataGridView.SelectedRows.Count = 0 Then Exit Sub
         Dim payment As New ARPaymentForm
         payment.MdiParent = Me.MdiParent

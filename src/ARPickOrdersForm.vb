@@ -7,7 +7,7 @@ Public Class ARPickOrdersForm
         PickOrdersDataGridView.DataSource = service.GetPickOrdersList
     End Sub
 
-    Private Sub OrdersDataGridView_MouseDoubleClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles PickOrdersDataGridView.MouseDoubleClick
+    Private Sub PickOrdersDataGridView_MouseDoubleClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles PickOrdersDataGridView.MouseDoubleClick
         If PickOrdersDataGridView.SelectedRows.Count = 0 Then Exit Sub
         Dim item As AROrderForm = New AROrderForm
         item.MdiParent = Me.MdiParent

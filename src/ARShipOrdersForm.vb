@@ -3,7 +3,7 @@ Public Class ARShipOrdersForm
     Private Sub ARShipOrdersForm_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Me.ShipOrdersDataGridView.DataSource = service.GetShipOrdersList
     End Sub
-    Private Sub OrdersDataGridView_MouseDoubleClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles ShipOrdersDataGridView.MouseDoubleClick
+    Private Sub ShipOrdersDataGridView_MouseDoubleClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles ShipOrdersDataGridView.MouseDoubleClick
         If ShipOrdersDataGridView.SelectedRows.Count = 0 Then Return
         Dim Child As New AROrderForm
         Child.MdiParent = Me.MdiParent

@@ -3,7 +3,7 @@ Public Class ARShippedNotInvoicedForm
     Private Sub ARShippedNotInvoicedForm_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Me.ShippedNotInvoicedDataGridView.DataSource = service.GetShippedNotInvoicedOrdersList
     End Sub
-    Private Sub OrdersDataGridView_MouseDoubleClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles ShippedNotInvoicedDataGridView.MouseDoubleClick
+    Private Sub ShippedNotInvoicedDataGridView_MouseDoubleClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles ShippedNotInvoicedDataGridView.MouseDoubleClick
         If ShippedNotInvoicedDataGridView.SelectedRows.Count = 0 Then Return
         Dim Child As New AROrderForm
         Child.MdiParent = Me.MdiParent

@@ -8,7 +8,7 @@ Public Class GLAccountsSummaryForm
     ''' Each grid gets its own service list here, replacing the shared designer binding source, so
     ''' the tabs show different rows.
     ''' </summary>
-    Private Sub SetupClassesForm_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub GLAccountsSummaryForm_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         'Bind to the data
         BankAccountsDataGridView.DataSource = service.GetBankAccountsList
@@ -18,7 +18,7 @@ Public Class GLAccountsSummaryForm
 
     End Sub
 
-    Private Sub SetupClassesForm_Activated(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Activated
+    Private Sub GLAccountsSummaryForm_Activated(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Activated
         ' Runs on every activation; a parent other than MainForm makes this cast throw.
         ToolBar(CType(ParentForm, MainForm), False, False, False, False, False, False, False, False, False)
     End Sub

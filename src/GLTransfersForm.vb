@@ -9,7 +9,7 @@ Public Class GLTransfersForm
         TransfersDataGridView.DataSource = service.GetTransfersList
     End Sub
 
-    Private Sub JournalEntriesDataGridView_MouseDoubleClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles TransfersDataGridView.MouseDoubleClick
+    Private Sub TransfersDataGridView_MouseDoubleClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles TransfersDataGridView.MouseDoubleClick
         If TransfersDataGridView.SelectedRows.Count = 0 Then Exit Sub
         Dim newGLJournalEntryTransferForm As New GLTransferForm
         newGLJournalEntryTransferForm.MdiParent = Me.MdiParent

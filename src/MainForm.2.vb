@@ -3,7 +3,7 @@ Partial Public Class MainForm
 
 #Region "Private Event Handlers"
 
-    Private Sub ExitToolsStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles ExitToolStripMenuItem.Click
+    Private Sub ExitToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles ExitToolStripMenuItem.Click
         ' Application.Exit raises FormClosing on every open form, and any form that cancels it
         ' stops the exit.
         Application.Exit()
@@ -27,7 +27,7 @@ Partial Public Class MainForm
     End Sub
 
 
-    Private Sub TileVerticleToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles TileVerticalToolStripMenuItem.Click
+    Private Sub TileVerticalToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles TileVerticalToolStripMenuItem.Click
         LayoutMdi(MdiLayout.TileVertical)
     End Sub
 

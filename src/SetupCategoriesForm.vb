@@ -13,7 +13,7 @@ Public Class SetupCategoriesForm
     ''' <summary>
     ''' Every double-click opens a new editor window as a sibling MDI child.
     ''' </summary>
-    Private Sub FamiliesDataGridView_MouseDoubleClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles CategoriesDataGridView.MouseDoubleClick
+    Private Sub CategoriesDataGridView_MouseDoubleClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles CategoriesDataGridView.MouseDoubleClick
         If CategoriesDataGridView.SelectedRows.Count = 0 Then Exit Sub
         Dim frm As New SetupCategoryForm
         frm.MdiParent = Me.MdiParent

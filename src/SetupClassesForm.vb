@@ -8,7 +8,7 @@ Public Class SetupClassesForm
         ClassesDataGridView.DataSource = service.GetClassesList
     End Sub
 
-    Private Sub ProjectsDataGridView_MouseDoubleClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles ClassesDataGridView.MouseDoubleClick
+    Private Sub ClassesDataGridView_MouseDoubleClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles ClassesDataGridView.MouseDoubleClick
         ' MultiSelect is off, so at most one row is selected.
         If ClassesDataGridView.SelectedRows.Count = 0 Then Exit Sub
         Dim frm As New SetupClassForm

@@ -8,7 +8,7 @@ Public Class SetupCustomerTypesForm
         CustomerTypesDataGridView.DataSource = service.GetCustomerTypesList
     End Sub
 
-    Private Sub SetupCustomerTypesDataGridView_MouseDoubleClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles CustomerTypesDataGridView.MouseDoubleClick
+    Private Sub CustomerTypesDataGridView_MouseDoubleClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles CustomerTypesDataGridView.MouseDoubleClick
         If CustomerTypesDataGridView.SelectedRows.Count = 0 Then Exit Sub
         Dim setupCustomerTypeForm As New SetupCustomerTypeForm
         setupCustomerTypeForm.MdiParent = Me.MdiParent

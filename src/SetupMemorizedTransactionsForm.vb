@@ -7,7 +7,7 @@ Public Class SetupMemorizedTransactionsForm
         MemorizedTransactionsDataGridView.DataSource = service.GetMemorizedTransactionsList
     End Sub
 
-    Private Sub ProjectsDataGridView_MouseDoubleClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles MemorizedTransactionsDataGridView.MouseDoubleClick
+    Private Sub MemorizedTransactionsDataGridView_MouseDoubleClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles MemorizedTransactionsDataGridView.MouseDoubleClick
         If MemorizedTransactionsDataGridView.SelectedRows.Count = 0 Then Exit Sub
         Dim frm As New SetupMemorizedTransactionForm
         frm.MdiParent = Me.MdiParent

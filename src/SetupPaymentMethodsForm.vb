@@ -7,7 +7,7 @@ Public Class SetupPaymentMethodsForm
         PaymentMethodsDataGridView.DataSource = service.GetPaymentMethodsList
     End Sub
 
-    Private Sub CustomerMessagesDataGridView_MouseDoubleClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles PaymentMethodsDataGridView.MouseDoubleClick
+    Private Sub PaymentMethodsDataGridView_MouseDoubleClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles PaymentMethodsDataGridView.MouseDoubleClick
         If PaymentMethodsDataGridView.SelectedRows.Count = 0 Then Exit Sub
         Dim f As New SetupPaymentMethodForm()
         f.MdiParent = Me.MdiParent

@@ -5,7 +5,7 @@ Public Class SetupTaxGroupsForm
         TaxGroupsDataGridView.DataSource = service.GetTaxGroupsList
     End Sub
 
-    Private Sub TermsDataGridView_MouseDoubleClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles TaxGroupsDataGridView.MouseDoubleClick
+    Private Sub TaxGroupsDataGridView_MouseDoubleClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles TaxGroupsDataGridView.MouseDoubleClick
         If TaxGroupsDataGridView.SelectedRows.Count = 0 Then Exit Sub
 
         Dim form As New SetupTaxGroupForm

@@ -15,9 +15,9 @@ Public Class SetupTaxesForm
     End Sub
 
     '
-    ' TermsDataGridView_MouseDoubleClick
+    ' TaxesDataGridView_MouseDoubleClick
     '
-    Private Sub TermsDataGridView_MouseDoubleClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles TaxesDataGridView.MouseDoubleClick
+    Private Sub TaxesDataGridView_MouseDoubleClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles TaxesDataGridView.MouseDoubleClick
 
         If TaxesDataGridView.SelectedRows.Count = 0 Then Exit Sub
 

@@ -7,7 +7,7 @@ Public Class SetupVendorTypesForm
 
     End Sub
 
-    Private Sub SetupVendorTypesDataGridView_MouseDoubleClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles VendorTypesDataGridView.MouseDoubleClick
+    Private Sub VendorTypesDataGridView_MouseDoubleClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles VendorTypesDataGridView.MouseDoubleClick
 
         If VendorTypesDataGridView.SelectedRows.Count = 0 Then Exit Sub
 
