@@ -9,12 +9,12 @@ Public Class APChecksForm
 
     Private Sub ChecksDataGridView_MouseDoubleClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles ChecksDataGridView.MouseDoubleClick
         If ChecksDataGridView.SelectedRows.Count = 0 Then Exit Sub
-        Dim APCheckForm As APCheckForm = New APCheckForm
-        APCheckForm.MdiParent = MdiParent
+        Dim checkForm As APCheckForm = New APCheckForm
+        checkForm.MdiParent = MdiParent
         ' Cells(0) is the Check No column, the first one added in the designer, so the check
         ' number is what gets passed.
-        APCheckForm.check = ChecksDataGridView.SelectedRows(0).Cells(0).Value
-        APCheckForm.Show()
+        checkForm.check = ChecksDataGridView.SelectedRows(0).Cells(0).Value
+        checkForm.Show()
     End Sub
 
     Public Sub RefreshForm()

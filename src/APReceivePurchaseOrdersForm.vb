@@ -13,13 +13,13 @@ Public Class APReceivePurchaseOrdersForm
         If Me.PurchaseOrdersDataGridView.SelectedRows.Count = 0 Then
             Return
         End If
-        Dim formf As New APPurchaseOrderForm
-        formf.MdiParent = Me.MdiParent
+        Dim purchaseOrderForm As New APPurchaseOrderForm
+        purchaseOrderForm.MdiParent = Me.MdiParent
         ' Cells(0) is the PO Number column only because of the designer's column order; reordering
         ' columns would pass a different value. MultiSelect is off, so SelectedRows(0) is the only
         ' selection.
-        formf.purchaseOrder = CStr(Me.PurchaseOrdersDataGridView.SelectedRows(0).Cells(0).Value)
-        formf.Show()
+        purchaseOrderForm.purchaseOrder = CStr(Me.PurchaseOrdersDataGridView.SelectedRows(0).Cells(0).Value)
+        purchaseOrderForm.Show()
     End Sub
 
     Public Sub RefreshForm()

@@ -209,8 +209,8 @@ Public Class APVoucherForm
     Private Sub ClearButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ClearButton.Click
         With CType(VoucherItemBindingSource.DataSource, MelvatoOnlineWebService.VoucherItem)
             'taking away detail items.
-            Dim newPODetails As New List(Of MelvatoOnlineWebService.VoucherDetailItem)
-            .VoucherDetailList = newPODetails.ToArray
+            Dim noVoucherDetails As New List(Of MelvatoOnlineWebService.VoucherDetailItem)
+            .VoucherDetailList = noVoucherDetails.ToArray
             'setting the new or empty collection of detail items to grid's datasource.
             VoucherDetailListBindingSource.DataSource = .VoucherDetailList
             'calculate code.

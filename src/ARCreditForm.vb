@@ -47,19 +47,19 @@ Public Class ARCreditForm
         ' An empty credit means a new, unsaved credit; otherwise it holds the number of the credit
         ' to load.
         If String.IsNullOrEmpty(credit) Then
-            Dim currentnewcreditCredit As New MelvatoOnlineWebService.CreditItem
-            currentnewcreditCredit.CreditNo = service.GetNewDocumentNumber("CP")
-            currentnewcreditCredit.CreditDate = DateTime.Now
+            Dim newCredit As New MelvatoOnlineWebService.CreditItem
+            newCredit.CreditNo = service.GetNewDocumentNumber("CP")
+            newCredit.CreditDate = DateTime.Now
             ' The current combo selections are copied in because their SelectedValue bindings
             ' would otherwise push empty fields into the new credit.
-            currentnewcreditCredit.Customer = CustomerComboBox.SelectedValue.ToString
-            currentnewcreditCredit.CreditClass = ClassComboBox.SelectedValue.ToString
-            currentnewcreditCredit.BillTo = CustomerComboBox.SelectedItem.Address1
-            currentnewcreditCredit.CustomerMessage = CustomerMessageComboBox.SelectedValue.ToString
-            currentnewcreditCredit.SalesTax = SalesTaxComboBox.SelectedValue.ToString
-            currentnewcreditCredit.creditDetailList = New List(Of MelvatoOnlineWebService.CreditDetailItem)().ToArray()
+            newCredit.Customer = CustomerComboBox.SelectedValue.ToString
+            newCredit.CreditClass = ClassComboBox.SelectedValue.ToString
+            newCredit.BillTo = CustomerComboBox.SelectedItem.Address1
+            newCredit.CustomerMessage = CustomerMessageComboBox.SelectedValue.ToString
+            newCredit.SalesTax = SalesTaxComboBox.SelectedValue.ToString
+            newCredit.creditDetailList = New List(Of MelvatoOnlineWebService.CreditDetailItem)().ToArray()
 
-            CreditItemBindingSource.DataSource = currentnewcreditCredit
+            CreditItemBindingSource.DataSource = newCredit
             Common.ToolBar(Me.ParentForm, False, True, False, False, False, False, False, False, False)
         Else
             CreditItemBindingSource.DataSource = service.GetCredit(credit)
@@ -221,23 +221,23 @@ Public Class ARCreditForm
             total += detail.Amount
         Next
 
-        Dim totalLineaItem As Double = 0
+        Dim totalLineItem As Double = 0
         Dim discountTotal As Double
         ' Discount is a percentage of the line total, so 10 on lines of 200 takes off 20.
         discountTotal = total * Double.Parse(DiscountTextBox.Text) / 100
-        totalLineaItem = total - discountTotal
+        totalLineItem = total - discountTotal
 
         'We verify if the company uses the flate rate default items for freight and handling
         If service.GetCompanyFreight() = True Then
             ' When the service reports True, tax is figured on freight plus handling only, and the
             ' discounted line total is left out of the taxable base.
-            totalLineaItem = Double.Parse(FreightTextBox.Text) + Double.Parse(HandlingTextBox.Text)
+            totalLineItem = Double.Parse(FreightTextBox.Text) + Double.Parse(HandlingTextBox.Text)
         End If
 
         If SalesTaxComboBox.SelectedValue Is Nothing = False Then
             Dim percent As Double = (SalesTaxComboBox.SelectedItem.TotalPercent)
-            TaxTotalTextBox.Text = ((percent * totalLineaItem) / 100).ToString("f")
-            CreditItemBindingSource.DataSource.TaxTotal = (percent * totalLineaItem) / 100
+            TaxTotalTextBox.Text = ((percent * totalLineItem) / 100).ToString("f")
+            CreditItemBindingSource.DataSource.TaxTotal = (percent * totalLineItem) / 100
         Else
             TaxTotalTextBox.Text = "0.00"
             CreditItemBindingSource.DataSource.TaxTotal = 0

@@ -57,25 +57,25 @@ Public Class ARInvoiceForm
         ' Defaults come from the first entry of each list, so every list except Ship To needs at
         ' least one entry; SelectedValue.ToString throws on Nothing.
         If String.IsNullOrEmpty(invoice) Then
-            Dim n As New InvoiceItem
-            n.InvoiceNo = service.GetNewDocumentNumber("INV")
-            n.Customer = CustomerComboBox.SelectedValue.ToString
-            n.Term = TermsComboBox.SelectedValue.ToString
-            n.InvoiceClass = ClassComboBox.SelectedValue.ToString
+            Dim newInvoice As New InvoiceItem
+            newInvoice.InvoiceNo = service.GetNewDocumentNumber("INV")
+            newInvoice.Customer = CustomerComboBox.SelectedValue.ToString
+            newInvoice.Term = TermsComboBox.SelectedValue.ToString
+            newInvoice.InvoiceClass = ClassComboBox.SelectedValue.ToString
             If ShipToComboBox.SelectedValue Is Nothing Then
-                n.ShipToID = ""
+                newInvoice.ShipToID = ""
             Else
-                n.ShipToID = ShipToComboBox.SelectedValue.ToString
+                newInvoice.ShipToID = ShipToComboBox.SelectedValue.ToString
             End If
-            n.ShipVia = ShipViaComboBox.SelectedValue.ToString
-            n.CustomerMessage = CustomerMessageComboBox.SelectedValue.ToString
-            n.SalesTax = SalesTaxComboBox.SelectedValue.ToString
+            newInvoice.ShipVia = ShipViaComboBox.SelectedValue.ToString
+            newInvoice.CustomerMessage = CustomerMessageComboBox.SelectedValue.ToString
+            newInvoice.SalesTax = SalesTaxComboBox.SelectedValue.ToString
             ' DueDate is a string here; a Terms change overwrites it.
-            n.DueDate = CStr(DateTime.Now)
-            n.InvoiceDate = DateTime.Now
-            n.ShipDate = DateTime.Now
-            n.InvoiceDetailList = New List(Of MelvatoOnlineWebService.InvoiceDetailItem)().ToArray
-            Me.InvoiceItemBindingSource.DataSource = n
+            newInvoice.DueDate = CStr(DateTime.Now)
+            newInvoice.InvoiceDate = DateTime.Now
+            newInvoice.ShipDate = DateTime.Now
+            newInvoice.InvoiceDetailList = New List(Of MelvatoOnlineWebService.InvoiceDetailItem)().ToArray
+            Me.InvoiceItemBindingSource.DataSource = newInvoice
             Common.ToolBar(CType(ParentForm, MainForm), False, True, False, False, False, False, False, False, False)
         Else
             Me.InvoiceItemBindingSource.DataSource = service.GetInvoice(invoice)
@@ -166,33 +166,33 @@ Public Class ARInvoiceForm
     Private Sub AddButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AddButton.Click
         hasErrors = False
         If ValidateDetailForm() Then
-            Dim p As InvoiceItem = InvoiceItemBindingSource.DataSource
-            Dim n As New List(Of InvoiceDetailItem)
-            Dim u As InvoiceDetailItem
+            Dim invoiceItem As InvoiceItem = InvoiceItemBindingSource.DataSource
+            Dim detailList As New List(Of InvoiceDetailItem)
+            Dim detailItem As InvoiceDetailItem
 
             ' InvoiceDetailList is a fixed-length array, so it is copied into a list, extended and
             ' turned into a new array. The grid's binding source is then pointed at the new array.
-            For i As Integer = 0 To p.InvoiceDetailList.Length - 1
-                n.Add(p.InvoiceDetailList(i))
+            For i As Integer = 0 To invoiceItem.InvoiceDetailList.Length - 1
+                detailList.Add(invoiceItem.InvoiceDetailList(i))
             Next
 
-            u = New InvoiceDetailItem
-            u.InvoiceNo = Me.InvoiceNumberTextBox.Text.Trim
-            u.Item = Me.ItemComboBox.SelectedValue.ToString
-            u.Description = Me.CurrentValueTextBox.Text.Trim
+            detailItem = New InvoiceDetailItem
+            detailItem.InvoiceNo = Me.InvoiceNumberTextBox.Text.Trim
+            detailItem.Item = Me.ItemComboBox.SelectedValue.ToString
+            detailItem.Description = Me.CurrentValueTextBox.Text.Trim
             ' These read-only boxes must hold numbers. Amount is Quantity times Rate from
             ' CalculateDetailForm.
-            u.Quantity = Double.Parse(Me.QuantityTextBox.Text.Trim)
-            u.ItemWeight = Double.Parse(Me.ItemWeightTextBox.Text.Trim)
-            u.Rate = Double.Parse(Me.RateTextBox.Text.Trim)
-            u.Amount = Double.Parse(Me.AmountTextBox.Text.Trim)
-            u.ShippedDate = CDate(Me.ShipDateDateTimePicker.Text)
-            u.Shipped = False
-            u.TrackingNumber = Me.TrackingNumberTextBox.Text.Trim
+            detailItem.Quantity = Double.Parse(Me.QuantityTextBox.Text.Trim)
+            detailItem.ItemWeight = Double.Parse(Me.ItemWeightTextBox.Text.Trim)
+            detailItem.Rate = Double.Parse(Me.RateTextBox.Text.Trim)
+            detailItem.Amount = Double.Parse(Me.AmountTextBox.Text.Trim)
+            detailItem.ShippedDate = CDate(Me.ShipDateDateTimePicker.Text)
+            detailItem.Shipped = False
+            detailItem.TrackingNumber = Me.TrackingNumberTextBox.Text.Trim
 
-            n.Add(u)
-            p.InvoiceDetailList = n.ToArray
-            Me.InvoiceDetailListBindingSource.DataSource = p.InvoiceDetailList
+            detailList.Add(detailItem)
+            invoiceItem.InvoiceDetailList = detailList.ToArray
+            Me.InvoiceDetailListBindingSource.DataSource = invoiceItem.InvoiceDetailList
             Calculate()
             ClearDetailFields()
         End If
@@ -201,11 +201,11 @@ Public Class ARInvoiceForm
     End Sub
 
     Private Sub ClearButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ClearButton.Click
-        Dim p As InvoiceItem = InvoiceItemBindingSource.DataSource
-        Dim n As New List(Of InvoiceDetailItem)
+        Dim invoiceItem As InvoiceItem = InvoiceItemBindingSource.DataSource
+        Dim detailList As New List(Of InvoiceDetailItem)
 
-        p.InvoiceDetailList = n.ToArray
-        Me.InvoiceDetailListBindingSource.DataSource = p.InvoiceDetailList
+        invoiceItem.InvoiceDetailList = detailList.ToArray
+        Me.InvoiceDetailListBindingSource.DataSource = invoiceItem.InvoiceDetailList
         Calculate()
         ClearDetailFields()
 
@@ -214,19 +214,19 @@ Public Class ARInvoiceForm
 
 
     Private Sub RemoveButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RemoveButton.Click
-        Dim p As InvoiceItem = InvoiceItemBindingSource.DataSource
-        Dim n As New List(Of InvoiceDetailItem)
+        Dim invoiceItem As InvoiceItem = InvoiceItemBindingSource.DataSource
+        Dim detailList As New List(Of InvoiceDetailItem)
 
-        For i As Integer = 0 To p.InvoiceDetailList.Length - 1
-            n.Add(p.InvoiceDetailList(i))
+        For i As Integer = 0 To invoiceItem.InvoiceDetailList.Length - 1
+            detailList.Add(invoiceItem.InvoiceDetailList(i))
         Next
 
         ' MultiSelect is off and selection is by full row, so the single selected row's index
         ' matches its position in the array.
-        If Me.InvoiceDetailsGridView.SelectedRows.Count > 0 Then n.RemoveAt(Me.InvoiceDetailsGridView.SelectedRows.Item(0).Index)
+        If Me.InvoiceDetailsGridView.SelectedRows.Count > 0 Then detailList.RemoveAt(Me.InvoiceDetailsGridView.SelectedRows.Item(0).Index)
 
-        p.InvoiceDetailList = n.ToArray
-        Me.InvoiceDetailListBindingSource.DataSource = p.InvoiceDetailList
+        invoiceItem.InvoiceDetailList = detailList.ToArray
+        Me.InvoiceDetailListBindingSource.DataSource = invoiceItem.InvoiceDetailList
         Calculate()
         ClearDetailFields()
 

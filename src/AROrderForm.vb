@@ -52,14 +52,14 @@ Public Class AROrderForm
 
         ' A blank 0% tax group goes first, so "no tax" can be chosen and SelectedValue has a value
         ' for a new order.
-        Dim salesTaxLis As New List(Of MelvatoOnlineWebService.TaxGroupItem)
+        Dim salesTaxList As New List(Of MelvatoOnlineWebService.TaxGroupItem)
         Dim tax As New MelvatoOnlineWebService.TaxGroupItem
         tax.TaxGroupId = ""
         tax.TotalPercent = 0
-        salesTaxLis.Add(tax)
-        salesTaxLis.AddRange(service.GetTaxGroupsList)
+        salesTaxList.Add(tax)
+        salesTaxList.AddRange(service.GetTaxGroupsList)
 
-        SalesTaxComboBox.DataSource = salesTaxLis
+        SalesTaxComboBox.DataSource = salesTaxList
         SalesTaxComboBox.DisplayMember = "TaxGroupId"
         SalesTaxComboBox.ValueMember = "TaxGroupId"
 

@@ -9,13 +9,13 @@ Public Class ARPaymentsForm
 
     Private Sub PaymentsDataGridView_MouseDoubleClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles PaymentsDataGridView.MouseDoubleClick
         If PaymentsDataGridView.SelectedRows.Count = 0 Then Exit Sub
-        Dim payment As New ARPaymentForm
-        payment.MdiParent = Me.MdiParent
+        Dim paymentForm As New ARPaymentForm
+        paymentForm.MdiParent = Me.MdiParent
         ' Cells(0) is the Reference column, first in the designer's column order, so reordering
         ' the columns changes what is passed.
-        payment.payment = PaymentsDataGridView.SelectedRows(0).Cells(0).Value
+        paymentForm.payment = PaymentsDataGridView.SelectedRows(0).Cells(0).Value
 
-        payment.Show()
+        paymentForm.Show()
     End Sub
 
     Public Sub RefreshForm()

@@ -9,11 +9,11 @@ Public Class ARPickOrdersForm
 
     Private Sub PickOrdersDataGridView_MouseDoubleClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles PickOrdersDataGridView.MouseDoubleClick
         If PickOrdersDataGridView.SelectedRows.Count = 0 Then Exit Sub
-        Dim item As AROrderForm = New AROrderForm
-        item.MdiParent = Me.MdiParent
+        Dim orderForm As AROrderForm = New AROrderForm
+        orderForm.MdiParent = Me.MdiParent
         ' Cells(0) is the OrdeNo column, so the order number is what gets passed.
-        item.order = PickOrdersDataGridView.SelectedRows(0).Cells(0).Value
-        item.Show()
+        orderForm.order = PickOrdersDataGridView.SelectedRows(0).Cells(0).Value
+        orderForm.Show()
     End Sub
 
     Public Sub RefreshForm()

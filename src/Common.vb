@@ -67,10 +67,10 @@ Public Module Common
     Public ReadOnly Property WebServiceRoot() As String
         Get
             Dim ClientSection As ClientSettingsSection = CType(ConfigurationManager.OpenExeConfiguration(ConfigurationUserLevel.None).GetSection("applicationSettings/ObleVik.My.MySettings"), ClientSettingsSection)
-            Dim u As String = ClientSection.Settings.Get("ObleVik_MelvatoOnlineWebService_Service").Value.ValueXml.InnerText
+            Dim serviceUrl As String = ClientSection.Settings.Get("ObleVik_MelvatoOnlineWebService_Service").Value.ValueXml.InnerText
             ' Cuts from the last "/" to the end, so "a/b/Service.asmx" becomes "a/b". A value with
             ' no "/" makes LastIndexOf return -1 and Remove throw.
-            Return u.Remove(u.LastIndexOf("/"), u.Length - u.LastIndexOf("/"))
+            Return serviceUrl.Remove(serviceUrl.LastIndexOf("/"), serviceUrl.Length - serviceUrl.LastIndexOf("/"))
         End Get
     End Property
 

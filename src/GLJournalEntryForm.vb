@@ -204,14 +204,14 @@ Public Class GLJournalEntryForm
     End Sub
 
     Private Sub Calculate()
-        Dim outOfBallance As Double = 0.0
+        Dim outOfBalance As Double = 0.0
         ' A positive result means debits exceed credits. For example, a debit of 100.00 and a
         ' credit of 40.00 show "60.00", and balanced lines show "0.00".
         For Each journalEntryDetailItem As MelvatoOnlineWebService.JournalEntryDetailItem In JournalEntryItemBindingSource.DataSource.JournalEntryDetailList
-            outOfBallance += journalEntryDetailItem.Debit
-            outOfBallance -= journalEntryDetailItem.Credit
+            outOfBalance += journalEntryDetailItem.Debit
+            outOfBalance -= journalEntryDetailItem.Credit
         Next
-        OutOfBallanceByTextBox.Text = outOfBallance.ToString("f")
+        OutOfBallanceByTextBox.Text = outOfBalance.ToString("f")
     End Sub
 
     Private Sub ClearDetailFields()

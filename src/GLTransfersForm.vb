@@ -11,12 +11,12 @@ Public Class GLTransfersForm
 
     Private Sub TransfersDataGridView_MouseDoubleClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles TransfersDataGridView.MouseDoubleClick
         If TransfersDataGridView.SelectedRows.Count = 0 Then Exit Sub
-        Dim newGLJournalEntryTransferForm As New GLTransferForm
-        newGLJournalEntryTransferForm.MdiParent = Me.MdiParent
+        Dim transferForm As New GLTransferForm
+        transferForm.MdiParent = Me.MdiParent
         ' Cells(0) is the Reference column, so the transfer is identified by its reference. A row
         ' must be selected.
-        newGLJournalEntryTransferForm.transfer = TransfersDataGridView.SelectedRows(0).Cells(0).Value
-        newGLJournalEntryTransferForm.Show()
+        transferForm.transfer = TransfersDataGridView.SelectedRows(0).Cells(0).Value
+        transferForm.Show()
     End Sub
 
     Sub RefreshForm()

@@ -68,10 +68,10 @@ Partial Public Class MainForm
                 frmSetupVendors.Show()
 
             Case "Families"
-                Dim frmSetupItemCodeFamily As New SetupFamiliesForm
+                Dim frmSetupFamilies As New SetupFamiliesForm
 
-                frmSetupItemCodeFamily.MdiParent = Me
-                frmSetupItemCodeFamily.Show()
+                frmSetupFamilies.MdiParent = Me
+                frmSetupFamilies.Show()
 
             Case "Categories"
                 Dim frmSetupCategories As New SetupCategoriesForm
@@ -118,10 +118,10 @@ Partial Public Class MainForm
             ' "TaxGroups" belongs to the setup window. The tax groups report uses the separate tag
             ' "TaxGroupsRep", so the two entries reach different branches.
             Case "TaxGroups"
-                Dim frmSetupTaxesGroups As New SetupTaxGroupsForm
+                Dim frmSetupTaxGroups As New SetupTaxGroupsForm
 
-                frmSetupTaxesGroups.MdiParent = Me
-                frmSetupTaxesGroups.Show()
+                frmSetupTaxGroups.MdiParent = Me
+                frmSetupTaxGroups.Show()
 
             Case "Projects"
                 Dim frmSetupProjects As New SetupProjectsForm
@@ -183,10 +183,10 @@ Partial Public Class MainForm
                 frmGLJournalEntries.Show()
 
             Case "Transfer"
-                Dim frmGLTransactions As New GLTransfersForm
+                Dim frmGLTransfers As New GLTransfersForm
 
-                frmGLTransactions.MdiParent = Me
-                frmGLTransactions.Show()
+                frmGLTransfers.MdiParent = Me
+                frmGLTransfers.Show()
 
             Case "Adjustments"
                 Dim frmGLAdjustments As New GLAdjustmentsForm
@@ -552,11 +552,11 @@ Partial Public Class MainForm
             ' The "CommissionReport" tag sets report to "CommissionReport"; the variable name does
             ' not affect which report is requested.
             Case "CommissionReport"
-                Dim frmPayroll As New ReportsForm
+                Dim frmCommissionReport As New ReportsForm
 
-                frmPayroll.MdiParent = Me
-                frmPayroll.report = "CommissionReport"
-                frmPayroll.Show()
+                frmCommissionReport.MdiParent = Me
+                frmCommissionReport.report = "CommissionReport"
+                frmCommissionReport.Show()
 
             Case "TimeDetail"
                 Dim frmTimeDetail As New ReportsForm

@@ -283,15 +283,15 @@ Public Class SetupCustomerForm
 
         If hasErrors Then Return
 
-        Dim cstipItem As New MelvatoOnlineWebService.CustomerShipToItem
+        Dim shipToItem As New MelvatoOnlineWebService.CustomerShipToItem
         ' Stores the customer name as typed at the time of adding. Later edits to the customer box
         ' do not update entries that were already added.
-        cstipItem.CustomerName = CustomerTextBox.Text
-        cstipItem.ShippingAddress = ShipToShippimgAddressTextBox.Text
-        cstipItem.Country = ShipToCountryTextBox.Text
-        cstipItem.State = ShipToSateTextBox.Text
-        cstipItem.City = ShipToCityTextBox.Text
-        cstipItem.Zip = ShipToZipTextBox.Text
+        shipToItem.CustomerName = CustomerTextBox.Text
+        shipToItem.ShippingAddress = ShipToShippimgAddressTextBox.Text
+        shipToItem.Country = ShipToCountryTextBox.Text
+        shipToItem.State = ShipToSateTextBox.Text
+        shipToItem.City = ShipToCityTextBox.Text
+        shipToItem.Zip = ShipToZipTextBox.Text
         Dim customerItem As MelvatoOnlineWebService.CustomerItem = DirectCast(CustomerItemBindingSource.DataSource, MelvatoOnlineWebService.CustomerItem)
 
         Dim csList As New List(Of MelvatoOnlineWebService.CustomerShipToItem)()
@@ -299,7 +299,7 @@ Public Class SetupCustomerForm
         For i As Integer = 0 To customerItem.CustomerShipToList.Length - 1
             csList.Add(customerItem.CustomerShipToList(i))
         Next
-        csList.Add(cstipItem)
+        csList.Add(shipToItem)
 
         customerItem.CustomerShipToList = csList.ToArray
 

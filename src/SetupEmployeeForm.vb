@@ -18,9 +18,9 @@ Public Class SetupEmployeeForm
         AccountComboBox.ValueMember = "AccountName"
 
         If (String.IsNullOrEmpty(employee)) Then
-            Dim temp As New MelvatoOnlineWebService.EmployeeItem()
-            If AccountComboBox.SelectedValue IsNot Nothing Then temp.Account = AccountComboBox.SelectedValue.ToString()
-            EmployeeItemBindingSource.DataSource = temp
+            Dim newEmployee As New MelvatoOnlineWebService.EmployeeItem()
+            If AccountComboBox.SelectedValue IsNot Nothing Then newEmployee.Account = AccountComboBox.SelectedValue.ToString()
+            EmployeeItemBindingSource.DataSource = newEmployee
             Common.ToolBar(Me.ParentForm, False, True, False, False, False, False, False, False, False)
         Else
             EmployeeItemBindingSource.DataSource = service.GetEmployee(employee)

@@ -6,11 +6,11 @@ Public Class SetupItemsForm
 
     Private Sub ItemsDataGridView_MouseDoubleClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles ItemsDataGridView.MouseDoubleClick
         If Me.ItemsDataGridView.SelectedRows.Count = 0 Then Exit Sub
-        Dim SetupItemIDForm As New SetupItemForm
-        SetupItemIDForm.MdiParent = Me.MdiParent
+        Dim itemForm As New SetupItemForm
+        itemForm.MdiParent = Me.MdiParent
         ' Cells(0) is the Item Name column, so the item name is the key handed to the edit form.
-        SetupItemIDForm.item = Me.ItemsDataGridView.SelectedRows(0).Cells(0).Value
-        SetupItemIDForm.Show()
+        itemForm.item = Me.ItemsDataGridView.SelectedRows(0).Cells(0).Value
+        itemForm.Show()
     End Sub
 
     Public Sub RefreshForm()

@@ -25,27 +25,27 @@ Public Class SetupNonStockForm
         ' The list shows account numbers, but the item stores the account name.
         AccountComboBox.ValueMember = "AccountName"
 
-        Dim f1 As MainForm
+        Dim mainWindow As MainForm
         If String.IsNullOrEmpty(nonStock) Then
             ' Adding New Non Stock Item
-            Dim si As New MelvatoOnlineWebService.NonStockItem
-            si.ItemType = 5
+            Dim nonStockItem As New MelvatoOnlineWebService.NonStockItem
+            nonStockItem.ItemType = 5
             ' Defaults the new item to the current first entry of each list, or Nothing when a list
             ' is empty.
-            si.Category = CStr(CategoryComboBox.SelectedValue)
-            si.SubitemOf = CStr(SubitemOfComboBox.SelectedValue)
-            si.Account = CStr(AccountComboBox.SelectedValue)
+            nonStockItem.Category = CStr(CategoryComboBox.SelectedValue)
+            nonStockItem.SubitemOf = CStr(SubitemOfComboBox.SelectedValue)
+            nonStockItem.Account = CStr(AccountComboBox.SelectedValue)
 
-            NonStockItemBindingSource.DataSource = si
+            NonStockItemBindingSource.DataSource = nonStockItem
 
-            f1 = ParentForm
-            Common.ToolBar(f1, False, True, False, False, False, False, False, False, False)
+            mainWindow = ParentForm
+            Common.ToolBar(mainWindow, False, True, False, False, False, False, False, False, False)
         Else
             NonStockItemBindingSource.DataSource = service.GetNonStock(nonStock)
             ItemNameTextBox.Enabled = False
 
-            f1 = ParentForm
-            Common.ToolBar(f1, False, True, True, True, False, False, False, False, False)
+            mainWindow = ParentForm
+            Common.ToolBar(mainWindow, False, True, True, True, False, False, False, False, False)
         End If
     End Sub
 
@@ -102,13 +102,13 @@ Public Class SetupNonStockForm
     End Function
 
     Private Sub SetupNonStockForm_Activated(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Activated
-        Dim f1 As MainForm
+        Dim mainWindow As MainForm
         If String.IsNullOrEmpty(nonStock) Then
-            f1 = ParentForm
-            Common.ToolBar(f1, False, True, False, False, False, False, False, False, False)
+            mainWindow = ParentForm
+            Common.ToolBar(mainWindow, False, True, False, False, False, False, False, False, False)
         Else
-            f1 = ParentForm
-            Common.ToolBar(f1, False, True, True, True, False, False, False, False, False)
+            mainWindow = ParentForm
+            Common.ToolBar(mainWindow, False, True, True, True, False, False, False, False, False)
         End If
     End Sub
 

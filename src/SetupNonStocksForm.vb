@@ -6,11 +6,11 @@ Public Class SetupNonStocksForm
 
     Private Sub NonStocksDataGridView_MouseDoubleClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles NonStocksDataGridView.MouseDoubleClick
         If Me.NonStocksDataGridView.SelectedRows.Count = 0 Then Exit Sub
-        Dim SetupNonStockIDForm As New SetupNonStockForm
-        SetupNonStockIDForm.MdiParent = Me.MdiParent
+        Dim nonStockForm As New SetupNonStockForm
+        nonStockForm.MdiParent = Me.MdiParent
         ' Cells(0) is the Item Name column, so the item name is the key handed to the edit form.
-        SetupNonStockIDForm.nonStock = Me.NonStocksDataGridView.SelectedRows(0).Cells(0).Value
-        SetupNonStockIDForm.Show()
+        nonStockForm.nonStock = Me.NonStocksDataGridView.SelectedRows(0).Cells(0).Value
+        nonStockForm.Show()
     End Sub
 
     Public Sub RefreshForm()

@@ -6,12 +6,12 @@ Public Class SetupServicesForm
 
     Private Sub ServicesDataGridView_MouseDoubleClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles ServicesDataGridView.MouseDoubleClick
         If Me.ServicesDataGridView.SelectedRows.Count = 0 Then Exit Sub
-        Dim SetupServiceIDForm As New SetupServiceForm
-        SetupServiceIDForm.MdiParent = Me.MdiParent
+        Dim serviceForm As New SetupServiceForm
+        serviceForm.MdiParent = Me.MdiParent
         ' Cells(0) is the Item Name column, so the item name is the key handed to the edit form. A
         ' row must be selected.
-        SetupServiceIDForm.serviceI = Me.ServicesDataGridView.SelectedRows(0).Cells(0).Value
-        SetupServiceIDForm.Show()
+        serviceForm.serviceI = Me.ServicesDataGridView.SelectedRows(0).Cells(0).Value
+        serviceForm.Show()
     End Sub
 
     Public Sub RefreshForm()

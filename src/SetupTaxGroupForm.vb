@@ -138,20 +138,20 @@ Public Class SetupTaxGroupForm
         If Not hasErrors Then
             Dim taxGroup As MelvatoOnlineWebService.TaxGroupItem = CType(TaxGroupItemBindingSource.DataSource, MelvatoOnlineWebService.TaxGroupItem)
 
-            Dim lista As New List(Of MelvatoOnlineWebService.TaxItem)
+            Dim taxes As New List(Of MelvatoOnlineWebService.TaxItem)
             For i As Integer = 0 To taxGroup.GroupDetails.Length - 1
-                lista.Add(taxGroup.GroupDetails(i))
+                taxes.Add(taxGroup.GroupDetails(i))
             Next
             ' Repeat picks are not rejected, so a tax added twice counts its percent twice.
-            lista.Add(DirectCast(TaxItemBindingSource.DataSource, MelvatoOnlineWebService.TaxItem))
-            taxGroup.GroupDetails = lista.ToArray
+            taxes.Add(DirectCast(TaxItemBindingSource.DataSource, MelvatoOnlineWebService.TaxItem))
+            taxGroup.GroupDetails = taxes.ToArray
 
             GroupDetailsBindingSource.DataSource = taxGroup.GroupDetails
 
             ' The total is rebuilt from every item, e.g. 5 + 7.5 gives 12.5.
             Dim totalPercent As Double = 0.0
 
-            For Each item As MelvatoOnlineWebService.TaxItem In lista
+            For Each item As MelvatoOnlineWebService.TaxItem In taxes
                 totalPercent += item.Percent
             Next
 
@@ -164,15 +164,15 @@ Public Class SetupTaxGroupForm
 
     Private Sub ClearButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ClearButton.Click
         Dim taxGroup As MelvatoOnlineWebService.TaxGroupItem = CType(TaxGroupItemBindingSource.DataSource, MelvatoOnlineWebService.TaxGroupItem)
-        Dim lista As New List(Of MelvatoOnlineWebService.TaxItem)
+        Dim taxes As New List(Of MelvatoOnlineWebService.TaxItem)
 
-        taxGroup.GroupDetails = lista.ToArray
+        taxGroup.GroupDetails = taxes.ToArray
 
         GroupDetailsBindingSource.DataSource = taxGroup.GroupDetails
 
         Dim totalPercent As Double = 0.0
 
-        For Each item As MelvatoOnlineWebService.TaxItem In lista
+        For Each item As MelvatoOnlineWebService.TaxItem In taxes
             totalPercent += item.Percent
         Next
 
@@ -187,15 +187,15 @@ Public Class SetupTaxGroupForm
         End If
 
         Dim taxGroup As MelvatoOnlineWebService.TaxGroupItem = CType(TaxGroupItemBindingSource.DataSource, MelvatoOnlineWebService.TaxGroupItem)
-        Dim lista As New List(Of MelvatoOnlineWebService.TaxItem)
+        Dim taxes As New List(Of MelvatoOnlineWebService.TaxItem)
 
         For i As Integer = 0 To taxGroup.GroupDetails.Length - 1
-            lista.Add(taxGroup.GroupDetails(i))
+            taxes.Add(taxGroup.GroupDetails(i))
         Next
         ' The selected row index is used as the list position, so grid rows must stay in array
         ' order.
-        lista.RemoveAt(GroupDetailsGridView.SelectedRows(0).Index)
-        taxGroup.GroupDetails = lista.ToArray
+        taxes.RemoveAt(GroupDetailsGridView.SelectedRows(0).Index)
+        taxGroup.GroupDetails = taxes.ToArray
 
         ' Under Mono the grid lets go of the old list first, as in Load.
         GroupDetailsGridView.DataSource = Nothing
@@ -204,7 +204,7 @@ Public Class SetupTaxGroupForm
 
         Dim totalPercent As Double = 0.0
 
-        For Each item As MelvatoOnlineWebService.TaxItem In lista
+        For Each item As MelvatoOnlineWebService.TaxItem In taxes
             totalPercent += item.Percent
         Next
 

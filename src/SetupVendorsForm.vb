@@ -17,12 +17,12 @@ Public Class SetupVendorsForm
 
         If VendorsDataGridView.SelectedRows.Count = 0 Then Exit Sub
 
-        Dim SetupVendorForm As New SetupVendorForm
-        SetupVendorForm.MdiParent = MdiParent
+        Dim vendorForm As New SetupVendorForm
+        vendorForm.MdiParent = MdiParent
         ' Cells(0) is the Vendor column, first in the designer's column order, so reordering
         ' columns changes the key passed.
-        SetupVendorForm.vendor = VendorsDataGridView.SelectedRows(0).Cells(0).Value
-        SetupVendorForm.Show()
+        vendorForm.vendor = VendorsDataGridView.SelectedRows(0).Cells(0).Value
+        vendorForm.Show()
 
     End Sub
 
