@@ -229,9 +229,9 @@ Public Class ARCreditForm
 
         'We verify if the company uses the flate rate default items for freight and handling
         If service.GetCompanyFreight() = True Then
-            ' When the service reports True, tax is figured on freight plus handling only, and the
-            ' discounted line total is left out of the taxable base.
-            totalLineItem = Double.Parse(FreightTextBox.Text) + Double.Parse(HandlingTextBox.Text)
+            ' When the service reports True, freight and handling are taxed along with the
+            ' discounted line total.
+            totalLineItem = totalLineItem + Double.Parse(FreightTextBox.Text) + Double.Parse(HandlingTextBox.Text)
         End If
 
         If SalesTaxComboBox.SelectedValue Is Nothing = False Then

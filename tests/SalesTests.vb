@@ -147,6 +147,7 @@ Public Class SalesTests
     <Theory>
     <InlineData("Orders")>
     <InlineData("Invoices")>
+    <InlineData("Credits")>
     Public Sub TaxedFreightAddsToTheLinesInTheTaxBase(ByVal tag As String)
         Dim service As Service = SeededService()
         Dim company As CompanyItem = service.GetSetupCompany()
