@@ -40,13 +40,13 @@ Public Class GLTransferForm
 
         Else
             TransferItemBindingSource.DataSource = service.GetTransfer(transfer)
-            Ballance1TextBox.Text = service.GetAccount(CType(TransferItemBindingSource.DataSource, Object).FromAccount).Balance.ToString("f")
-            Ballance2TextBox.Text = service.GetAccount(CType(TransferItemBindingSource.DataSource, Object).ToAccount).Balance.ToString("f")
+            Ballance1TextBox.Text = service.GetAccount(TransferItemBindingSource.DataSource.FromAccount).Balance.ToString("f")
+            Ballance2TextBox.Text = service.GetAccount(TransferItemBindingSource.DataSource.ToAccount).Balance.ToString("f")
             ReferenceTextBox.Enabled = False
 
             ' Posted is looked up late-bound on the bound item. A posted transfer keeps both
             ' accounts locked.
-            If CType(TransferItemBindingSource.DataSource, Object).Posted Then
+            If TransferItemBindingSource.DataSource.Posted Then
                 FromAccountComboBox.Enabled = False
                 ToAccountComboBox.Enabled = False
                 Common.ToolBar(CType(Me.ParentForm, MainForm), False, False, True, False, False, False, False, False, False)
@@ -72,7 +72,7 @@ Public Class GLTransferForm
                 service.NewTransfer(CType(TransferItemBindingSource.DataSource, TransferItem))
                 ' Setting transfer moves the form to edit mode, and RefreshForm then reloads it
                 ' through GetTransfer.
-                transfer = CType(TransferItemBindingSource.DataSource, Object).Reference
+                transfer = TransferItemBindingSource.DataSource.Reference
                 ReferenceTextBox.Enabled = False
             Else
                 service.SetTransfer(CType(TransferItemBindingSource.DataSource, TransferItem))
@@ -123,7 +123,7 @@ Public Class GLTransferForm
         If String.IsNullOrEmpty(transfer) Then
             Common.ToolBar(CType(Me.ParentForm, MainForm), False, True, False, False, False, False, False, False, False)
         Else
-            If CType(TransferItemBindingSource.DataSource, Object).Posted Then
+            If TransferItemBindingSource.DataSource.Posted Then
                 Common.ToolBar(CType(Me.ParentForm, MainForm), False, False, True, False, False, False, False, False, False)
             Else
                 Common.ToolBar(CType(Me.ParentForm, MainForm), False, True, True, True, False, False, False, True, False)
@@ -192,7 +192,7 @@ Public Class GLTransferForm
 
     Public Sub Post()
 
-        service.PostTransfer(transfer, CType(TransferItemBindingSource.DataSource, Object).Amount, CType(TransferItemBindingSource.DataSource, Object).FromAccount, CType(TransferItemBindingSource.DataSource, Object).ToAccount)
+        service.PostTransfer(transfer, TransferItemBindingSource.DataSource.Amount, TransferItemBindingSource.DataSource.FromAccount, TransferItemBindingSource.DataSource.ToAccount)
         RefreshForm()
 
     End Sub
