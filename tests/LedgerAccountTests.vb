@@ -1,4 +1,4 @@
-' Job 5: the chart of accounts, its editor and an account's register.
+' The chart of accounts, its editor and an account's register.
 Public Class LedgerAccountTests
 
     <Fact>

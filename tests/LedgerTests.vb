@@ -1,5 +1,5 @@
-' Jobs 27–33: the general ledger, through MainForm's tree, toolbar and the screens' own buttons; and
-' job 5's account register, opened from the chart of accounts.
+' The general ledger, through MainForm's tree, toolbar and the screens' own buttons; and
+' the account register, opened from the chart of accounts.
 Imports System.Reflection
 
 Public Class LedgerTests

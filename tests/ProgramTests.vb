@@ -1,4 +1,4 @@
-' Job 1: the start and the login, through the program's own MainForm and LoginForm.
+' The start and the login, through the program's own MainForm and LoginForm.
 Public Class ProgramTests
 
     <Fact>
@@ -49,7 +49,7 @@ Public Class ProgramTests
         main.Close()
     End Sub
 
-    ' Job 2: the window and view menus.
+    ' The window and view menus.
     <Fact>
     Public Sub WindowAndViewMenusArrangeCloseAndHide()
         FreshService()
@@ -81,7 +81,7 @@ Public Class ProgramTests
         main.Close()
     End Sub
 
-    ' Job 3: Help > About shows the config's texts; Help > Help starts the help viewer with the help file.
+    ' Help > About shows the config's texts; Help > Help starts the help viewer with the help file.
     <Fact>
     Public Sub HelpMenuShowsAboutAndStartsTheHelpViewer()
         FreshService()

@@ -1,4 +1,4 @@
-' Jobs 46-53: purchase orders, receiving, vouchers, checks, bill payments, printing checks and
+' Purchase orders, receiving, vouchers, checks, bill payments, printing checks and
 ' paying vendors and employees, and the payables rules they rest on, through the program's own forms.
 Public Class PurchaseTests
 

@@ -1,4 +1,4 @@
-' Jobs 54–59: the reports. Mono's WebBrowser has no engine here, so each report is checked by the
+' The reports. Mono's WebBrowser has no engine here, so each report is checked by the
 ' form its tree node (or Print Preview) opens and by the HTML that the operation ReportsForm calls
 ' for it returns: the page's title is the form's, and the stored rows and totals are in it.
 Public Class ReportTests
@@ -132,7 +132,7 @@ Public Class ReportTests
             {"TimeSummary", "RepTimeSummary", "<td>Jane</td><td>Roof</td><td>4.00</td>", "<td>Tom</td><td>Fence</td><td>3.00</td>"})
     End Sub
 
-    ''' <summary>Job 59: Print Preview from an open document shows that document.</summary>
+    ''' <summary>Print Preview from an open document shows that document.</summary>
     <Theory>
     <InlineData("CheckPrint", "RepCheck", "1", "<td>1007</td><td>", "<td>V2</td>")>
     <InlineData("PurchaseOrderPrint", "RepPurchaseOrder", "PO2", "<td>Bolt Co</td>", "<td>Manual</td>")>

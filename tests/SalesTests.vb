@@ -1,4 +1,4 @@
-' Jobs 34-45: orders, invoices, credits, customer payments and the order processing screens of
+' Orders, invoices, credits, customer payments and the order processing screens of
 ' accounts receivable, each opened from its MainForm tree node.
 Imports System.Reflection
 

@@ -1,4 +1,4 @@
-' Jobs 15-26: the setup lists and editors from Terms to Time tracking, and Memorize from a document.
+' The setup lists and editors from Terms to Time tracking, and Memorize from a document.
 Imports System.Reflection
 
 Public Class Setup2Tests

@@ -1,4 +1,4 @@
-' Jobs 4 and 6–14: the company record, and the setup lists with their editors for users, customer
+' The company record, and the setup lists with their editors for users, customer
 ' types, customers, vendor types, vendors, families, categories, inventory items and employees.
 Imports System.Reflection
 
