@@ -1,7 +1,7 @@
 ' The setup lists and editors from Terms to Time tracking, and Memorize from a document.
 Imports System.Reflection
 
-Public Class Setup2Tests
+Public Class SetupTermsToTimeTrackingTests
 
     ''' <summary>One stored item of each kind, as the forms make them, and what the editors' lists must hold.</summary>
     Private Shared Function Seeded() As Service
