@@ -209,8 +209,8 @@ Public Class APVoucherForm
     Private Sub ClearButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ClearButton.Click
         With CType(VoucherItemBindingSource.DataSource, MelvatoOnlineWebService.VoucherItem)
             'taking away detail items.
-            Dim newPODetails As New List(Of MelvatoOnlineWebService.VoucherDetailItem)
-            .VoucherDetailList = newPODetails.ToArray
+            Dim noVoucherDetails As New List(Of MelvatoOnlineWebService.VoucherDetailItem)
+            .VoucherDetailList = noVoucherDetails.ToArray
             'setting the new or empty collection of detail items to grid's datasource.
             VoucherDetailListBindingSource.DataSource = .VoucherDetailList
             'calculate code.
@@ -294,15 +294,15 @@ Public Class APVoucherForm
     'Validating  textboxes.
 
     Private Sub DiscountTextBox_Validated(ByVal sender As Object, ByVal e As System.EventArgs) Handles DiscountTextBox.Validated
-        Calculate()
+        If ValidateForm() Then Calculate()
     End Sub
 
     Private Sub MiscChargesTextBox_Validated(ByVal sender As Object, ByVal e As System.EventArgs) Handles MiscChargesTextBox.Validated
-        Calculate()
+        If ValidateForm() Then Calculate()
     End Sub
 
     Private Sub FreightTextBox_Validated(ByVal sender As Object, ByVal e As System.EventArgs) Handles FreightTextBox.Validated
-        Calculate()
+        If ValidateForm() Then Calculate()
     End Sub
 
     Private Sub TotalTextBox_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles TotalTextBox.TextChanged

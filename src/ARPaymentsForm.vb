@@ -7,14 +7,15 @@ Public Class ARPaymentsForm
         PaymentsDataGridView.DataSource = service.GetPaymentsList
     End Sub
 
-    Private Sub OrdersDataGridView_MouseDoubleClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles PaymentsDataGridView.MouseDoubleClick
-        Dim payment As New ARPaymentForm
-        payment.MdiParent = Me.MdiParent
+    Private Sub PaymentsDataGridView_MouseDoubleClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles PaymentsDataGridView.MouseDoubleClick
+        If PaymentsDataGridView.SelectedRows.Count = 0 Then Exit Sub
+        Dim paymentForm As New ARPaymentForm
+        paymentForm.MdiParent = Me.MdiParent
         ' Cells(0) is the Reference column, first in the designer's column order, so reordering
         ' the columns changes what is passed.
-        payment.payment = PaymentsDataGridView.SelectedRows(0).Cells(0).Value
+        paymentForm.payment = PaymentsDataGridView.SelectedRows(0).Cells(0).Value
 
-        payment.Show()
+        paymentForm.Show()
     End Sub
 
     Public Sub RefreshForm()
@@ -23,6 +24,7 @@ Public Class ARPaymentsForm
     End Sub
 
     Public Sub RemovePayment()
+        If PaymentsDataGridView.SelectedRows.Count = 0 Then Exit Sub
         Dim id As String = PaymentsDataGridView.SelectedRows(0).Cells(0).Value
         ' When the service refuses, the list is left as shown; it is reloaded only after a removal
         ' succeeds.

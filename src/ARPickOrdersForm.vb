@@ -7,12 +7,13 @@ Public Class ARPickOrdersForm
         PickOrdersDataGridView.DataSource = service.GetPickOrdersList
     End Sub
 
-    Private Sub OrdersDataGridView_MouseDoubleClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles PickOrdersDataGridView.MouseDoubleClick
-        Dim item As AROrderForm = New AROrderForm
-        item.MdiParent = Me.MdiParent
+    Private Sub PickOrdersDataGridView_MouseDoubleClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles PickOrdersDataGridView.MouseDoubleClick
+        If PickOrdersDataGridView.SelectedRows.Count = 0 Then Exit Sub
+        Dim orderForm As AROrderForm = New AROrderForm
+        orderForm.MdiParent = Me.MdiParent
         ' Cells(0) is the OrdeNo column, so the order number is what gets passed.
-        item.order = PickOrdersDataGridView.SelectedRows(0).Cells(0).Value
-        item.Show()
+        orderForm.order = PickOrdersDataGridView.SelectedRows(0).Cells(0).Value
+        orderForm.Show()
     End Sub
 
     Public Sub RefreshForm()
@@ -20,6 +21,7 @@ Public Class ARPickOrdersForm
     End Sub
 
     Public Sub Save()
+        PickOrdersDataGridView.EndEdit()
         PickOrderItemBindingSource.EndEdit()
         ' Walks the list assigned in Load, not the binding source; only ticked orders are sent,
         ' one call each, by OrdeNo.

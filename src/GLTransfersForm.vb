@@ -9,13 +9,14 @@ Public Class GLTransfersForm
         TransfersDataGridView.DataSource = service.GetTransfersList
     End Sub
 
-    Private Sub JournalEntriesDataGridView_MouseDoubleClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles TransfersDataGridView.MouseDoubleClick
-        Dim newGLJournalEntryTransferForm As New GLTransferForm
-        newGLJournalEntryTransferForm.MdiParent = Me.MdiParent
+    Private Sub TransfersDataGridView_MouseDoubleClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles TransfersDataGridView.MouseDoubleClick
+        If TransfersDataGridView.SelectedRows.Count = 0 Then Exit Sub
+        Dim transferForm As New GLTransferForm
+        transferForm.MdiParent = Me.MdiParent
         ' Cells(0) is the Reference column, so the transfer is identified by its reference. A row
         ' must be selected.
-        newGLJournalEntryTransferForm.transfer = TransfersDataGridView.SelectedRows(0).Cells(0).Value
-        newGLJournalEntryTransferForm.Show()
+        transferForm.transfer = TransfersDataGridView.SelectedRows(0).Cells(0).Value
+        transferForm.Show()
     End Sub
 
     Sub RefreshForm()
@@ -23,6 +24,7 @@ Public Class GLTransfersForm
     End Sub
 
     Sub RemoveTransfer()
+        If TransfersDataGridView.SelectedRows.Count = 0 Then Exit Sub
         ' False means related data blocks removal. The list reloads only on success.
         If Not service.RemoveTransfer(TransfersDataGridView.SelectedRows(0).Cells(0).Value) Then
             MessageBox.Show(String.Format("You can't remove the transfer '{0}', becouse there are related data.", TransfersDataGridView.SelectedRows(0).Cells(0).Value), "Removing Error", MessageBoxButtons.OK, MessageBoxIcon.Error)

@@ -7,7 +7,8 @@ Public Class SetupPaymentMethodsForm
         PaymentMethodsDataGridView.DataSource = service.GetPaymentMethodsList
     End Sub
 
-    Private Sub CustomerMessagesDataGridView_MouseDoubleClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles PaymentMethodsDataGridView.MouseDoubleClick
+    Private Sub PaymentMethodsDataGridView_MouseDoubleClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles PaymentMethodsDataGridView.MouseDoubleClick
+        If PaymentMethodsDataGridView.SelectedRows.Count = 0 Then Exit Sub
         Dim f As New SetupPaymentMethodForm()
         f.MdiParent = Me.MdiParent
         ' Needs one selected row; cell 0 holds the method name.
@@ -21,6 +22,7 @@ Public Class SetupPaymentMethodsForm
     End Sub
 
     Public Sub RemovePaymentMethod()
+        If PaymentMethodsDataGridView.SelectedRows.Count = 0 Then Exit Sub
         ' False means other records still use this method; the list is reloaded only after a
         ' successful removal.
         If Not (service.RemovePaymentMethod(PaymentMethodsDataGridView.SelectedRows(0).Cells(0).Value)) Then

@@ -5,12 +5,13 @@ Public Class SetupServicesForm
     End Sub
 
     Private Sub ServicesDataGridView_MouseDoubleClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles ServicesDataGridView.MouseDoubleClick
-        Dim SetupServiceIDForm As New SetupServiceForm
-        SetupServiceIDForm.MdiParent = Me.MdiParent
+        If Me.ServicesDataGridView.SelectedRows.Count = 0 Then Exit Sub
+        Dim serviceForm As New SetupServiceForm
+        serviceForm.MdiParent = Me.MdiParent
         ' Cells(0) is the Item Name column, so the item name is the key handed to the edit form. A
         ' row must be selected.
-        SetupServiceIDForm.serviceI = Me.ServicesDataGridView.SelectedRows(0).Cells(0).Value
-        SetupServiceIDForm.Show()
+        serviceForm.serviceI = Me.ServicesDataGridView.SelectedRows(0).Cells(0).Value
+        serviceForm.Show()
     End Sub
 
     Public Sub RefreshForm()
@@ -18,6 +19,7 @@ Public Class SetupServicesForm
     End Sub
 
     Public Sub RemoveService()
+        If Me.ServicesDataGridView.SelectedRows.Count = 0 Then Exit Sub
         ' A False result means related data blocks removal; the list reloads only after success.
         If (Not service.RemoveService(Me.ServicesDataGridView.SelectedRows(0).Cells(0).Value)) Then
             MessageBox.Show(String.Format("You can't remove the service '{0}', becouse there are related data.", Me.ServicesDataGridView.SelectedRows(0).Cells(0).Value), "Removing Error", MessageBoxButtons.OK, MessageBoxIcon.Error)

@@ -15,9 +15,11 @@ Public Class SetupTaxesForm
     End Sub
 
     '
-    ' TermsDataGridView_MouseDoubleClick
+    ' TaxesDataGridView_MouseDoubleClick
     '
-    Private Sub TermsDataGridView_MouseDoubleClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles TaxesDataGridView.MouseDoubleClick
+    Private Sub TaxesDataGridView_MouseDoubleClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles TaxesDataGridView.MouseDoubleClick
+
+        If TaxesDataGridView.SelectedRows.Count = 0 Then Exit Sub
 
         ' Setup create&edit tax form
         Dim form As New SetupTaxForm
@@ -42,6 +44,7 @@ Public Class SetupTaxesForm
     ' RemoveTax
     '
     Public Sub RemoveTax()
+        If TaxesDataGridView.SelectedRows.Count = 0 Then Exit Sub
 
         ' False means related data blocks removal; the list reloads only on success.
         If Not service.RemoveTax(CStr(TaxesDataGridView.SelectedRows.Item(0).Cells(0).Value)) Then

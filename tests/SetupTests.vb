@@ -1,4 +1,4 @@
-' Jobs 4 and 6–14: the company record, and the setup lists with their editors for users, customer
+' The company record, and the setup lists with their editors for users, customer
 ' types, customers, vendor types, vendors, families, categories, inventory items and employees.
 Imports System.Reflection
 
@@ -154,6 +154,26 @@ Public Class SetupTests
         Pick(list, ListGrid(list), name, True)
         edited = Control(main.ActiveMdiChild, box)
         Assert.Equal(value, If(TypeOf edited Is CheckBox, CType(edited, CheckBox).Checked.ToString(), edited.Text))
+        main.Close()
+    End Sub
+
+    ''' <summary>On a list with no rows, a double-click opens nothing and Remove and Receive do nothing.</summary>
+    <Theory>
+    <InlineData("Families")>
+    <InlineData("Customers")>
+    <InlineData("TimeTracking")>
+    <InlineData("Transfer")>
+    <InlineData("Adjustments")>
+    <InlineData("Payments")>
+    <InlineData("ReceivePurchases")>
+    Public Sub AnEmptyListOpensAndRemovesNothing(ByVal tag As String)
+        FreshService()
+        Dim main As MainForm = LoggedInMain()
+        Dim list As Form = OpenNode(main, tag)
+        GetType(Control).GetMethod("OnMouseDoubleClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(ListGrid(list), {New MouseEventArgs(MouseButtons.Left, 2, 5, 5, 0)})
+        ClickTool(main, "RemoveToolStripButton")
+        ClickTool(main, "ReceiveToolStripButton")
+        Assert.Equal({list}, main.MdiChildren)
         main.Close()
     End Sub
 
