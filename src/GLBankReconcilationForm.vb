@@ -65,6 +65,10 @@ Public Class GLBankReconcilationForm
     Private Sub Calculate()
         Dim BookStartingBalance, BookEndingBalanceNegativeAmount, BookEndingBalancePositiveAmount, BankEndingBalanceAmount As Double
 
+        ' The figures wait while a box the user fills holds no number; its validator marks it.
+        Dim number As Double
+        If Not (Double.TryParse(InterestEarnedTextBox.Text, number) And Double.TryParse(BankChargesTextBox.Text, number) And Double.TryParse(StatementBalanceTextBox.Text, number)) Then Exit Sub
+
         ' Balance is read from the selected item itself, not through SelectedValue. The starting
         ' balance backs out the open items: Balance 1000, credits 300 and debits 200 give 1000 -
         ' 300 + 200 = 900.

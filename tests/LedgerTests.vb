@@ -124,6 +124,8 @@ Public Class LedgerTests
         Dim debits As DataGridView = Control(form, "DebitsDataGridView")
         Assert.Equal({"Transfer 300", "Transfer 30"}, credits.Rows.Cast(Of DataGridViewRow)().Select(Function(r) String.Join(" ", RowText(r, 2, 3))))
         Assert.Equal({"Transfer 120", "Check 50"}, debits.Rows.Cast(Of DataGridViewRow)().Select(Function(r) String.Join(" ", RowText(r, 2, 3))))
+        ' Interest that is no number leaves the figures as they are while rows are ticked and saved.
+        Control(form, "InterestEarnedTextBox").Text = "abc"
         Tick(debits, 0)
         Tick(debits, 1)
         Tick(credits, 0)
@@ -132,6 +134,8 @@ Public Class LedgerTests
         Assert.Empty(service.GetBankRecDebits("Checking"))
         Assert.True(service.GetChecksList().Single().Cleared)
         Assert.Equal({1, 0}, {credits.Rows.Count, debits.Rows.Count})
+        Control(form, "InterestEarnedTextBox").Text = "0.00"
+        ClickTool(main, "RefreshToolStripButton")
         ' Checking holds 300 - 120 + 30 - 50 = 160; only T3 is outstanding: the book started at 160 - 30,
         ' and the bank holds that until T3 clears.
         Assert.Equal({"130.00", "130.00"}, {Control(form, "BookStartingBalanceTextBox").Text, Control(form, "BankBalanceTextBox").Text})
@@ -316,14 +320,6 @@ Public Class LedgerTests
     End Sub
 
     ' ---- helpers of this file ----
-
-    ''' <summary>Ticks a row's Clear box as a click does, leaving the grid in its edit.</summary>
-    Private Sub Tick(ByVal grid As DataGridView, ByVal row As Integer)
-        grid.CurrentCell = grid.Rows(row).Cells(0)
-        grid.BeginEdit(False)
-        CType(grid.CurrentCell, IDataGridViewEditingCell).EditingCellFormattedValue = True
-        grid.NotifyCurrentCellDirty(True)
-    End Sub
 
     ''' <summary>A company whose sales and payables screens open, with items of two income accounts, a taxed group and a card account.</summary>
     Private Function BookedCompany() As Service

@@ -172,6 +172,14 @@ Public Module Support
         Return Control(main.ActiveMdiChild, "TransfersDataGridView")
     End Function
 
+    ''' <summary>Ticks the box in a row's first column as a click does, leaving the grid in its edit.</summary>
+    Public Sub Tick(ByVal grid As DataGridView, ByVal row As Integer)
+        grid.CurrentCell = grid.Rows(row).Cells(0)
+        grid.BeginEdit(False)
+        CType(grid.CurrentCell, IDataGridViewEditingCell).EditingCellFormattedValue = True
+        grid.NotifyCurrentCellDirty(True)
+    End Sub
+
     Private Function Nodes(ByVal list As TreeNodeCollection) As IEnumerable(Of TreeNode)
         Return list.Cast(Of TreeNode)().SelectMany(Function(n) {n}.Concat(Nodes(n.Nodes)))
     End Function
