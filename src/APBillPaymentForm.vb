@@ -52,7 +52,9 @@ Public Class APBillPaymentForm
     End Sub
 
     Public Sub Save()
-        ' Pushes pending edits from the bound controls into the CheckItem before it is submitted.
+        ' Pushes pending edits from the grid into its bills and from the bound controls into the
+        ' CheckItem before they are submitted.
+        Me.BillDetailsGridView.EndEdit()
         Me.CheckItemBindingSource.EndEdit()
         Me.service.BillPaymentSubmit(Me.CheckItemBindingSource.DataSource, _
          Me.BillPaymentDetailItemBindingSource.DataSource)

@@ -20,8 +20,8 @@ Public Class APPayEmployeesForm
         ' Under Mono a grid whose current row lies past the end of a shorter list throws, so it lets
         ' go of the old list first and is bound again after.
         PayEmployeesGridView.DataSource = Nothing
-        ' An empty employee list leaves SelectedValue Nothing, so ToString throws here.
-        PayEmployeeDetailItemBindingSource.DataSource = service.GetPayEmployeeDetailsList(EmployeeComboBox.SelectedValue.ToString)
+        ' An empty employee list leaves SelectedValue Nothing, which asks for no one's details.
+        PayEmployeeDetailItemBindingSource.DataSource = service.GetPayEmployeeDetailsList(CStr(EmployeeComboBox.SelectedValue))
         PayEmployeesGridView.DataSource = PayEmployeeDetailItemBindingSource
         AmountTextBox.Text = "0.00"
 
@@ -29,8 +29,10 @@ Public Class APPayEmployeesForm
     End Sub
 
     Sub Save()
+        ' With no employee on file there is no one to pay.
+        If EmployeeComboBox.SelectedValue Is Nothing Then Exit Sub
         ' Commits any pending grid edit so the list sent below carries the latest Pay ticks.
-        PayEmployeeDetailItemBindingSource.EndEdit()
+        PayEmployeesGridView.EndEdit()
         service.PayEmployeeSubmit(AccountComboBox.SelectedValue.ToString, EmployeeComboBox.SelectedValue.ToString, Double.Parse(AmountTextBox.Text), CheckNumberTextBox.Text, DateDateTimePicker.Value, PayEmployeeDetailItemBindingSource.DataSource)
 
         ' Taken before RefreshForm, which rebinds both combo boxes and resets their selection to

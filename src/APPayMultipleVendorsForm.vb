@@ -27,7 +27,7 @@ Public Class APPayMultipleVendorsForm
     Sub Save()
         ' Commit any in-progress grid edit first, or the last typed Amount To Pay is left out of
         ' the submitted list.
-        PayMultipleVendorDetailItemBindingSource.EndEdit()
+        PayMultipleVendorsGridView.EndEdit()
         Me.service.PayMultipleVendorSubmit(Me.AccountComboBox.SelectedValue.ToString, Me.DateDateTimePicker.Value, Me.PayMultipleVendorDetailItemBindingSource.DataSource)
         ' Rebinding in RefreshForm resets the combo selection, so the chosen account is saved here
         ' and restored after.

@@ -63,7 +63,9 @@ Public Class ARPaymentForm
 
     Public Sub Save()
 
-        ' Pushes pending edits from the bound controls into the PaymentItem before it is sent.
+        ' Pushes pending edits from the grid and the bound controls into the PaymentItem before it
+        ' is sent.
+        PaymentDetailsDataGridView.EndEdit()
         PaymentItemBindingSource.EndEdit()
         If String.IsNullOrEmpty(payment) Then
             service.NewPayment(PaymentItemBindingSource.DataSource)

@@ -170,8 +170,8 @@ Public Class PurchaseTests
         ClickTool(main, "SaveToolStripButton")
         Assert.Empty(service.GetChecksList())
         Assert.Equal({"B1 80"}, Cells(bills, 3, 4))
-        bills.Rows(0).Cells(0).Value = True
         bills.Rows(0).Cells(5).Value = 30.0
+        Tick(bills, 0)
         ClickTool(main, "SaveToolStripButton")
         Dim check As CheckItem = service.GetChecksList().Single()
         Assert.Equal({"Acme", "B1"}, {check.Payee, check.CheckDetailList.Single().BillID})
@@ -216,7 +216,7 @@ Public Class PurchaseTests
         Assert.Equal({"Acme 80", "Beta 40"}, Cells(grid, 1, 2))
         grid.Rows(0).Cells(0).Value = True
         grid.Rows(0).Cells(3).Value = 60.0
-        grid.Rows(1).Cells(0).Value = True
+        Tick(grid, 1)
         ClickTool(main, "SaveToolStripButton")
         Assert.Equal({"Acme Checking B1:50 B2:10", "Beta Checking B3:40"}, service.GetChecksList().Select(Function(c) c.Payee & " " & c.Account & " " &
             String.Join(" ", c.CheckDetailList.Select(Function(l) l.BillID & ":" & l.Amount))))
@@ -227,13 +227,17 @@ Public Class PurchaseTests
     End Sub
 
     ''' <summary>
-    ''' Commission is owed on the subtotal of the posted invoices of the employee's customers, and
-    ''' none to an employee without commission; a check pays the ticked ones, and voiding it makes
-    ''' them owed again.
+    ''' With no employee on file the screen opens and Save pays no one. Commission is owed on the
+    ''' subtotal of the posted invoices of the employee's customers, and none to an employee without
+    ''' commission; a check pays the ticked ones, and voiding it makes them owed again.
     ''' </summary>
     <Fact>
     Public Sub PayingAnEmployeeWritesTheCheckForTheTickedCommissions()
         Dim service As Service = Seeded()
+        Dim main As MainForm = LoggedInMain()
+        Dim pay As APPayEmployeesForm = OpenNode(main, "PayEmployees")
+        ClickTool(main, "SaveToolStripButton")
+        Assert.Empty(service.GetChecksList())
         service.NewEmployee(New EmployeeItem With {.Name = "Ann", .Commission = True, .CommissionRate = 10, .Account = "Office Expense"})
         service.NewEmployee(New EmployeeItem With {.Name = "Tom", .CommissionRate = 10})
         service.NewCustomer(New CustomerItem With {.Customer = "Bob", .Rep = "Ann"})
@@ -241,11 +245,10 @@ Public Class PurchaseTests
         service.NewInvoice(New InvoiceItem With {.InvoiceNo = "I1", .Customer = "Bob", .InvoiceDate = Date.Today, .Subtotal = 180, .Total = 200, .Posted = True})
         service.NewInvoice(New InvoiceItem With {.InvoiceNo = "I2", .Customer = "Bob", .InvoiceDate = Date.Today, .Subtotal = 500})
         service.NewInvoice(New InvoiceItem With {.InvoiceNo = "I3", .Customer = "Cy", .InvoiceDate = Date.Today, .Subtotal = 300, .Posted = True})
-        Dim main As MainForm = LoggedInMain()
-        Dim pay As APPayEmployeesForm = OpenNode(main, "PayEmployees")
+        ClickTool(main, "RefreshToolStripButton")
         Dim grid As DataGridView = Control(pay, "PayEmployeesGridView")
         Assert.Equal({"18"}, Cells(grid, 2))
-        grid.Rows(0).Cells(0).Value = True
+        Tick(grid, 0)
         ClickTool(main, "SaveToolStripButton")
         Dim check As CheckItem = service.GetChecksList().Single()
         Assert.Equal({"Ann", "Checking"}, {check.Payee, check.Account})
