@@ -12,7 +12,7 @@ Public Class SetupVendorForm
     Private Sub SetupVendorForm_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         AccountNumberComboBox.DataSource = service.GetAccountsList
         AccountNumberComboBox.DisplayMember = "AccountNumber"
-        AccountNumberComboBox.ValueMember = "AccountName"
+        AccountNumberComboBox.ValueMember = "AccountNumber"
         TypeComboBox.DataSource = service.GetVendorTypesList
         TypeComboBox.DisplayMember = "VendorType"
         TypeComboBox.ValueMember = "VendorType"

@@ -109,6 +109,18 @@ Public Class SetupTests
     End Sub
 
     <Fact>
+    Public Sub ANewVendorStoresTheAccountNumberItShows()
+        Dim service As Service = SeededService()
+        Dim main As MainForm = LoggedInMain()
+        OpenNode(main, "Vendors")
+        ClickTool(main, "NewToolStripButton")
+        Fill(main.ActiveMdiChild, "VendorTextBox=Zed")
+        ClickTool(main, "SaveToolStripButton")
+        Assert.Equal(Control(main.ActiveMdiChild, "AccountNumberComboBox").Text, service.GetVendor("Zed").AccountNumber)
+        main.Close()
+    End Sub
+
+    <Fact>
     Public Sub CustomerKeepsTheShipToAddressesLeftInItsList()
         Dim service As Service = SeededService()
         Dim main As MainForm = LoggedInMain()
